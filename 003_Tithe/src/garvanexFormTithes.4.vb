@@ -1,0 +1,466 @@
+Imports DevExpress.Data
+
+Partial Public Class garvanexFormTithes
+    Inherits System.Windows.Forms.Form
+
+    Private Sub RadioGroupFindBy_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioGroupFindBy.SelectedIndexChanged
+        If Me.RadioGroupFindBy.SelectedIndex = 0 Then
+            Me.GridView1.Columns("Envelope").Visible = True
+            Me.GridView1.Columns("Phone1").Visible = False
+            Me.GridView1.Columns("Phone2").Visible = False
+            Me.GridView1.Columns("Zip").Visible = False
+            Me.GridView1.Columns("GiverType").Visible = False
+            Me.GridView1.Columns("Email").Visible = False
+            Me.GridView1.Columns("City").Visible = False
+        ElseIf Me.RadioGroupFindBy.SelectedIndex = 1 Then
+            Me.GridView1.Columns("Envelope").Visible = False
+            Me.GridView1.Columns("Phone1").Visible = False
+            Me.GridView1.Columns("Phone2").Visible = False
+            Me.GridView1.Columns("Zip").Visible = True
+            Me.GridView1.Columns("GiverType").Visible = False
+            Me.GridView1.Columns("Email").Visible = False
+            Me.GridView1.Columns("City").Visible = False
+        ElseIf Me.RadioGroupFindBy.SelectedIndex = 2 Then
+            Me.GridView1.Columns("Envelope").Visible = False
+            Me.GridView1.Columns("Phone1").Visible = True
+            Me.GridView1.Columns("Phone2").Visible = False
+            Me.GridView1.Columns("Zip").Visible = False
+            Me.GridView1.Columns("GiverType").Visible = False
+            Me.GridView1.Columns("Email").Visible = False
+            Me.GridView1.Columns("City").Visible = False
+        ElseIf Me.RadioGroupFindBy.SelectedIndex = 3 Then
+            Me.GridView1.Columns("Envelope").Visible = False
+            Me.GridView1.Columns("Phone1").Visible = False
+            Me.GridView1.Columns("Phone2").Visible = True
+            Me.GridView1.Columns("Zip").Visible = False
+            Me.GridView1.Columns("GiverType").Visible = False
+            Me.GridView1.Columns("Email").Visible = False
+            Me.GridView1.Columns("City").Visible = False
+        ElseIf Me.RadioGroupFindBy.SelectedIndex = 4 Then
+            Me.GridView1.Columns("Envelope").Visible = False
+            Me.GridView1.Columns("Phone1").Visible = False
+            Me.GridView1.Columns("Phone2").Visible = False
+            Me.GridView1.Columns("Zip").Visible = False
+            Me.GridView1.Columns("GiverType").Visible = True
+            Me.GridView1.Columns("Email").Visible = False
+            Me.GridView1.Columns("City").Visible = False
+        ElseIf Me.RadioGroupFindBy.SelectedIndex = 5 Then
+            Me.GridView1.Columns("Envelope").Visible = False
+            Me.GridView1.Columns("Phone1").Visible = False
+            Me.GridView1.Columns("Phone2").Visible = False
+            Me.GridView1.Columns("Zip").Visible = False
+            Me.GridView1.Columns("GiverType").Visible = False
+            Me.GridView1.Columns("Email").Visible = True
+            Me.GridView1.Columns("City").Visible = False
+        ElseIf Me.RadioGroupFindBy.SelectedIndex = 6 Then
+            Me.GridView1.Columns("Envelope").Visible = False
+            Me.GridView1.Columns("Phone1").Visible = False
+            Me.GridView1.Columns("Phone2").Visible = False
+            Me.GridView1.Columns("Zip").Visible = False
+            Me.GridView1.Columns("GiverType").Visible = False
+            Me.GridView1.Columns("Email").Visible = False
+            Me.GridView1.Columns("City").Visible = True
+        ElseIf Me.RadioGroupFindBy.SelectedIndex = 7 Then
+            Me.GridView1.Columns("Envelope").Visible = False
+            Me.GridView1.Columns("Phone1").Visible = False
+            Me.GridView1.Columns("Phone2").Visible = False
+            Me.GridView1.Columns("Zip").Visible = False
+            Me.GridView1.Columns("GiverType").Visible = False
+            Me.GridView1.Columns("Email").Visible = False
+            Me.GridView1.Columns("City").Visible = False
+        ElseIf RadioGroupFindBy.SelectedIndex = -1 Then
+            GridView1.Columns("Envelope").Visible = False
+            GridView1.Columns("Phone1").Visible = False
+            GridView1.Columns("Phone2").Visible = False
+            GridView1.Columns("Zip").Visible = False
+            GridView1.Columns("GiverType").Visible = False
+            GridView1.Columns("Email").Visible = False
+            GridView1.Columns("City").Visible = False
+        Else
+            Me.RadioGroupFindBy.SelectedIndex = 0
+            Me.GridView1.Columns("Envelope").Visible = True
+            Me.GridView1.Columns("Phone1").Visible = False
+            Me.GridView1.Columns("Phone2").Visible = False
+            Me.GridView1.Columns("Zip").Visible = False
+            Me.GridView1.Columns("GiverType").Visible = False
+            Me.GridView1.Columns("Email").Visible = False
+            Me.GridView1.Columns("City").Visible = False
+        End If
+    End Sub
+    Private Sub ButtonNewPrePaidPledge_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNewPrePaidPledge.Click
+        ' NewDonation and garvanexFormNewDonation name the same default form instance, so settings made
+        ' through either name reach the form that is shown.
+        Dim NewDonation As Form = garvanexFormNewDonation
+        ' With no rows there is no current row to read a label name from.
+        If Me.TitherBindingSource.Count > 0 Then
+            garvanexFormNewDonation.LabelName = GetCurrentRow(Me.DataSetTitherSQLite.Tither, Me.TitherBindingSource)("LabelName")
+        Else
+            MsgBox("First add some names")
+            Exit Sub
+        End If
+        ' The mode string and the pledge-becomes-donation controls are set before Show, so the
+        ' form opens already in prepaid-pledge mode.
+        garvanexFormNewDonation.PledgeDonationPPP = "PPP"
+        garvanexFormNewDonation.LabelPledgeBecomesDonation.Visible = True
+        garvanexFormNewDonation.DateEditBecomesDonation.Visible = True
+        NewDonation.StartPosition = FormStartPosition.Manual
+        ' X = 0 means no position has been stored yet. The first open lines the new form's right
+        ' edge up with Panel2's right edge and places it below the address label. For example,
+        ' form X 100, panel width 800 and donation form width 400 give X 500. Later opens reuse
+        ' the stored point.
+        If garvanexFormNewDonationLocation.X = 0 Then
+            garvanexFormNewDonationLocation.X = Location.X + Panel2.Width - NewDonation.Width
+            garvanexFormNewDonationLocation.Y = Location.Y + RichTextBoxAddressLabel.Height
+            NewDonation.Location = garvanexFormNewDonationLocation
+        Else
+            NewDonation.Location = garvanexFormNewDonationLocation
+        End If
+        NewDonation.Show()
+        NewDonation.BringToFront()
+
+    End Sub
+    Private Sub ExitToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.Close()
+    End Sub
+
+    Private Sub GridControlTither_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+        ' Leaving the grid removes any find filter and incremental search, so the full list shows
+        ' on return.
+        GridView1.ClearColumnsFilter()
+        Me.GridView1.StopIncrementalSearch()
+    End Sub
+    Private Sub ButtonFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonFind.Click
+        Dim sWrd As String = ""
+        ' The previous filter is cleared first, so each search starts from the full list rather
+        ' than narrowing the last result.
+        GridView1.ClearColumnsFilter()
+        ' Cancel returns an empty string, giving '%%' patterns that match any non-null field.
+        sWrd = InputBox("Enter a word to find." & vbCrLf & vbCrLf & "A filter will be set on the Label information, Notes, EMail, Salutation and Phone Numbers.", "Find")
+        ' Doubling single quotes keeps the word inside the quoted literal of the filter. For
+        ' example, O'Brien becomes O''Brien.
+        sWrd = sWrd.Replace("'", "''")
+        GridView1.ActiveFilterString = _
+          "[LabelName] Like '%" & sWrd & "%' Or " & _
+          "[MiscInfo] Like '%" & sWrd & "%' Or " & _
+          "[Address] Like '%" & sWrd & "%' Or " & _
+          "[City] Like '%" & sWrd & "%' Or " & _
+          "[State] Like '%" & sWrd & "%' Or " & _
+          "[Zip] Like '%" & sWrd & "%' Or " & _
+          "[Country] Like '%" & sWrd & "%' Or " & _
+          "[Phone1] Like '%" & sWrd & "%' Or " & _
+          "[Phone2] Like '%" & sWrd & "%' Or " & _
+          "[TitherNote] Like '%" & sWrd & "%' Or " & _
+          "[Email] Like '%" & sWrd & "%' Or " & _
+          "[Salutation] Like '%" & sWrd & "%'"
+
+    End Sub
+
+    Private Sub GridControlTither_Enter(ByVal sender As Object, ByVal e As System.EventArgs)
+    End Sub
+
+    Private Sub garvanexFormTithes_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        Try
+            ' A minimized window reports an off-screen position, so location and size are saved
+            ' only while it is normal or maximized.
+            If Me.WindowState <> FormWindowState.Minimized Then
+                My.Settings.garvanexFormTithesLocation = Me.Location
+                My.Settings.garvanexFormTithesSize = Me.Size
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
+    End Sub
+    Private Sub ButtonNewName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonNewName.Click
+        Dim NewName As New garvanexFormNewName
+        ' The current shared row, when there is one, supplies city, state, zip and country for the
+        ' new name. With no row the fields start empty.
+        Dim NewRow As DataRow = TitherR
+        Me.GridView1.StopIncrementalSearch()
+        GridView1.ClearColumnsFilter()
+        NewName.Text = "New Name"
+        If NewRow IsNot Nothing Then
+            NewName.CityTextEdit.Text = NewRow.Item("City")
+            NewName.StateTextEdit.Text = NewRow.Item("State")
+            NewName.ZipTextEdit.Text = NewRow.Item("Zip")
+            NewName.CountryTextEdit.Text = NewRow.Item("Country")
+        End If
+        NewName.ShowDialog()
+    End Sub
+    Private Sub GridView2_CustomSummaryCalculate(ByVal sender As Object, ByVal e As DevExpress.Data.CustomSummaryEventArgs) Handles GridView2.CustomSummaryCalculate
+        ' With TitheStats off, the labels keep their old text and no total value is set for the
+        ' footer.
+        If garvanexFormDefaults.DefaultsR.TitheStats = False Then Exit Sub
+        ' The summary item's Tag picks the figure: 1 is given, 2 is pledged, 3 is non-deductible.
+        ' Any other tag is summed into nothing and leaves the labels alone.
+        Dim StatsType As Integer = Convert.ToInt32(CType(e.Item, DevExpress.XtraGrid.GridSummaryItem).Tag)
+        If e.SummaryProcess = CustomSummaryProcess.Calculate Then
+            ' Rows with a null amount count toward neither the year-to-date figure nor the overall
+            ' total.
+            If e.FieldValue Is DBNull.Value Then Exit Sub
+            Dim Year As Date = CType(Me.GridView2.GetRowCellValue(e.RowHandle, "TheDate"), Date)
+            Select Case StatsType
+                Case Is = 1
+                    ' Year to date means the calendar year of TheDate equals today's year. For
+                    ' example, a 50.00 gift this year and a 30.00 gift last year give YTD 50.00
+                    ' and total 80.00.
+                    StatsTitheYTD = StatsTitheYTD + IIf(Year.Year = Today.Year, e.FieldValue, 0.0)
+                    StatsTitheTot = StatsTitheTot + e.FieldValue
+                Case Is = 2
+                    StatsPledgeYTD = StatsPledgeYTD + IIf(Year.Year = Today.Year, e.FieldValue, 0.0)
+                    StatsPledgeTot = StatsPledgeTot + e.FieldValue
+                Case Is = 3
+                    StatsNondeductYTD = StatsNondeductYTD + IIf(Year.Year = Today.Year, e.FieldValue, 0.0)
+                    StatsNondeductTot = StatsNondeductTot + e.FieldValue
+            End Select
+        End If
+        If e.SummaryProcess = CustomSummaryProcess.Finalize Then
+            Select Case StatsType
+                Case Is = 1
+                    e.TotalValue = StatsTitheTot
+                    ' Values are formatted as currency with two decimals in the current culture,
+                    ' as are the other five labels.
+                    Me.LabelYTDGiven.Text = CDbl(StatsTitheYTD.ToString).ToString("c2")
+                    Me.LabelTotalGiven.Text = CDbl(StatsTitheTot.ToString).ToString("c2")
+                Case Is = 2
+                    e.TotalValue = StatsPledgeTot
+                    Me.LabelYTDPledged.Text = CDbl(StatsPledgeYTD.ToString).ToString("c2")
+                    Me.LabelTotalPledged.Text = CDbl(StatsPledgeTot.ToString).ToString("c2")
+                Case Is = 3
+                    e.TotalValue = StatsNondeductTot
+                    Me.LabelYTDNonDeduct.Text = CDbl(StatsNondeductYTD.ToString).ToString("c2")
+                    Me.LabelTotalNondeduct.Text = CDbl(StatsNondeductTot.ToString).ToString("c2")
+            End Select
+            ' Finalize clears all six accumulators, not just those for this summary item, so every
+            ' summary starts from zero on its next pass.
+            StatsTitheYTD = 0.0
+            StatsPledgeYTD = 0.0
+            StatsNondeductYTD = 0.0
+            StatsTitheTot = 0.0
+            StatsPledgeTot = 0.0
+            StatsNondeductTot = 0.0
+        End If
+    End Sub
+    Private Sub ButtonDonationSummary_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDonationSummary.Click
+        Dim weFooDS As New DataSetQueryDonationsSQLite
+        Dim weFooTA As New DataSetQueryDonationsSQLiteTableAdapters.TitherTableAdapter
+        Dim weFooDT As New DataSetQueryDonationsSQLite.TitherDataTable
+
+        Cursor.Current = Cursors.WaitCursor
+
+        ' Constraints are off so query rows that would break the typed table's key or non-null
+        ' rules still load instead of failing the fill.
+        weFooDS.EnforceConstraints = False
+        ' ClearBeforeFill keeps repeated runs from appending to rows already in the table.
+        weFooTA.ClearBeforeFill = True
+        ' The end date is moved to 23:59 and written back to the editor, so gifts made during the
+        ' final day fall inside the range. The same adjusted value is shown on the next run.
+        Me.DateEditEndDate.DateTime = SetTimeTo2359(Me.DateEditEndDate.DateTime)
+        ' Every report button adjusts the start and end bounds the same way. Keep them matched so
+        ' all reports cover the same range.
+        weFooTA.Fill(weFooDS.Tither, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
+        weFooDT = weFooDS.Tither
+        ' IIf evaluates both branches, so TitherR.TitherID is read even when only-this-name is
+        ' unchecked. TitherR must hold a row before any donation or receipt report is run. When
+        ' checked, the report keeps only that donor; otherwise donors flagged DontPrintDonationRpt
+        ' are left out.
+        Dim filter As String = IIf(Me.RadioButtonOnlyThisName.Checked, "[TitherID]='" & TitherR.TitherID.ToString & "'", "[DontPrintDonationRpt] <> 'True'")
+        If garvanexFormDefaults.DefaultsR.ActTypes = True Then
+            If garvanexFormDefaults.DefaultsR.Pledge = True Then
+                ' The Name expression picks the report layout. The text must match the layout's
+                ' name exactly, including the -AT or -Basic suffix.
+                PreviewReport(weFooDT, "Name = 'Donation Summary-AT'", filter)
+            Else
+                ' No-pledge layouts keep only rows with a deductible or non-deductible amount, so
+                ' rows that hold only a pledge are dropped.
+                filter = "([NonDeductAmt] > '0.0' or [TitheAmt] > '0.0') and " & filter
+                PreviewReport(weFooDT, "Name = 'Donation Summary No Pledges-AT'", filter)
+            End If
+        Else
+            If garvanexFormDefaults.DefaultsR.Pledge = True Then
+                PreviewReport(weFooDT, "Name = 'Donation Summary-Basic'", filter)
+            Else
+                filter = "([NonDeductAmt] > '0.0' or [TitheAmt] > '0.0') and " & filter
+                PreviewReport(weFooDT, "Name = 'Donation Summary No Pledges-Basic'", filter)
+            End If
+        End If
+        Cursor.Current = Cursors.Default
+
+    End Sub
+
+    Private Sub ButtonDonationDetails_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDonationDetails.Click
+        Dim weFooDS As New DataSetQueryDonationsSQLite
+        Dim weFooTA As New DataSetQueryDonationsSQLiteTableAdapters.TitherTableAdapter
+        Dim weFooDT As New DataSetQueryDonationsSQLite.TitherDataTable
+
+        Cursor.Current = Cursors.WaitCursor
+
+        weFooDS.EnforceConstraints = False
+        weFooTA.ClearBeforeFill = True
+        Me.DateEditEndDate.DateTime = SetTimeTo2359(Me.DateEditEndDate.DateTime)
+        weFooTA.Fill(weFooDS.Tither, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
+        weFooDT = weFooDS.Tither
+        Dim filter As String = IIf(Me.RadioButtonOnlyThisName.Checked, "[TitherID]='" & TitherR.TitherID.ToString & "'", "[DontPrintDonationRpt] <> 'True'")
+        If garvanexFormDefaults.DefaultsR.ActTypes = True Then
+            If garvanexFormDefaults.DefaultsR.Pledge = True Then
+                PreviewReport(weFooDT, "Name = 'Donation Details-AT'", filter)
+            Else
+                filter = "([NonDeductAmt] > '0.0' or [TitheAmt] > '0.0') and " & filter
+                PreviewReport(weFooDT, "Name = 'Donation Details No Pledges-AT'", filter)
+            End If
+        Else
+            If garvanexFormDefaults.DefaultsR.Pledge = True Then
+                PreviewReport(weFooDT, "Name = 'Donation Details-Basic'", filter)
+            Else
+                filter = "([NonDeductAmt] > '0.0' or [TitheAmt] > '0.0') and " & filter
+                PreviewReport(weFooDT, "Name = 'Donation Details No Pledges-Basic'", filter)
+            End If
+        End If
+        Cursor.Current = Cursors.Default
+
+    End Sub
+
+    Private Sub ButtonDonationCombo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDonationCombo.Click
+        Dim weFooDS As New DataSetQueryDonationsSQLite
+        Dim weFooTA As New DataSetQueryDonationsSQLiteTableAdapters.TitherTableAdapter
+        Dim weFooDT As New DataSetQueryDonationsSQLite.TitherDataTable
+
+        Cursor.Current = Cursors.WaitCursor
+
+        weFooDS.EnforceConstraints = False
+        weFooTA.ClearBeforeFill = True
+        Me.DateEditEndDate.DateTime = SetTimeTo2359(Me.DateEditEndDate.DateTime)
+        weFooTA.Fill(weFooDS.Tither, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
+        weFooDT = weFooDS.Tither
+        Dim filter As String = IIf(Me.RadioButtonOnlyThisName.Checked, "[TitherID]='" & TitherR.TitherID.ToString & "'", "[DontPrintDonationRpt] <> 'True'")
+        If garvanexFormDefaults.DefaultsR.ActTypes = True Then
+            If garvanexFormDefaults.DefaultsR.Pledge = True Then
+                PreviewReport(weFooDT, "Name = 'Donation Combo-AT'", filter)
+            Else
+                filter = "([NonDeductAmt] > '0.0' or [TitheAmt] > '0.0') and " & filter
+                PreviewReport(weFooDT, "Name = 'Donation Combo No Pledges-AT'", filter)
+            End If
+        Else
+            If garvanexFormDefaults.DefaultsR.Pledge = True Then
+                PreviewReport(weFooDT, "Name = 'Donation Combo-Basic'", filter)
+            Else
+                filter = "([NonDeductAmt] > '0.0' or [TitheAmt] > '0.0') and " & filter
+                PreviewReport(weFooDT, "Name = 'Donation Combo No Pledges-Basic'", filter)
+            End If
+        End If
+        Cursor.Current = Cursors.Default
+    End Sub
+
+    Private Sub ButtonReceipt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonReceipt.Click
+        Dim weFooDS As New DataSetQueryDonationsSQLite
+        Dim weFooTA As New DataSetQueryDonationsSQLiteTableAdapters.TitherTableAdapter
+        Dim weFooDT As New DataSetQueryDonationsSQLite.TitherDataTable
+
+        Cursor.Current = Cursors.WaitCursor
+
+        weFooDS.EnforceConstraints = False
+        weFooTA.ClearBeforeFill = True
+        Me.DateEditEndDate.DateTime = SetTimeTo2359(Me.DateEditEndDate.DateTime)
+        weFooTA.Fill(weFooDS.Tither, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
+        weFooDT = weFooDS.Tither
+        Dim filter As String = IIf(Me.RadioButtonOnlyThisName.Checked, "[TitherID]='" & TitherR.TitherID.ToString & "'", "[DontPrintDonationRpt] <> 'True'")
+        ' Canadian receipts follow the same ActTypes and Pledge choices as the other reports.
+        If garvanexFormDefaults.DefaultsR.Canadian = True Then
+            If garvanexFormDefaults.DefaultsR.ActTypes = True Then
+                If garvanexFormDefaults.DefaultsR.Pledge = True Then
+                    PreviewReport(weFooDT, "Name = 'Donation Summary Canadian Receipt-AT'", filter)
+                Else
+                    filter = "([NonDeductAmt] > '0.0' or [TitheAmt] > '0.0') and " & filter
+                    PreviewReport(weFooDT, "Name = 'Donation Summary Canadian Receipt No Pledges-AT'", filter)
+                End If
+            Else
+                If garvanexFormDefaults.DefaultsR.Pledge = True Then
+                    PreviewReport(weFooDT, "Name = 'Donation Summary Canadian Receipt-Basic'", filter)
+                Else
+                    ' The Basic no-pledge Canadian receipt filters on TitheAmt alone, so rows with
+                    ' only a non-deductible amount are left out.
+                    filter = "[TitheAmt] > '0.0' and " & filter
+                    PreviewReport(weFooDT, "Name = 'Donation Summary Canadian Receipt No Pledges-Basic'", filter)
+                End If
+            End If
+        Else
+            ' The US receipt ignores the Pledge setting. Both of its variants always drop
+            ' pledge-only rows.
+            If garvanexFormDefaults.DefaultsR.ActTypes = True Then
+                filter = "([NonDeductAmt] > '0.0' or [TitheAmt] > '0.0') and " & filter
+                PreviewReport(weFooDT, "name = 'Receipt for Donations over $249.99-AT'", filter)
+            Else
+                ' The Basic receipt counts TitheAmt only, unlike the AT receipt, which also keeps
+                ' non-deductible amounts.
+                filter = "[TitheAmt] > '0.0' and " & filter
+                PreviewReport(weFooDT, "name = 'Receipt for Donations over $249.99-Basic'", filter)
+            End If
+        End If
+        Cursor.Current = Cursors.Default
+
+    End Sub
+
+    Private Sub ButtonAccountsSummary_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAccountsSummary.Click
+        Dim weFooDS As New DataSetQueryActSumSQLite
+        Dim weFooTA As New DataSetQueryActSumSQLiteTableAdapters.AccountsTableAdapter
+        Dim weFooDT As New DataSetQueryActSumSQLite.AccountsDataTable
+
+        Cursor.Current = Cursors.WaitCursor
+
+        weFooDS.EnforceConstraints = False
+        weFooTA.ClearBeforeFill = True
+        Me.DateEditEndDate.DateTime = SetTimeTo2359(Me.DateEditEndDate.DateTime)
+        ' Account summaries come from per-account totals, so they have no donor filter.
+        ' Only-this-name and DontPrintDonationRpt do not apply.
+        weFooTA.FillByTotalEachAct(weFooDS.Accounts, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
+        weFooDT = weFooDS.Accounts
+        If garvanexFormDefaults.DefaultsR.ActTypes = True Then
+            If garvanexFormDefaults.DefaultsR.Pledge = True Then
+                ' An empty filter keeps every account row.
+                PreviewReport(weFooDT, "name = 'Accounts Summary-AT'", "")
+            Else
+                ' Totals use the TitheAmtTot and NonDeductAmtTot columns of the summary table, not
+                ' the per-gift amount columns.
+                PreviewReport(weFooDT, "name = 'Accounts Summary No Pledges-AT'", "([NonDeductAmtTot] > '0.0' or [TitheAmtTot] > '0.0')")
+            End If
+        Else
+            If garvanexFormDefaults.DefaultsR.Pledge = True Then
+                PreviewReport(weFooDT, "name = 'Accounts Summary-Basic'", "")
+            Else
+                PreviewReport(weFooDT, "name = 'Accounts Summary No Pledges-Basic'", "([NonDeductAmtTot] > '0.0' or [TitheAmtTot] > '0.0')")
+            End If
+        End If
+        Cursor.Current = Cursors.Default
+    End Sub
+
+
+    Private Sub ButtonAccountsDetails_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAccountsDetails.Click
+        Dim weFooDS As New DataSetQueryDonationsSQLite
+        Dim weFooTA As New DataSetQueryDonationsSQLiteTableAdapters.TitherTableAdapter
+        Dim weFooDT As New DataSetQueryDonationsSQLite.TitherDataTable
+
+        Cursor.Current = Cursors.WaitCursor
+
+        weFooDS.EnforceConstraints = False
+        weFooTA.ClearBeforeFill = True
+        Me.DateEditEndDate.DateTime = SetTimeTo2359(Me.DateEditEndDate.DateTime)
+        ' Account details reuse the donation table, filled by account. As with the summary, no
+        ' donor filter is applied.
+        weFooTA.FillByActDetail(weFooDS.Tither, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
+        weFooDT = weFooDS.Tither
+        If garvanexFormDefaults.DefaultsR.ActTypes = True Then
+            If garvanexFormDefaults.DefaultsR.Pledge = True Then
+                PreviewReport(weFooDT, "name = 'Accounts Details-AT'", "")
+            Else
+                PreviewReport(weFooDT, "name = 'Accounts Details No Pledges-AT'", "([NonDeductAmt] > '0.0' or [TitheAmt] > '0.0')")
+            End If
+        Else
+            If garvanexFormDefaults.DefaultsR.Pledge = True Then
+                PreviewReport(weFooDT, "name = 'Accounts Details-Basic'", "")
+            Else
+                PreviewReport(weFooDT, "name = 'Accounts Details No Pledges-Basic'", "([NonDeductAmt] > '0.0' or [TitheAmt] > '0.0')")
+            End If
+        End If
+        Cursor.Current = Cursors.Default
+    End Sub
+
+End Class
