@@ -10,6 +10,7 @@ export MONO_IOMAP=all
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 work=$(mktemp -d)
 export SYSTEMDRIVE="$work/drive"
+export TITHE_MAILDIR="$work/mail"   # where the SMTP server keeps what it receives
 
 # Services for the tests; each script is started with "start" and stopped with "stop".
 services=()
