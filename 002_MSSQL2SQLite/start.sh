@@ -1,0 +1,14 @@
+#!/usr/bin/env bash
+# Starts MSSQL2SQLite under Mono. SYSTEMDRIVE stands for the Windows system drive (default
+# $HOME/Tithe6Drive; set it to use another folder); arguments are passed on to the program.
+here=$(cd "$(dirname "$0")" && pwd)
+export SYSTEMDRIVE=${SYSTEMDRIVE:-$HOME/Tithe6Drive}
+export MONO_IOMAP=all
+mkdir -p "$SYSTEMDRIVE"
+exe="$here/src/bin/Debug/net48/MSSQL2SQLite.exe"
+
+# --- SQL Server stand-in and its Kerberos realm (stubs/SqlExpress, issue 13 part B) ---
+# The lines that start them go here, before the program runs.
+# --- end of SQL Server stand-in ---
+
+if [ -n "${DISPLAY:-}" ]; then mono "$exe" "$@"; else xvfb-run -a mono "$exe" "$@"; fi
