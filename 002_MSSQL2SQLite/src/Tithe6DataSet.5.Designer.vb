@@ -493,6 +493,11 @@ Partial Public Class Tithe6DataSet
         End Function
     End Class
     
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class TitherDataTable
         Inherits Global.System.Data.TypedTableBase(Of TitherRow)
         
