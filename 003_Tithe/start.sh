@@ -1,0 +1,23 @@
+#!/usr/bin/env bash
+# Starts Tithe under Mono. SYSTEMDRIVE stands for the Windows system drive (default
+# $HOME/Tithe6Drive; set it to use another folder). The Data1 and EmptyDB databases are made
+# from the shipped SQL when absent. Arguments are passed on (Data2 opens the second data set).
+here=$(cd "$(dirname "$0")" && pwd)
+export SYSTEMDRIVE=${SYSTEMDRIVE:-$HOME/Tithe6Drive}
+export MONO_IOMAP=all
+"$here/create-db.sh" "$SYSTEMDRIVE/Users/Public/Tithe6" || exit 1
+exe="$here/src/bin/Debug/net48/Tithe.exe"
+
+# The xdg-open stand-in (stubs/XdgOpen) records each web or mailto: address the program opens,
+# in XDG_OPEN_LOG (default $HOME/xdg-open.log).
+bin=$(mktemp -d)
+trap 'rm -rf "$bin"' EXIT
+printf '#!/bin/sh\nexec mono "%s" "$@"\n' "$here/../stubs/XdgOpen/bin/Debug/net48/XdgOpen.exe" >"$bin/xdg-open"
+chmod +x "$bin/xdg-open"
+export PATH="$bin:$PATH"
+
+# --- SMTP server for the program's e-mail (003_Tithe/smtp.sh, issue 11) ---
+# The lines that start it go here, before the program runs, and stop it after.
+# --- end of SMTP server ---
+
+if [ -n "${DISPLAY:-}" ]; then mono "$exe" "$@"; else xvfb-run -a mono "$exe" "$@"; fi
