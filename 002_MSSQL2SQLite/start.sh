@@ -8,7 +8,11 @@ mkdir -p "$SYSTEMDRIVE"
 exe="$here/src/bin/Debug/net48/MSSQL2SQLite.exe"
 
 # --- SQL Server stand-in and its Kerberos realm (stubs/SqlExpress, issue 13 part B) ---
-# The lines that start them go here, before the program runs.
+# They are started here and stopped when the program ends; the program gets the Kerberos settings.
+sqlexpress="$here/../stubs/SqlExpress/sqlexpress.sh"
+krb5env=$("$sqlexpress" start) || exit 1
+eval "$krb5env"
+trap '"$sqlexpress" stop' EXIT
 # --- end of SQL Server stand-in ---
 
 if [ -n "${DISPLAY:-}" ]; then mono "$exe" "$@"; else xvfb-run -a mono "$exe" "$@"; fi
