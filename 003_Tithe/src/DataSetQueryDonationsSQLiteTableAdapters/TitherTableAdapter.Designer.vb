@@ -376,7 +376,7 @@ Namespace DataSetQueryDonationsSQLiteTableAdapters
             param.SourceColumn = "TheDate"
             Me._commandCollection(5).Parameters.Add(param)
             param = New Global.System.Data.SQLite.SQLiteParameter()
-            param.ParameterName = "@MinAMt"
+            param.ParameterName = "@MinAmt"
             param.DbType = Global.System.Data.DbType.Currency
             param.DbType = Global.System.Data.DbType.Currency
             Me._commandCollection(5).Parameters.Add(param)
