@@ -17,7 +17,10 @@ chmod +x "$bin/xdg-open"
 export PATH="$bin:$PATH"
 
 # --- SMTP server for the program's e-mail (003_Tithe/smtp.sh, issue 11) ---
-# The lines that start it go here, before the program runs, and stop it after.
+# Debian's aiosmtpd on 127.0.0.1:${SMTP_PORT:-2525} (the port in the seed Defaults row) keeps every
+# message the program sends in the Maildir $SYSTEMDRIVE/smtp/mail; it stops when the program ends.
+"$here/smtp.sh" start "$SYSTEMDRIVE/smtp"
+trap '"$here/smtp.sh" stop "$SYSTEMDRIVE/smtp"; rm -rf "$bin"' EXIT
 # --- end of SMTP server ---
 
 if [ -n "${DISPLAY:-}" ]; then mono "$exe" "$@"; else xvfb-run -a mono "$exe" "$@"; fi
