@@ -9,7 +9,10 @@ Module Program
         Dim listener As New TcpListener(IPAddress.Loopback, If(args.Length > 0, CInt(args(0)), 0))
         listener.Start()
         Dim port As Integer = CType(listener.LocalEndpoint, IPEndPoint).Port
-        Dim browser As New UdpClient(New IPEndPoint(IPAddress.Loopback, 1434))
+        ' Bound without address reuse, so a second stand-in fails here instead of sharing the port.
+        Dim browser As New UdpClient(AddressFamily.InterNetwork)
+        browser.Client.SetSocketOption(SocketOptionLevel.Socket, SocketOptionName.ReuseAddress, False)
+        browser.Client.Bind(New IPEndPoint(IPAddress.Loopback, 1434))
         Dim lookups As New Thread(Sub() AnswerLookups(browser, port)) With {.IsBackground = True}
         lookups.Start()
         Console.WriteLine("SQLEXPRESS stand-in on 127.0.0.1:" & port)

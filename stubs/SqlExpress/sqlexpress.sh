@@ -21,7 +21,6 @@ start)
     mkdir -p "$dir"
     getent hosts localhost | grep -q '^127\.0\.0\.1' ||
         echo "sqlexpress.sh: localhost does not resolve to 127.0.0.1; the client will not find the stand-in" >&2
-    "$here/realm.sh" start "$dir/realm" >&2
     if [ ! -f "$exe" ] || [ -n "$(find "$here" -name '*.vb' -newer "$exe")" ]; then
         dotnet build "$here/SqlExpress.vbproj" -nologo -v q >&2
     fi
@@ -31,14 +30,15 @@ start)
         tries=0
         until grep -q "stand-in on" "$dir/log"; do
             if ! running || [ $tries -ge 100 ]; then
-                cat "$dir/log" >&2
-                echo "sqlexpress.sh: the SQL Server Express stand-in did not start" >&2
+                head -n 3 "$dir/log" >&2
+                echo "sqlexpress.sh: the SQL Server Express stand-in did not start (is another one running?)" >&2
                 exit 1
             fi
             tries=$((tries + 1))
             sleep 0.1
         done
     fi
+    "$here/realm.sh" start "$dir/realm" >&2
     echo "export KRB5_CONFIG='$dir/realm/krb5.conf' KRB5CCNAME='FILE:$dir/realm/ccache'" > "$dir/env"
     cat "$dir/env"
     ;;
