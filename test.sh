@@ -20,6 +20,9 @@ for s in stubs/SqlExpress/sqlexpress.sh 003_Tithe/smtp.sh; do
   fi
 done
 
+# the Kerberos settings of the SQL Server stand-in's realm, for the client in the tests
+[ -f "$work/sqlexpress/env" ] && . "$work/sqlexpress/env"
+
 passed=0; failed=0
 for dll in tests/*/bin/Debug/net48/*.Tests.dll; do
   [ -f "$dll" ] || continue
