@@ -69,7 +69,7 @@ Public Class garvanexFormDefaults
         Exit Function
     End Function
     ' ****************************************************************************************************************
-    Private Sub UpdateDefaultsDatabase()
+    Friend Sub UpdateDefaultsDatabase()
 
         ' SaveDefaults carries every field except PW1, so the password is only written by
         ' Button2_Click.
