@@ -269,6 +269,7 @@ Public Class garvanexFormUtility
       myStream = OpenFileDialog1.OpenFile()
       If MsgBox("Delete existing data and continue?", vbYesNo) = vbYes Then
         cmd.ExecuteNonQuery()
+        garvanexFormTithes.RefreshTither(TitherBindingSource) ' GetEnvelope then checks envelopes against the emptied donor list
       Else
         cmd.Dispose()
         con.Close()
@@ -432,14 +433,14 @@ Public Class garvanexFormUtility
                 AccountAdded = CShort(AccountsTableAdapter.InsertQuery(Trim(Donation_AccountNumber), Donation_Account, "Deductible", ""))
                 NonDeductible = False
               End If
-              ' The flag is then set again from the stored type compared with "NonDeduct", so this
-              ' result overrides the one set just above.
-              If AccountsTableAdapter.GetAccountType(Donation_AccountNumber) = "NonDeduct" Then
+            End If
+              ' The flag is then set for every gift from its account's stored type, so a later gift
+              ' on an account added earlier gets that account's type, not the last added one's.
+              If AccountsTableAdapter.GetAccountType(Donation_AccountNumber) = "Nondeductible" Then
                 NonDeductible = True
               Else
                 NonDeductible = False
               End If
-            End If
             Try
               ' Nondeductible gifts put the amount in the third numeric column and 0.0 in the
               ' first. Deductible gifts put the amount first, the in-kind value second and 0.0
