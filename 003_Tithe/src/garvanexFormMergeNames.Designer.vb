@@ -89,7 +89,7 @@ Partial Class garvanexFormMergeNames
         'TitherBindingSource
         '
         Me.TitherBindingSource.DataMember = "Tither"
-        Me.TitherBindingSource.DataSource = Me.DataSetTitherSQLiteBindingSource
+        Me.TitherBindingSource.DataSource = Me.DataSetTitherSQLite
         '
         'DataSetTitherSQLiteBindingSource
         '

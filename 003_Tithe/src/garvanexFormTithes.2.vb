@@ -153,7 +153,7 @@ Partial Public Class garvanexFormTithes
         Try
             garvanexFormAccounts.AccountsTableAdapterSQLite.Fill(garvanexFormAccounts.DataSetAccountsSQLite.Accounts)
         Catch ex As Exception
-            PrintAllErrs(DataSetAccountsSQLite)
+            PrintAllErrs(garvanexFormAccounts.DataSetAccountsSQLite)
         End Try
 
         Try

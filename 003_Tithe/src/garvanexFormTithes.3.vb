@@ -477,6 +477,27 @@ Partial Public Class garvanexFormTithes
         frmReports.BringToFront()
     End Sub
 
+    Private Sub ButtonAccounts_Click(sender As Object, e As EventArgs) Handles ButtonAccounts.Click
+        Dim frmAccounts As System.Windows.Forms.Form
+        frmAccounts = My.Forms.garvanexFormAccounts
+        frmAccounts.Show()
+        frmAccounts.BringToFront()
+    End Sub
+
+    Private Sub ButtonUtility_Click(sender As Object, e As EventArgs) Handles ButtonUtility.Click
+        Dim frmUtility As System.Windows.Forms.Form
+        frmUtility = My.Forms.garvanexFormUtility
+        frmUtility.Show()
+        frmUtility.BringToFront()
+    End Sub
+
+    Private Sub ButtonTips_Click(sender As Object, e As EventArgs) Handles ButtonTips.Click
+        Dim frmTips As System.Windows.Forms.Form
+        frmTips = My.Forms.garvanexFormTips
+        frmTips.Show()
+        frmTips.BringToFront()
+    End Sub
+
     ''' <summary>
     ''' Visible shows or hides the totals, but the account-type and pledge defaults then hide their
     ''' own labels whatever Visible is. The blanket settings must stay ahead of these overrides.
@@ -533,7 +554,7 @@ Partial Public Class garvanexFormTithes
 
     End Sub
 
-    Private Sub ChurchInformationToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ChurchInformationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ButtonOptions.Click
         Dim frmGARVANEXFormDefaults As System.Windows.Forms.Form
         frmGARVANEXFormDefaults = My.Forms.garvanexFormDefaults
 

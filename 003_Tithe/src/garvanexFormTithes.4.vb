@@ -186,6 +186,90 @@ Partial Public Class garvanexFormTithes
         End If
         NewName.ShowDialog()
     End Sub
+
+    ''' <summary>
+    ''' Edit mode takes the key from the shared garvanexFormNewName.TitherID and the phone captions
+    ''' from Phone1Name and Phone2Name; the editors are filled from the current donor.
+    ''' </summary>
+    Private Sub ButtonEditName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonEditName.Click
+        Dim EditName As New garvanexFormNewName
+        Dim EditRow As DataRow = TitherR
+        If EditRow Is Nothing Then Exit Sub
+        EditName.Text = "Edit Name"
+        garvanexFormNewName.TitherID = EditRow.Item("TitherID")
+        Phone1Name = EditRow.Item("Phone1Name")
+        Phone2Name = EditRow.Item("Phone2Name")
+        EditName.EnvelopeSpinEdit.Value = EditRow.Item("Envelope")
+        EditName.LabelNameTextEdit.Text = EditRow.Item("LabelName")
+        EditName.MiscInfoTextEdit.Text = EditRow.Item("MiscInfo")
+        EditName.AddressTextEdit.Text = EditRow.Item("Address")
+        EditName.CityTextEdit.Text = EditRow.Item("City")
+        EditName.StateTextEdit.Text = EditRow.Item("State")
+        EditName.ZipTextEdit.Text = EditRow.Item("Zip")
+        EditName.CountryTextEdit.Text = EditRow.Item("Country")
+        EditName.Phone1TextEdit.Text = EditRow.Item("Phone1")
+        EditName.Phone2TextEdit.Text = EditRow.Item("Phone2")
+        EditName.SalutationTextEdit.Text = EditRow.Item("Salutation")
+        EditName.EmailTextEdit.Text = EditRow.Item("Email")
+        EditName.ComboBoxGiverType.Text = EditRow.Item("GiverType")
+        EditName.SendReportsViaEMailCheckEdit.Checked = EditRow.Item("SendReportsViaEMail")
+        EditName.DontPrintLabelCheckEdit.Checked = EditRow.Item("DontPrintLabel")
+        EditName.DontPrintDonationRptCheckEdit.Checked = EditRow.Item("DontPrintDonationRpt")
+        EditName.MailList1CheckEdit.Checked = EditRow.Item("MailList1")
+        EditName.MailList2CheckEdit.Checked = EditRow.Item("MailList2")
+        EditName.MailList3CheckEdit.Checked = EditRow.Item("MailList3")
+        EditName.MailList4CheckEdit.Checked = EditRow.Item("MailList4")
+        EditName.MemoEditNotes.Text = EditRow.Item("TitherNote")
+        EditName.DateEditAppendDt.DateTime = EditRow.Item("AppendDt")
+        EditName.ShowDialog()
+    End Sub
+
+    Private Sub ButtonDelName_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDelName.Click
+        If TitherBindingSource.Count > 0 Then
+            If MsgBox("Delete " + TitherR.LabelName + " and all donations given by this name?", MsgBoxStyle.YesNo,
+                      "Delete Name?") = vbYes Then
+                TithesTableAdapterSQLite.DeleteTitherByID(TitherR.TitherID)
+                RefreshTither(TitherBindingSource)
+                RefreshTithes(TithesBindingSource)
+            End If
+        Else
+            MsgBox("No name to delete")
+        End If
+    End Sub
+
+    Private Sub ButtonMergeNames_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonMergeNames.Click
+        Dim MergeNames As New garvanexFormMergeNames
+        If TitherR Is Nothing Then Exit Sub
+        ' The current donor is the target; the gifts of the name picked on the form move to it.
+        MergeNames.MergedTitherID = TitherR.TitherID
+        MergeNames.LabelMergedName.Text = TitherR.LabelName
+        MergeNames.ShowDialog()
+        RefreshTither(TitherBindingSource)
+        RefreshTithes(TithesBindingSource)
+    End Sub
+
+    Private Sub ComboBoxEditFilterNames_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxEditFilterNames.EditValueChanged
+        NamesFilter = ComboBoxEditFilterNames.Text
+        RefreshTither(TitherBindingSource)
+    End Sub
+
+    Private Sub ButtonEditDonation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonEditDonation.Click
+        ' The edit form reads and saves the focused row of GridView2, so it is shown modal.
+        If GridView2.RowCount > 0 Then
+            Dim frmEditDonation As System.Windows.Forms.Form
+            frmEditDonation = My.Forms.garvanexFormEditDonation
+            frmEditDonation.ShowDialog()
+        End If
+    End Sub
+
+    Private Sub ButtonDeleteTithesRow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDeleteTithesRow.Click
+        If GridView2.RowCount > 0 Then
+            If MsgBox("Delete this row?", MsgBoxStyle.YesNo, "Delete Row?") = vbYes Then
+                TithesTableAdapterSQLite.DeleteDonationByID(GridView2.GetFocusedRowCellValue("TithesID"))
+                RefreshTithes(TithesBindingSource)
+            End If
+        End If
+    End Sub
     Private Sub GridView2_CustomSummaryCalculate(ByVal sender As Object, ByVal e As DevExpress.Data.CustomSummaryEventArgs) Handles GridView2.CustomSummaryCalculate
         ' With TitheStats off, the labels keep their old text and no total value is set for the
         ' footer.
