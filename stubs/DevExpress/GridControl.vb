@@ -109,6 +109,7 @@ Namespace DevExpress.XtraGrid
             AddHandler _grid.CellValuePushed, AddressOf OnCellValuePushed
             AddHandler _grid.CellFormatting, AddressOf OnCellFormatting
             AddHandler _grid.RowPostPaint, AddressOf OnRowPostPaint
+            AddHandler _grid.CellPainting, AddressOf OnCellPainting
             AddHandler _grid.CurrentCellChanged, AddressOf OnCurrentCellChanged
             AddHandler _grid.ColumnHeaderMouseClick, AddressOf OnColumnHeaderMouseClick
             AddHandler _grid.CellDoubleClick, AddressOf OnCellDoubleClick
@@ -262,10 +263,25 @@ Namespace DevExpress.XtraGrid
             If _dataSource IsNot Nothing AndAlso Not (TypeOf _dataSource Is ICurrencyManagerProvider) AndAlso BindingContext IsNot Nothing Then Rebind()
         End Sub
 
+        Private _rebuildPosted As Boolean
+
+        ''' <summary>
+        ''' A refill (Reset) is shown at once. Single rows added, changed or removed are gathered
+        ''' and shown together once the message queue is reached; the view's members read them
+        ''' at once all the same.
+        ''' </summary>
         Private Sub OnListChanged(ByVal sender As Object, ByVal e As ListChangedEventArgs)
+            Dim later As Boolean = e.ListChangedType <> ListChangedType.Reset AndAlso IsHandleCreated
             For Each v In _views.OfType(Of GridView)()
-                v.OnListChanged()
+                If later Then v.MarkDirty() Else v.OnListChanged()
             Next
+            If later AndAlso Not _rebuildPosted Then
+                _rebuildPosted = True
+                BeginInvoke(New MethodInvoker(Sub()
+                                                  _rebuildPosted = False
+                                                  If MainGridView IsNot Nothing Then MainGridView.EnsureData()
+                                              End Sub))
+            End If
         End Sub
 
         Private Sub OnPositionChanged(ByVal sender As Object, ByVal e As EventArgs)
@@ -353,10 +369,9 @@ Namespace DevExpress.XtraGrid
             _syncing += 1
             Try
                 Dim count As Integer = If(view Is Nothing OrElse _grid.ColumnCount = 0, 0, view.RowCount)
-                If _grid.RowCount <> count Then
-                    _grid.Rows.Clear()
-                    If count > 0 Then _grid.RowCount = count
-                End If
+                ' Rows are taken away by clearing: removing them one by one is slow.
+                If count < _grid.RowCount Then _grid.Rows.Clear()
+                If count > _grid.RowCount Then _grid.RowCount = count
                 _grid.Invalidate()
             Finally
                 _syncing -= 1
@@ -491,6 +506,18 @@ Namespace DevExpress.XtraGrid
                 Dim ff As Font = view.Appearance.FocusedCell.EffectiveFont
                 If ff IsNot Nothing Then e.CellStyle.Font = ff
             End If
+        End Sub
+
+        ''' <summary>Group rows show no cells, only their text (see OnRowPostPaint).</summary>
+        Private Sub OnCellPainting(ByVal sender As Object, ByVal e As DataGridViewCellPaintingEventArgs)
+            Dim view = MainGridView
+            If view Is Nothing OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
+            If Not view.IsGroupRow(view.GetVisibleRowHandle(e.RowIndex)) Then Return
+            Dim selected As Boolean = (e.State And DataGridViewElementStates.Selected) = DataGridViewElementStates.Selected
+            Using b As New SolidBrush(If(selected, SystemColors.ControlDark, SystemColors.ControlLight))
+                e.Graphics.FillRectangle(b, e.CellBounds)
+            End Using
+            e.Handled = True
         End Sub
 
         ''' <summary>Writes a group row's text across the whole row.</summary>

@@ -460,6 +460,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return GridControl.CurrentManager
         End Function
 
+        Friend Sub MarkDirty()
+            _dirty = True
+        End Sub
+
         Friend Sub EnsureData()
             If _dirty AndAlso Not _rebuilding Then Rebuild()
         End Sub
@@ -707,6 +711,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 For Each r As DataRowView In dv
                     pass.Add(r.Row)
                 Next
+                ' A DataView left open would go on following every change of the table.
+                dv.Dispose()
                 For i As Integer = 0 To count - 1
                     Dim drv = TryCast(_list(i), DataRowView)
                     If drv IsNot Nothing AndAlso (pass.Contains(drv.Row) OrElse drv.Row.RowState = DataRowState.Detached) Then result.Add(i)
@@ -737,6 +743,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             For Each r As DataRowView In sv
                 result.Add(CInt(r("__index")))
             Next
+            sv.Dispose()
             Return result
         End Function
 
