@@ -6,7 +6,7 @@ cd "$(dirname "$0")"
 top=$(pwd)
 dotnet build Tithe6.sln -nologo -v q || exit 1
 
-export MONO_IOMAP=all
+export MONO_IOMAP=all LANG=en_US.UTF-8
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 work=$(mktemp -d)
 export SYSTEMDRIVE="$work/drive"

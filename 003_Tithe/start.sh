@@ -5,6 +5,8 @@
 here=$(cd "$(dirname "$0")" && pwd)
 export SYSTEMDRIVE=${SYSTEMDRIVE:-$HOME/Tithe6Drive}
 export MONO_IOMAP=all
+# a plain C locale makes Mono format money with the invariant sign; the programs expect dollars
+case ${LANG:-C} in C|C.*|POSIX) export LANG=en_US.UTF-8 ;; esac
 "$here/create-db.sh" "$SYSTEMDRIVE/Users/Public/Tithe6" || exit 1
 exe="$here/src/bin/Debug/net48/Tithe.exe"
 
