@@ -251,6 +251,7 @@ Partial Public Class garvanexFormTithes
     Private Sub ComboBoxEditFilterNames_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxEditFilterNames.EditValueChanged
         NamesFilter = ComboBoxEditFilterNames.Text
         RefreshTither(TitherBindingSource)
+        RefreshTithes(TithesBindingSource)
     End Sub
 
     Private Sub ButtonEditDonation_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonEditDonation.Click

@@ -71,8 +71,8 @@ Public Class TithesWindowTests
     Public Sub FindFiltersTheListOnAWord()
         Dim t = OpenTithes(tithe)
         AddName(t, "Smith, John")
-        AddName(t, "Smithers, Ann")
-        AddName(t, "Jones, Bob")
+        AddName(t, "O'Brien, Ann")
+        AddName(t, "Smithers, Bo")
         Using New DialogAnswerer("input:smith")
             t.ButtonFind.PerformClick()
         End Using
@@ -81,19 +81,33 @@ Public Class TithesWindowTests
             t.ButtonFind.PerformClick()
         End Using
         Assert.Equal(0, t.GridView1.RowCount)
+        ' A quote in the word is kept inside the filter's quoted text.
+        Using New DialogAnswerer("input:o'brien")
+            t.ButtonFind.PerformClick()
+        End Using
+        Assert.Equal(1, t.GridView1.RowCount)
     End Sub
 
     <Fact>
     Public Sub FilterShowsOneGiverTypeOrAllButTheHidden()
         Dim t = OpenTithes(tithe)
-        AddName(t, "Smith, John")
-        AddName(t, "Jones, Bob", "Prospect")
+        AddAccount("100", "Deductible")
+        Dim id = AddName(t, "Smith, John")
+        Dim other = AddName(t, "Jones, Bob", "Prospect")
         AddName(t, "Gray, Al", "Hidden")
+        t.TithesTableAdapterSQLite.InsertQuery(id, 50D, 0D, 0D, "100", Today, "", "")
+        Pick(t, other)
+        Pick(t, id)
         t.ComboBoxEditFilterNames.EditValue = "Prospect"
         Assert.Equal(1, t.GridView1.RowCount)
         Assert.Equal("Jones, Bob", t.GridView1.GetRowCellValue(0, "LabelName"))
         t.ComboBoxEditFilterNames.EditValue = "All Names"
         Assert.Equal(2, t.GridView1.RowCount)
+        ' With no name listed, no gifts are listed either.
+        Pick(t, id)
+        Assert.Equal(1, t.GridView2.RowCount)
+        t.ComboBoxEditFilterNames.EditValue = "Inactive"
+        Assert.Equal(0, t.GridView2.RowCount)
     End Sub
 
     <Fact>
