@@ -192,10 +192,10 @@ Partial Public Class garvanexFormReports
                 ' The flag file matching the open database folder, DATA1 or DATA2, is removed once
                 ' the reports have been updated.
                 If garvanexFormMain.DBDir.ToUpper.Contains("DATA1") AndAlso FileIO.FileSystem.FileExists(garvanexFormMain.TempDir & "\Update1.flg") Then
-                    File.Delete(garvanexFormMain.TempDir & "\Update1.Flg")
+                    File.Delete(garvanexFormMain.TempDir & "\Update1.flg")
                 End If
                 If garvanexFormMain.DBDir.ToUpper.Contains("DATA2") AndAlso FileIO.FileSystem.FileExists(garvanexFormMain.TempDir & "\Update2.flg") Then
-                    File.Delete(garvanexFormMain.TempDir & "\Update2.Flg")
+                    File.Delete(garvanexFormMain.TempDir & "\Update2.flg")
                 End If
             Catch ex As Exception
                 Cursor.Current = Cursors.Default
@@ -225,7 +225,10 @@ Partial Public Class garvanexFormReports
     End Sub
 
     Private Sub FormMain_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
-        DateEditEndDate.DateTime = MyFunc.SetTimeTo2359(DateEditEndDate.DateTime)
+        ' The dates are taken from the main form before any focus change below: on Mono, Focus
+        ' works during Load, and the date editors' Leave handlers copy their values back to it.
+        DateEditStartDate.DateTime = garvanexFormMain.StartDate
+        DateEditEndDate.DateTime = MyFunc.SetTimeTo2359(garvanexFormMain.EndDate)
         ' These query datasets are filled from SQLite queries. With constraints off, a fill whose
         ' rows break the dataset's keys or null rules does not raise a ConstraintException.
         Me.DataSetQueryDonationsSQLite.EnforceConstraints = False

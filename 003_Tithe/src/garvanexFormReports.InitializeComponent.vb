@@ -84,7 +84,9 @@ Partial Class garvanexFormReports
         Me.colPledgeAmtTot = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colNonDeductAmtTot = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colPledgeTitheBal = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn108 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colNonDeductAmtCnt = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn143 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridViewActOnly = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.colAccountID1 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridColumn6 = New DevExpress.XtraGrid.Columns.GridColumn()
@@ -209,11 +211,11 @@ Partial Class garvanexFormReports
         Me.GridColumn58 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridColumn60 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.NonDeductAmtTot = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.GridColumn108 = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.colNonDeductAmtCnt1 = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.GridColumn143 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridColumn144 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colNonDeductAmtCnt1 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridColumn145 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn146 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn147 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridViewTopGiversAct = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.GridColumn27 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colAccountNum2 = New DevExpress.XtraGrid.Columns.GridColumn()
@@ -246,9 +248,9 @@ Partial Class garvanexFormReports
         Me.GridColumn84 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.AppendDt5 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridColumn85 = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.GridColumn146 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn148 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.NonDeductAmtTot1 = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.GridColumn147 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn149 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridViewTotalsByMonth = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.GridColumn86 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridColumn87 = New DevExpress.XtraGrid.Columns.GridColumn()
@@ -275,12 +277,12 @@ Partial Class garvanexFormReports
         Me.GridColumn118 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colTitherNote5 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.AppendDt6 = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.GridColumn148 = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.GridColumn149 = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.colNonDeductAmtTot2 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridColumn150 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridColumn151 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.colNonDeductAmtTot2 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridColumn152 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn153 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn136 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridViewTotalsByMonthAct = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.GridColumn109 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colAccountNum3 = New DevExpress.XtraGrid.Columns.GridColumn()
@@ -310,14 +312,14 @@ Partial Class garvanexFormReports
         Me.GridColumn131 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridColumn132 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridColumn133 = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.GridColumn136 = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.AppendDt7 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridColumn135 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.AppendDt7 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridColumn134 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridColumn140 = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.NonDeductAmtTot2 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridColumn139 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.NonDeductAmtTot2 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridColumn138 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn137 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.GridViewDeposit = New DevExpress.XtraGrid.Views.Grid.GridView()
         Me.CashAmtTot = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.CheckAmtTot = New DevExpress.XtraGrid.Columns.GridColumn()
@@ -332,7 +334,7 @@ Partial Class garvanexFormReports
         Me.colMiscInfo3 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colZip3 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colCountry3 = New DevExpress.XtraGrid.Columns.GridColumn()
-        Me.GridColumn153 = New DevExpress.XtraGrid.Columns.GridColumn()
+        Me.GridColumn141 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colCheckNum1 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colTithesNote2 = New DevExpress.XtraGrid.Columns.GridColumn()
         Me.colTheDate1 = New DevExpress.XtraGrid.Columns.GridColumn()
@@ -760,6 +762,7 @@ Partial Class garvanexFormReports
         Me.GridViewDonations.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colEnvelope, Me.colLabelName, Me.colMiscInfo, Me.colAddress, Me.colCity, Me.colState, Me.colZip, Me.colCountry, Me.colPhone1, Me.colPhone2, Me.colPhone1Name, Me.colPhone2Name, Me.colSalutation, Me.colEmail, Me.colGiverType, Me.colSendReportsViaEMail, Me.colDontPrintLabel, Me.colDontPrintDonationRpt, Me.colMailList1, Me.colMailList2, Me.colMailList3, Me.colMailList4, Me.colTitherNote, Me.colAppendDt, Me.colTitheAmt, Me.colPledgeAmt, Me.colNonDeductAmt, Me.colTitherID, Me.colTheDate, Me.colCheckNum, Me.colTithesNote, Me.colAccountName, Me.colAccountType, Me.colAccountNote, Me.colAccountNum})
         Me.GridViewDonations.GridControl = Me.GridControl1
         Me.GridViewDonations.Name = "GridViewDonations"
+        Me.GridViewDonations.OptionsView.ColumnAutoWidth = False
         Me.GridViewDonations.OptionsView.ShowAutoFilterRow = True
         Me.colEnvelope.Caption = "Envelope"
         Me.colEnvelope.FieldName = "Envelope"
@@ -947,9 +950,10 @@ Partial Class garvanexFormReports
         '
         'GridViewActSum
         '
-        Me.GridViewActSum.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colAccountID, Me.colAccountNum1, Me.colAccountName1, Me.colAccountType1, Me.colAccountNote1, Me.colTitheAmtTot, Me.colPledgeAmtTot, Me.colNonDeductAmtTot, Me.colPledgeTitheBal, Me.colNonDeductAmtCnt})
+        Me.GridViewActSum.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colAccountID, Me.colAccountNum1, Me.colAccountName1, Me.colAccountType1, Me.colAccountNote1, Me.colTitheAmtTot, Me.colPledgeAmtTot, Me.colNonDeductAmtTot, Me.colPledgeTitheBal, Me.GridColumn108, Me.colNonDeductAmtCnt, Me.GridColumn143})
         Me.GridViewActSum.GridControl = Me.GridControl1
         Me.GridViewActSum.Name = "GridViewActSum"
+        Me.GridViewActSum.OptionsView.ColumnAutoWidth = False
         Me.GridViewActSum.OptionsView.ShowAutoFilterRow = True
         Me.colAccountID.Caption = "Account ID"
         Me.colAccountID.FieldName = "AccountID"
@@ -1002,17 +1006,28 @@ Partial Class garvanexFormReports
         Me.colPledgeTitheBal.Name = "colPledgeTitheBal"
         Me.colPledgeTitheBal.Visible = True
         Me.colPledgeTitheBal.VisibleIndex = 7
+        Me.GridColumn108.Caption = "Tithe Amt Cnt"
+        Me.GridColumn108.FieldName = "TitheAmtCnt"
+        Me.GridColumn108.Name = "GridColumn108"
+        Me.GridColumn108.Visible = True
+        Me.GridColumn108.VisibleIndex = 8
         Me.colNonDeductAmtCnt.Caption = "Non Deduct Amt Cnt"
         Me.colNonDeductAmtCnt.FieldName = "NonDeductAmtCnt"
         Me.colNonDeductAmtCnt.Name = "colNonDeductAmtCnt"
         Me.colNonDeductAmtCnt.Visible = True
-        Me.colNonDeductAmtCnt.VisibleIndex = 8
+        Me.colNonDeductAmtCnt.VisibleIndex = 9
+        Me.GridColumn143.Caption = "Pledge Amt Cnt"
+        Me.GridColumn143.FieldName = "PledgeAmtCnt"
+        Me.GridColumn143.Name = "GridColumn143"
+        Me.GridColumn143.Visible = True
+        Me.GridColumn143.VisibleIndex = 10
         '
         'GridViewActOnly
         '
         Me.GridViewActOnly.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colAccountID1, Me.GridColumn6, Me.GridColumn7, Me.GridColumn10, Me.GridColumn11})
         Me.GridViewActOnly.GridControl = Me.GridControl1
         Me.GridViewActOnly.Name = "GridViewActOnly"
+        Me.GridViewActOnly.OptionsView.ColumnAutoWidth = False
         Me.GridViewActOnly.OptionsView.ShowAutoFilterRow = True
         Me.colAccountID1.Caption = "Account ID"
         Me.colAccountID1.FieldName = "AccountID"
@@ -1043,6 +1058,7 @@ Partial Class garvanexFormReports
         Me.GridViewTitherOnly.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colTitherID1, Me.colEnvelope3, Me.GridColumn30, Me.GridColumn31, Me.GridColumn32, Me.GridColumn33, Me.GridColumn34, Me.GridColumn41, Me.GridColumn42, Me.GridColumn43, Me.GridColumn44, Me.GridColumn45, Me.GridColumn46, Me.GridColumn47, Me.GridColumn48, Me.GridColumn49, Me.GridColumn50, Me.GridColumn51, Me.GridColumn52, Me.GridColumn53, Me.GridColumn54, Me.GridColumn55, Me.GridColumn56, Me.colTitherNote1, Me.colAppendDt1})
         Me.GridViewTitherOnly.GridControl = Me.GridControl1
         Me.GridViewTitherOnly.Name = "GridViewTitherOnly"
+        Me.GridViewTitherOnly.OptionsView.ColumnAutoWidth = False
         Me.GridViewTitherOnly.OptionsView.ShowAutoFilterRow = True
         Me.colTitherID1.Caption = "Tither ID"
         Me.colTitherID1.FieldName = "TitherID"
@@ -1175,6 +1191,7 @@ Partial Class garvanexFormReports
         Me.GridViewLabels.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colTitherID2, Me.colEnvelope2, Me.colLabelName2, Me.colMiscInfo2, Me.colAddress2, Me.colCity2, Me.colState2, Me.colZip2, Me.colCountry2, Me.colPhone12, Me.colPhone22, Me.colPhone1Name2, Me.colPhone2Name2, Me.colSalutation2, Me.colEmail2, Me.colGiverType2, Me.colSendReportsViaEMail2, Me.colDontPrintLabel2, Me.colDontPrintDonationRpt2, Me.colMailList12, Me.colMailList22, Me.colMailList32, Me.colMailList42, Me.colTitherNote2, Me.colAppendDt2})
         Me.GridViewLabels.GridControl = Me.GridControl1
         Me.GridViewLabels.Name = "GridViewLabels"
+        Me.GridViewLabels.OptionsView.ColumnAutoWidth = False
         Me.GridViewLabels.OptionsView.ShowAutoFilterRow = True
         Me.colTitherID2.Caption = "Tither ID"
         Me.colTitherID2.FieldName = "TitherID"
@@ -1307,6 +1324,7 @@ Partial Class garvanexFormReports
         Me.GridViewActDetail.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.GridColumn1, Me.GridColumn2, Me.GridColumn3, Me.GridColumn4, Me.GridColumn5, Me.GridColumn8, Me.GridColumn9, Me.GridColumn12, Me.GridColumn13, Me.GridColumn14, Me.GridColumn15, Me.GridColumn16, Me.GridColumn17, Me.GridColumn18, Me.GridColumn19, Me.GridColumn20, Me.GridColumn21, Me.GridColumn22, Me.GridColumn23, Me.GridColumn24, Me.GridColumn25, Me.GridColumn26, Me.colTitherNote3, Me.colAppendDt3, Me.GridColumn28, Me.NonDeductAmt9, Me.CashAmt, Me.GridColumn29, Me.colTitherID3, Me.GridColumn35, Me.GridColumn36, Me.colTithesNote1, Me.GridColumn38, Me.GridColumn39, Me.GridColumn40, Me.GridColumn59})
         Me.GridViewActDetail.GridControl = Me.GridControl1
         Me.GridViewActDetail.Name = "GridViewActDetail"
+        Me.GridViewActDetail.OptionsView.ColumnAutoWidth = False
         Me.GridViewActDetail.OptionsView.ShowAutoFilterRow = True
         Me.GridColumn1.Caption = "Envelope"
         Me.GridColumn1.FieldName = "Envelope"
@@ -1501,9 +1519,10 @@ Partial Class garvanexFormReports
         '
         'GridViewTopGivers
         '
-        Me.GridViewTopGivers.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colTitherID4, Me.colEnvelope1, Me.colLabelName1, Me.colMiscInfo1, Me.colAddress1, Me.colCity1, Me.colState1, Me.colZip1, Me.colCountry1, Me.colPhone11, Me.colPhone21, Me.colPhone1Name1, Me.colPhone2Name1, Me.colSalutation1, Me.colEmail1, Me.colGiverType1, Me.colSendReportsViaEMail1, Me.colDontPrintLabel1, Me.colDontPrintDonationRpt1, Me.colMailList11, Me.colMailList21, Me.colMailList31, Me.colMailList41, Me.colTitherNote4, Me.colAppendDt4, Me.GridColumn58, Me.GridColumn60, Me.NonDeductAmtTot, Me.GridColumn108, Me.colNonDeductAmtCnt1, Me.GridColumn143, Me.GridColumn144, Me.GridColumn145})
+        Me.GridViewTopGivers.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.colTitherID4, Me.colEnvelope1, Me.colLabelName1, Me.colMiscInfo1, Me.colAddress1, Me.colCity1, Me.colState1, Me.colZip1, Me.colCountry1, Me.colPhone11, Me.colPhone21, Me.colPhone1Name1, Me.colPhone2Name1, Me.colSalutation1, Me.colEmail1, Me.colGiverType1, Me.colSendReportsViaEMail1, Me.colDontPrintLabel1, Me.colDontPrintDonationRpt1, Me.colMailList11, Me.colMailList21, Me.colMailList31, Me.colMailList41, Me.colTitherNote4, Me.colAppendDt4, Me.GridColumn58, Me.GridColumn60, Me.NonDeductAmtTot, Me.GridColumn144, Me.colNonDeductAmtCnt1, Me.GridColumn145, Me.GridColumn146, Me.GridColumn147})
         Me.GridViewTopGivers.GridControl = Me.GridControl1
         Me.GridViewTopGivers.Name = "GridViewTopGivers"
+        Me.GridViewTopGivers.OptionsView.ColumnAutoWidth = False
         Me.GridViewTopGivers.OptionsView.ShowAutoFilterRow = True
         Me.colTitherID4.Caption = "Tither ID"
         Me.colTitherID4.FieldName = "TitherID"
@@ -1651,41 +1670,42 @@ Partial Class garvanexFormReports
         Me.NonDeductAmtTot.Name = "NonDeductAmtTot"
         Me.NonDeductAmtTot.Visible = True
         Me.NonDeductAmtTot.VisibleIndex = 26
-        Me.GridColumn108.Caption = "Tithe Amt Cnt"
-        Me.GridColumn108.FieldName = "TitheAmtCnt"
-        Me.GridColumn108.Name = "GridColumn108"
-        Me.GridColumn108.Visible = True
-        Me.GridColumn108.VisibleIndex = 27
+        Me.GridColumn144.Caption = "Tithe Amt Cnt"
+        Me.GridColumn144.FieldName = "TitheAmtCnt"
+        Me.GridColumn144.Name = "GridColumn144"
+        Me.GridColumn144.Visible = True
+        Me.GridColumn144.VisibleIndex = 27
         Me.colNonDeductAmtCnt1.Caption = "Non Deduct Amt Cnt"
         Me.colNonDeductAmtCnt1.FieldName = "NonDeductAmtCnt"
         Me.colNonDeductAmtCnt1.Name = "colNonDeductAmtCnt1"
         Me.colNonDeductAmtCnt1.Visible = True
         Me.colNonDeductAmtCnt1.VisibleIndex = 28
-        Me.GridColumn143.Caption = "Pledge Amt Cnt"
-        Me.GridColumn143.FieldName = "PledgeAmtCnt"
-        Me.GridColumn143.Name = "GridColumn143"
-        Me.GridColumn143.Visible = True
-        Me.GridColumn143.VisibleIndex = 29
-        Me.GridColumn144.Caption = "First Entry"
-        Me.GridColumn144.DisplayFormat.FormatString = "d"
-        Me.GridColumn144.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-        Me.GridColumn144.FieldName = "FirstEntry"
-        Me.GridColumn144.Name = "GridColumn144"
-        Me.GridColumn144.Visible = True
-        Me.GridColumn144.VisibleIndex = 30
-        Me.GridColumn145.Caption = "Last Entry"
-        Me.GridColumn145.DisplayFormat.FormatString = "d"
-        Me.GridColumn145.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
-        Me.GridColumn145.FieldName = "LastEntry"
+        Me.GridColumn145.Caption = "Pledge Amt Cnt"
+        Me.GridColumn145.FieldName = "PledgeAmtCnt"
         Me.GridColumn145.Name = "GridColumn145"
         Me.GridColumn145.Visible = True
-        Me.GridColumn145.VisibleIndex = 31
+        Me.GridColumn145.VisibleIndex = 29
+        Me.GridColumn146.Caption = "First Entry"
+        Me.GridColumn146.DisplayFormat.FormatString = "d"
+        Me.GridColumn146.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+        Me.GridColumn146.FieldName = "FirstEntry"
+        Me.GridColumn146.Name = "GridColumn146"
+        Me.GridColumn146.Visible = True
+        Me.GridColumn146.VisibleIndex = 30
+        Me.GridColumn147.Caption = "Last Entry"
+        Me.GridColumn147.DisplayFormat.FormatString = "d"
+        Me.GridColumn147.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
+        Me.GridColumn147.FieldName = "LastEntry"
+        Me.GridColumn147.Name = "GridColumn147"
+        Me.GridColumn147.Visible = True
+        Me.GridColumn147.VisibleIndex = 31
         '
         'GridViewTopGiversAct
         '
-        Me.GridViewTopGiversAct.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.GridColumn27, Me.colAccountNum2, Me.colAccountName2, Me.colAccountType2, Me.colAccountNote2, Me.GridColumn37, Me.GridColumn62, Me.GridColumn63, Me.GridColumn64, Me.GridColumn65, Me.GridColumn66, Me.GridColumn67, Me.GridColumn68, Me.GridColumn69, Me.GridColumn70, Me.GridColumn71, Me.GridColumn72, Me.GridColumn73, Me.GridColumn74, Me.GridColumn75, Me.GridColumn76, Me.GridColumn77, Me.GridColumn78, Me.GridColumn79, Me.GridColumn80, Me.GridColumn81, Me.GridColumn82, Me.GridColumn83, Me.GridColumn84, Me.AppendDt5, Me.GridColumn85, Me.GridColumn146, Me.NonDeductAmtTot1, Me.GridColumn147})
+        Me.GridViewTopGiversAct.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.GridColumn27, Me.colAccountNum2, Me.colAccountName2, Me.colAccountType2, Me.colAccountNote2, Me.GridColumn37, Me.GridColumn62, Me.GridColumn63, Me.GridColumn64, Me.GridColumn65, Me.GridColumn66, Me.GridColumn67, Me.GridColumn68, Me.GridColumn69, Me.GridColumn70, Me.GridColumn71, Me.GridColumn72, Me.GridColumn73, Me.GridColumn74, Me.GridColumn75, Me.GridColumn76, Me.GridColumn77, Me.GridColumn78, Me.GridColumn79, Me.GridColumn80, Me.GridColumn81, Me.GridColumn82, Me.GridColumn83, Me.GridColumn84, Me.AppendDt5, Me.GridColumn85, Me.GridColumn148, Me.NonDeductAmtTot1, Me.GridColumn149})
         Me.GridViewTopGiversAct.GridControl = Me.GridControl1
         Me.GridViewTopGiversAct.Name = "GridViewTopGiversAct"
+        Me.GridViewTopGiversAct.OptionsView.ColumnAutoWidth = False
         Me.GridViewTopGiversAct.OptionsView.ShowAutoFilterRow = True
         Me.GridColumn27.Caption = "Account ID"
         Me.GridColumn27.FieldName = "AccountID"
@@ -1842,13 +1862,13 @@ Partial Class garvanexFormReports
         Me.GridColumn85.Name = "GridColumn85"
         Me.GridColumn85.Visible = True
         Me.GridColumn85.VisibleIndex = 28
-        Me.GridColumn146.Caption = "Tithe Amt Tot"
-        Me.GridColumn146.DisplayFormat.FormatString = "c2"
-        Me.GridColumn146.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
-        Me.GridColumn146.FieldName = "TitheAmtTot"
-        Me.GridColumn146.Name = "GridColumn146"
-        Me.GridColumn146.Visible = True
-        Me.GridColumn146.VisibleIndex = 29
+        Me.GridColumn148.Caption = "Tithe Amt Tot"
+        Me.GridColumn148.DisplayFormat.FormatString = "c2"
+        Me.GridColumn148.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn148.FieldName = "TitheAmtTot"
+        Me.GridColumn148.Name = "GridColumn148"
+        Me.GridColumn148.Visible = True
+        Me.GridColumn148.VisibleIndex = 29
         Me.NonDeductAmtTot1.Caption = "Non Deduct Amt Tot"
         Me.NonDeductAmtTot1.DisplayFormat.FormatString = "c2"
         Me.NonDeductAmtTot1.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
@@ -1856,19 +1876,20 @@ Partial Class garvanexFormReports
         Me.NonDeductAmtTot1.Name = "NonDeductAmtTot1"
         Me.NonDeductAmtTot1.Visible = True
         Me.NonDeductAmtTot1.VisibleIndex = 30
-        Me.GridColumn147.Caption = "Pledge Tithe Bal"
-        Me.GridColumn147.DisplayFormat.FormatString = "c2"
-        Me.GridColumn147.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
-        Me.GridColumn147.FieldName = "PledgeTitheBal"
-        Me.GridColumn147.Name = "GridColumn147"
-        Me.GridColumn147.Visible = True
-        Me.GridColumn147.VisibleIndex = 31
+        Me.GridColumn149.Caption = "Pledge Tithe Bal"
+        Me.GridColumn149.DisplayFormat.FormatString = "c2"
+        Me.GridColumn149.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn149.FieldName = "PledgeTitheBal"
+        Me.GridColumn149.Name = "GridColumn149"
+        Me.GridColumn149.Visible = True
+        Me.GridColumn149.VisibleIndex = 31
         '
         'GridViewTotalsByMonth
         '
-        Me.GridViewTotalsByMonth.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.GridColumn86, Me.GridColumn87, Me.GridColumn88, Me.GridColumn89, Me.GridColumn90, Me.GridColumn91, Me.GridColumn92, Me.GridColumn93, Me.GridColumn94, Me.GridColumn95, Me.GridColumn96, Me.GridColumn97, Me.GridColumn98, Me.GridColumn99, Me.GridColumn100, Me.GridColumn101, Me.GridColumn102, Me.GridColumn103, Me.GridColumn104, Me.GridColumn105, Me.GridColumn106, Me.GridColumn107, Me.GridColumn118, Me.colTitherNote5, Me.AppendDt6, Me.GridColumn148, Me.GridColumn149, Me.colNonDeductAmtTot2, Me.GridColumn150, Me.GridColumn151, Me.GridColumn152})
+        Me.GridViewTotalsByMonth.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.GridColumn86, Me.GridColumn87, Me.GridColumn88, Me.GridColumn89, Me.GridColumn90, Me.GridColumn91, Me.GridColumn92, Me.GridColumn93, Me.GridColumn94, Me.GridColumn95, Me.GridColumn96, Me.GridColumn97, Me.GridColumn98, Me.GridColumn99, Me.GridColumn100, Me.GridColumn101, Me.GridColumn102, Me.GridColumn103, Me.GridColumn104, Me.GridColumn105, Me.GridColumn106, Me.GridColumn107, Me.GridColumn118, Me.colTitherNote5, Me.AppendDt6, Me.GridColumn150, Me.GridColumn151, Me.colNonDeductAmtTot2, Me.GridColumn152, Me.GridColumn153, Me.GridColumn136})
         Me.GridViewTotalsByMonth.GridControl = Me.GridControl1
         Me.GridViewTotalsByMonth.Name = "GridViewTotalsByMonth"
+        Me.GridViewTotalsByMonth.OptionsView.ColumnAutoWidth = False
         Me.GridViewTotalsByMonth.OptionsView.ShowAutoFilterRow = True
         Me.GridColumn86.Caption = "Tither ID"
         Me.GridColumn86.FieldName = "TitherID"
@@ -1995,20 +2016,20 @@ Partial Class garvanexFormReports
         Me.AppendDt6.Name = "AppendDt6"
         Me.AppendDt6.Visible = True
         Me.AppendDt6.VisibleIndex = 23
-        Me.GridColumn148.Caption = "Pledge Amt Tot"
-        Me.GridColumn148.DisplayFormat.FormatString = "c2"
-        Me.GridColumn148.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
-        Me.GridColumn148.FieldName = "PledgeAmtTot"
-        Me.GridColumn148.Name = "GridColumn148"
-        Me.GridColumn148.Visible = True
-        Me.GridColumn148.VisibleIndex = 24
-        Me.GridColumn149.Caption = "Tithe Amt Tot"
-        Me.GridColumn149.DisplayFormat.FormatString = "c2"
-        Me.GridColumn149.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
-        Me.GridColumn149.FieldName = "TitheAmtTot"
-        Me.GridColumn149.Name = "GridColumn149"
-        Me.GridColumn149.Visible = True
-        Me.GridColumn149.VisibleIndex = 25
+        Me.GridColumn150.Caption = "Pledge Amt Tot"
+        Me.GridColumn150.DisplayFormat.FormatString = "c2"
+        Me.GridColumn150.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn150.FieldName = "PledgeAmtTot"
+        Me.GridColumn150.Name = "GridColumn150"
+        Me.GridColumn150.Visible = True
+        Me.GridColumn150.VisibleIndex = 24
+        Me.GridColumn151.Caption = "Tithe Amt Tot"
+        Me.GridColumn151.DisplayFormat.FormatString = "c2"
+        Me.GridColumn151.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn151.FieldName = "TitheAmtTot"
+        Me.GridColumn151.Name = "GridColumn151"
+        Me.GridColumn151.Visible = True
+        Me.GridColumn151.VisibleIndex = 25
         Me.colNonDeductAmtTot2.Caption = "Non Deduct Amt Tot"
         Me.colNonDeductAmtTot2.DisplayFormat.FormatString = "c2"
         Me.colNonDeductAmtTot2.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
@@ -2016,29 +2037,30 @@ Partial Class garvanexFormReports
         Me.colNonDeductAmtTot2.Name = "colNonDeductAmtTot2"
         Me.colNonDeductAmtTot2.Visible = True
         Me.colNonDeductAmtTot2.VisibleIndex = 26
-        Me.GridColumn150.Caption = "Pledge Tithe Bal"
-        Me.GridColumn150.DisplayFormat.FormatString = "c2"
-        Me.GridColumn150.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
-        Me.GridColumn150.FieldName = "PledgeTitheBal"
-        Me.GridColumn150.Name = "GridColumn150"
-        Me.GridColumn150.Visible = True
-        Me.GridColumn150.VisibleIndex = 27
-        Me.GridColumn151.Caption = "The Year"
-        Me.GridColumn151.FieldName = "TheYear"
-        Me.GridColumn151.Name = "GridColumn151"
-        Me.GridColumn151.Visible = True
-        Me.GridColumn151.VisibleIndex = 28
-        Me.GridColumn152.Caption = "The Month"
-        Me.GridColumn152.FieldName = "TheMonth"
+        Me.GridColumn152.Caption = "Pledge Tithe Bal"
+        Me.GridColumn152.DisplayFormat.FormatString = "c2"
+        Me.GridColumn152.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn152.FieldName = "PledgeTitheBal"
         Me.GridColumn152.Name = "GridColumn152"
         Me.GridColumn152.Visible = True
-        Me.GridColumn152.VisibleIndex = 29
+        Me.GridColumn152.VisibleIndex = 27
+        Me.GridColumn153.Caption = "The Year"
+        Me.GridColumn153.FieldName = "TheYear"
+        Me.GridColumn153.Name = "GridColumn153"
+        Me.GridColumn153.Visible = True
+        Me.GridColumn153.VisibleIndex = 28
+        Me.GridColumn136.Caption = "The Month"
+        Me.GridColumn136.FieldName = "TheMonth"
+        Me.GridColumn136.Name = "GridColumn136"
+        Me.GridColumn136.Visible = True
+        Me.GridColumn136.VisibleIndex = 29
         '
         'GridViewTotalsByMonthAct
         '
-        Me.GridViewTotalsByMonthAct.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.GridColumn109, Me.colAccountNum3, Me.colAccountName3, Me.colAccountType3, Me.colAccountNote3, Me.GridColumn110, Me.GridColumn111, Me.GridColumn112, Me.GridColumn113, Me.GridColumn114, Me.GridColumn115, Me.GridColumn116, Me.GridColumn117, Me.GridColumn119, Me.GridColumn120, Me.GridColumn121, Me.GridColumn122, Me.GridColumn123, Me.GridColumn124, Me.GridColumn125, Me.GridColumn126, Me.GridColumn127, Me.GridColumn128, Me.GridColumn129, Me.GridColumn130, Me.GridColumn131, Me.GridColumn132, Me.GridColumn133, Me.GridColumn136, Me.AppendDt7, Me.GridColumn135, Me.GridColumn134, Me.GridColumn140, Me.NonDeductAmtTot2, Me.GridColumn139, Me.GridColumn138})
+        Me.GridViewTotalsByMonthAct.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.GridColumn109, Me.colAccountNum3, Me.colAccountName3, Me.colAccountType3, Me.colAccountNote3, Me.GridColumn110, Me.GridColumn111, Me.GridColumn112, Me.GridColumn113, Me.GridColumn114, Me.GridColumn115, Me.GridColumn116, Me.GridColumn117, Me.GridColumn119, Me.GridColumn120, Me.GridColumn121, Me.GridColumn122, Me.GridColumn123, Me.GridColumn124, Me.GridColumn125, Me.GridColumn126, Me.GridColumn127, Me.GridColumn128, Me.GridColumn129, Me.GridColumn130, Me.GridColumn131, Me.GridColumn132, Me.GridColumn133, Me.GridColumn135, Me.AppendDt7, Me.GridColumn134, Me.GridColumn140, Me.GridColumn139, Me.NonDeductAmtTot2, Me.GridColumn138, Me.GridColumn137})
         Me.GridViewTotalsByMonthAct.GridControl = Me.GridControl1
         Me.GridViewTotalsByMonthAct.Name = "GridViewTotalsByMonthAct"
+        Me.GridViewTotalsByMonthAct.OptionsView.ColumnAutoWidth = False
         Me.GridViewTotalsByMonthAct.OptionsView.ShowAutoFilterRow = True
         Me.GridColumn109.Caption = "Account ID"
         Me.GridColumn109.FieldName = "AccountID"
@@ -2176,11 +2198,11 @@ Partial Class garvanexFormReports
         Me.GridColumn133.Name = "GridColumn133"
         Me.GridColumn133.Visible = True
         Me.GridColumn133.VisibleIndex = 25
-        Me.GridColumn136.Caption = "Tither Note"
-        Me.GridColumn136.FieldName = "TitherNote"
-        Me.GridColumn136.Name = "GridColumn136"
-        Me.GridColumn136.Visible = True
-        Me.GridColumn136.VisibleIndex = 26
+        Me.GridColumn135.Caption = "Tither Note"
+        Me.GridColumn135.FieldName = "TitherNote"
+        Me.GridColumn135.Name = "GridColumn135"
+        Me.GridColumn135.Visible = True
+        Me.GridColumn135.VisibleIndex = 26
         Me.AppendDt7.Caption = "Append Dt"
         Me.AppendDt7.DisplayFormat.FormatString = "d"
         Me.AppendDt7.DisplayFormat.FormatType = DevExpress.Utils.FormatType.DateTime
@@ -2188,27 +2210,27 @@ Partial Class garvanexFormReports
         Me.AppendDt7.Name = "AppendDt7"
         Me.AppendDt7.Visible = True
         Me.AppendDt7.VisibleIndex = 27
-        Me.GridColumn135.Caption = "Pledge Tithe Bal"
-        Me.GridColumn135.DisplayFormat.FormatString = "c2"
-        Me.GridColumn135.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
-        Me.GridColumn135.FieldName = "PledgeTitheBal"
-        Me.GridColumn135.Name = "GridColumn135"
-        Me.GridColumn135.Visible = True
-        Me.GridColumn135.VisibleIndex = 28
-        Me.GridColumn134.Caption = "Pledge Amt Tot"
+        Me.GridColumn134.Caption = "Pledge Tithe Bal"
         Me.GridColumn134.DisplayFormat.FormatString = "c2"
         Me.GridColumn134.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
-        Me.GridColumn134.FieldName = "PledgeAmtTot"
+        Me.GridColumn134.FieldName = "PledgeTitheBal"
         Me.GridColumn134.Name = "GridColumn134"
         Me.GridColumn134.Visible = True
-        Me.GridColumn134.VisibleIndex = 29
-        Me.GridColumn140.Caption = "Tithe Amt Tot"
+        Me.GridColumn134.VisibleIndex = 28
+        Me.GridColumn140.Caption = "Pledge Amt Tot"
         Me.GridColumn140.DisplayFormat.FormatString = "c2"
         Me.GridColumn140.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
-        Me.GridColumn140.FieldName = "TitheAmtTot"
+        Me.GridColumn140.FieldName = "PledgeAmtTot"
         Me.GridColumn140.Name = "GridColumn140"
         Me.GridColumn140.Visible = True
-        Me.GridColumn140.VisibleIndex = 30
+        Me.GridColumn140.VisibleIndex = 29
+        Me.GridColumn139.Caption = "Tithe Amt Tot"
+        Me.GridColumn139.DisplayFormat.FormatString = "c2"
+        Me.GridColumn139.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
+        Me.GridColumn139.FieldName = "TitheAmtTot"
+        Me.GridColumn139.Name = "GridColumn139"
+        Me.GridColumn139.Visible = True
+        Me.GridColumn139.VisibleIndex = 30
         Me.NonDeductAmtTot2.Caption = "Non Deduct Amt Tot"
         Me.NonDeductAmtTot2.DisplayFormat.FormatString = "c2"
         Me.NonDeductAmtTot2.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
@@ -2216,22 +2238,23 @@ Partial Class garvanexFormReports
         Me.NonDeductAmtTot2.Name = "NonDeductAmtTot2"
         Me.NonDeductAmtTot2.Visible = True
         Me.NonDeductAmtTot2.VisibleIndex = 31
-        Me.GridColumn139.Caption = "The Year"
-        Me.GridColumn139.FieldName = "TheYear"
-        Me.GridColumn139.Name = "GridColumn139"
-        Me.GridColumn139.Visible = True
-        Me.GridColumn139.VisibleIndex = 32
-        Me.GridColumn138.Caption = "The Month"
-        Me.GridColumn138.FieldName = "TheMonth"
+        Me.GridColumn138.Caption = "The Year"
+        Me.GridColumn138.FieldName = "TheYear"
         Me.GridColumn138.Name = "GridColumn138"
         Me.GridColumn138.Visible = True
-        Me.GridColumn138.VisibleIndex = 33
+        Me.GridColumn138.VisibleIndex = 32
+        Me.GridColumn137.Caption = "The Month"
+        Me.GridColumn137.FieldName = "TheMonth"
+        Me.GridColumn137.Name = "GridColumn137"
+        Me.GridColumn137.Visible = True
+        Me.GridColumn137.VisibleIndex = 33
         '
         'GridViewDeposit
         '
-        Me.GridViewDeposit.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.CashAmtTot, Me.CheckAmtTot, Me.TitheAmtTot, Me.NonDeductAmtTot3, Me.colTitherID5, Me.colEnvelope4, Me.colLabelName3, Me.colAddress3, Me.colCity3, Me.colState3, Me.colMiscInfo3, Me.colZip3, Me.colCountry3, Me.GridColumn153, Me.colCheckNum1, Me.colTithesNote2, Me.colTheDate1})
+        Me.GridViewDeposit.Columns.AddRange(New DevExpress.XtraGrid.Columns.GridColumn() {Me.CashAmtTot, Me.CheckAmtTot, Me.TitheAmtTot, Me.NonDeductAmtTot3, Me.colTitherID5, Me.colEnvelope4, Me.colLabelName3, Me.colAddress3, Me.colCity3, Me.colState3, Me.colMiscInfo3, Me.colZip3, Me.colCountry3, Me.GridColumn141, Me.colCheckNum1, Me.colTithesNote2, Me.colTheDate1})
         Me.GridViewDeposit.GridControl = Me.GridControl1
         Me.GridViewDeposit.Name = "GridViewDeposit"
+        Me.GridViewDeposit.OptionsView.ColumnAutoWidth = False
         Me.GridViewDeposit.OptionsView.ShowAutoFilterRow = True
         Me.CashAmtTot.Caption = "Cash Amt Tot"
         Me.CashAmtTot.DisplayFormat.FormatString = "c2"
@@ -2304,11 +2327,11 @@ Partial Class garvanexFormReports
         Me.colCountry3.Name = "colCountry3"
         Me.colCountry3.Visible = True
         Me.colCountry3.VisibleIndex = 11
-        Me.GridColumn153.Caption = "Giver Type"
-        Me.GridColumn153.FieldName = "GiverType"
-        Me.GridColumn153.Name = "GridColumn153"
-        Me.GridColumn153.Visible = True
-        Me.GridColumn153.VisibleIndex = 12
+        Me.GridColumn141.Caption = "Giver Type"
+        Me.GridColumn141.FieldName = "GiverType"
+        Me.GridColumn141.Name = "GridColumn141"
+        Me.GridColumn141.Visible = True
+        Me.GridColumn141.VisibleIndex = 12
         Me.colCheckNum1.Caption = "Check Num"
         Me.colCheckNum1.FieldName = "CheckNum"
         Me.colCheckNum1.Name = "colCheckNum1"
