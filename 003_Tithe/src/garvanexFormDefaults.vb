@@ -204,8 +204,7 @@ Public Class garvanexFormDefaults
 
         ' ----------------------------------------------------------------------------
         Header1TextEdit.DataBindings.Clear()
-        ' Clear first, since Add throws when a property is already bound. On the colour editors
-        ' this also drops the designer's BackColor binding to DefaultsBindingSource.
+        ' Clear first, since Add throws when a property is already bound.
         Header1TextEdit.DataBindings.Add(New Binding("EditValue", DefaultsR, "Header1"))
 
         Header2TextEdit.DataBindings.Clear()

@@ -119,10 +119,6 @@ Partial Public Class garvanexFormTithes
         NewDonation.BringToFront()
 
     End Sub
-    Private Sub ExitToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Me.Close()
-    End Sub
-
     Private Sub GridControlTither_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Leaving the grid removes any find filter and incremental search, so the full list shows
         ' on return.
