@@ -623,8 +623,44 @@ Namespace DevExpress.XtraEditors
 
         Public Event EditValueChanged As EventHandler
 
+        Private ReadOnly _colorBindings As New List(Of Binding)
+
         Public Sub New()
             TextAlign = ContentAlignment.MiddleRight
+            AddHandler DataBindings.CollectionChanged, AddressOf OnBindingsChanged
+        End Sub
+
+        ''' <summary>
+        ''' A colour column stored as an ARGB Integer can be bound to BackColor: the binding's
+        ''' values are turned into opaque colours and back.
+        ''' </summary>
+        Private Sub OnBindingsChanged(ByVal sender As Object, ByVal e As CollectionChangeEventArgs)
+            For Each b As Binding In DataBindings
+                If b.PropertyName = "BackColor" AndAlso Not _colorBindings.Contains(b) Then
+                    _colorBindings.Add(b)
+                    AddHandler b.Format, AddressOf FormatColor
+                    AddHandler b.Parse, AddressOf ParseColor
+                End If
+            Next
+        End Sub
+
+        Private Sub FormatColor(ByVal sender As Object, ByVal e As ConvertEventArgs)
+            If TypeOf e.Value Is Color Then Return
+            If e.Value Is Nothing OrElse e.Value Is DBNull.Value Then
+                e.Value = SystemColors.Control
+            Else
+                Try
+                    e.Value = Color.FromArgb(255, Color.FromArgb(Convert.ToInt32(e.Value, CultureInfo.InvariantCulture)))
+                Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException
+                    e.Value = SystemColors.Control
+                End Try
+            End If
+        End Sub
+
+        Private Sub ParseColor(ByVal sender As Object, ByVal e As ConvertEventArgs)
+            If TypeOf e.Value Is Color AndAlso e.DesiredType IsNot GetType(Color) Then
+                e.Value = Convert.ChangeType(CType(e.Value, Color).ToArgb(), e.DesiredType, CultureInfo.InvariantCulture)
+            End If
         End Sub
 
         Public ReadOnly Property Properties As RepositoryItemColorEdit
@@ -837,6 +873,9 @@ Namespace DevExpress.XtraEditors
         End Function
 
         Private Sub Fill()
+            ' The source may have got its table only now (a BindingSource ending its
+            ' initialization after the editor), so its fields are read again.
+            If _properties.DataSource IsNot Nothing Then _itemProps = ListBindingHelper.GetListItemProperties(_properties.DataSource)
             _updating += 1
             Try
                 BeginUpdate()

@@ -633,50 +633,101 @@ Namespace DevExpress.XtraGrid
 
 #Region "Printing"
 
-        ''' <summary>Shows the main view's rows, as shown, in a print preview.</summary>
+        ''' <summary>
+        ''' Shows the main view's rows, as shown, in a preview window of its own, which draws the
+        ''' pages itself (Mono's print preview needs an installed printer) and can print them.
+        ''' </summary>
         Public Sub ShowPrintPreview()
-            If MainGridView Is Nothing Then Return
-            Using doc As New PrintDocument
-                AddHandler doc.BeginPrint, Sub(s, e) _printRow = 0
-                AddHandler doc.PrintPage, AddressOf PrintPage
-                Using dlg As New PrintPreviewDialog With {.Document = doc, .Width = 800, .Height = 600}
-                    dlg.ShowDialog(FindForm())
+            Dim view = MainGridView
+            If view Is Nothing Then Return
+            Dim pageSize As New Size(850, 1100)
+            Dim area As New Rectangle(50, 50, pageSize.Width - 100, pageSize.Height - 100)
+            Dim pages As New List(Of Bitmap)
+            Dim row As Integer = 0
+            Do
+                Dim page As New Bitmap(pageSize.Width, pageSize.Height)
+                Using g = Graphics.FromImage(page)
+                    g.Clear(Color.White)
+                    DrawPage(view, g, area, row)
                 End Using
+                pages.Add(page)
+            Loop While row < view.RowCount AndAlso pages.Count < 1000
+
+            Dim index As Integer = 0
+            Using frm As New Form With {.Text = "Print Preview", .Size = New Size(920, 760), .StartPosition = FormStartPosition.CenterParent}
+                Dim box As New PictureBox With {.SizeMode = PictureBoxSizeMode.AutoSize, .Location = New Point(10, 10)}
+                Dim scroller As New System.Windows.Forms.Panel With {.Dock = DockStyle.Fill, .AutoScroll = True, .BackColor = SystemColors.AppWorkspace}
+                scroller.Controls.Add(box)
+                Dim tools As New ToolStrip With {.Dock = DockStyle.Top}
+                Dim pageLabel As New ToolStripLabel
+                Dim showPage As Action(Of Integer) = Sub(i)
+                                                         index = Math.Max(0, Math.Min(i, pages.Count - 1))
+                                                         box.Image = pages(index)
+                                                         pageLabel.Text = "Page " & (index + 1) & " of " & pages.Count
+                                                     End Sub
+                tools.Items.Add(New ToolStripButton("Print...", Nothing, Sub(s, e) PrintPages(view)))
+                tools.Items.Add(New ToolStripSeparator)
+                tools.Items.Add(New ToolStripButton("<", Nothing, Sub(s, e) showPage(index - 1)))
+                tools.Items.Add(pageLabel)
+                tools.Items.Add(New ToolStripButton(">", Nothing, Sub(s, e) showPage(index + 1)))
+                tools.Items.Add(New ToolStripSeparator)
+                tools.Items.Add(New ToolStripButton("Close", Nothing, Sub(s, e) frm.Close()))
+                frm.Controls.Add(scroller)
+                frm.Controls.Add(tools)
+                showPage(0)
+                frm.ShowDialog(FindForm())
             End Using
+            For Each p In pages
+                p.Dispose()
+            Next
         End Sub
 
-        Private Sub PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs)
-            Dim view = MainGridView
+        ''' <summary>Prints the rows on the default printer.</summary>
+        Private Sub PrintPages(ByVal view As GridView)
+            Try
+                Using doc As New PrintDocument
+                    AddHandler doc.BeginPrint, Sub(s, e) _printRow = 0
+                    AddHandler doc.PrintPage, Sub(s, e)
+                                                  DrawPage(view, e.Graphics, e.MarginBounds, _printRow)
+                                                  e.HasMorePages = _printRow < view.RowCount
+                                              End Sub
+                    doc.Print()
+                End Using
+            Catch ex As InvalidPrinterException
+                MessageBox.Show(ex.Message, "Print")
+            End Try
+        End Sub
+
+        ''' <summary>Draws the column captions and as many rows from row on as fit in area; row moves on.</summary>
+        Private Sub DrawPage(ByVal view As GridView, ByVal g As Graphics, ByVal area As Rectangle, ByRef row As Integer)
             Dim cols = view.VisibleColumns()
-            Dim area As Rectangle = e.MarginBounds
             Dim total As Integer = Math.Max(1, cols.Sum(Function(c) c.Width))
             Dim widths = cols.Select(Function(c) CInt(area.Width * c.Width / total)).ToArray
             Using f As New Font(Font.FontFamily, 8), bold As New Font(Font.FontFamily, 8, FontStyle.Bold)
-                Dim lineHeight As Integer = CInt(f.GetHeight(e.Graphics)) + 4
+                Dim lineHeight As Integer = CInt(f.GetHeight(g)) + 4
                 Dim y As Integer = area.Top
                 Dim x As Integer = area.Left
                 For i As Integer = 0 To cols.Count - 1
-                    e.Graphics.DrawString(cols(i).HeaderText, bold, Brushes.Black, New RectangleF(x, y, widths(i), lineHeight))
+                    g.DrawString(cols(i).HeaderText, bold, Brushes.Black, New RectangleF(x, y, widths(i), lineHeight))
                     x += widths(i)
                 Next
                 y += lineHeight
-                e.Graphics.DrawLine(Pens.Black, area.Left, y - 2, area.Right, y - 2)
-                While _printRow < view.RowCount AndAlso y + lineHeight <= area.Bottom
-                    Dim h As Integer = view.GetVisibleRowHandle(_printRow)
+                g.DrawLine(Pens.Black, area.Left, y - 2, area.Right, y - 2)
+                While row < view.RowCount AndAlso y + lineHeight <= area.Bottom
+                    Dim h As Integer = view.GetVisibleRowHandle(row)
                     If view.IsGroupRow(h) Then
-                        e.Graphics.DrawString(view.GetGroupRowText(h).Trim, bold, Brushes.Black, New RectangleF(area.Left, y, area.Width, lineHeight))
+                        g.DrawString(view.GetGroupRowText(h).Trim, bold, Brushes.Black, New RectangleF(area.Left, y, area.Width, lineHeight))
                     Else
                         x = area.Left
                         For i As Integer = 0 To cols.Count - 1
-                            e.Graphics.DrawString(view.GetDisplayText(h, cols(i)), f, Brushes.Black, New RectangleF(x, y, widths(i), lineHeight))
+                            g.DrawString(view.GetDisplayText(h, cols(i)), f, Brushes.Black, New RectangleF(x, y, widths(i), lineHeight))
                             x += widths(i)
                         Next
                     End If
                     y += lineHeight
-                    _printRow += 1
+                    row += 1
                 End While
             End Using
-            e.HasMorePages = _printRow < view.RowCount
         End Sub
 
 #End Region
