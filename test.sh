@@ -28,7 +28,7 @@ for dll in tests/*/bin/Debug/net48/*.Tests.dll; do
   [ -f "$dll" ] || continue
   log="$work/$(basename "$dll").log"
   ( cd "$(dirname "$dll")" && timeout 1800 xvfb-run -a -s "-screen 0 1280x1024x24" \
-      mono "$runner" "$(basename "$dll")" -parallel none -noshadow ) 2>&1 | tee "$log"
+      mono "$runner" "$(basename "$dll")" -parallel none -noshadow -noappdomain ) 2>&1 | tee "$log"
   line=$(grep -E "Total: [0-9]+" "$log" | tail -1)
   if [ -z "$line" ]; then
     echo "$(basename "$dll"): the runner did not finish"; failed=$((failed + 1)); continue
