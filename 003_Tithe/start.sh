@@ -1,13 +1,21 @@
 #!/usr/bin/env bash
 # Starts Tithe under Mono. SYSTEMDRIVE stands for the Windows system drive (default
 # $HOME/Tithe6Drive; set it to use another folder). The Data1 and EmptyDB databases are made
-# from the shipped SQL when absent. Arguments are passed on (Data2 opens the second data set).
+# from the shipped SQL when absent, and Data2 when it is asked for. Arguments are passed on (Data2
+# opens the second data set).
 here=$(cd "$(dirname "$0")" && pwd)
 export SYSTEMDRIVE=${SYSTEMDRIVE:-$HOME/Tithe6Drive}
 export MONO_IOMAP=all
 # a plain C locale makes Mono format money with the invariant sign; the programs expect dollars
 case ${LANG:-C} in C|C.*|POSIX) export LANG=en_US.UTF-8 ;; esac
-"$here/create-db.sh" "$SYSTEMDRIVE/Users/Public/Tithe6" || exit 1
+tithe6="$SYSTEMDRIVE/Users/Public/Tithe6"
+"$here/create-db.sh" "$tithe6" || exit 1
+# The second data set (argument Data2) starts as an empty database too.
+for a in "$@"; do
+  if [ "${a^^}" = DATA2 ] && [ ! -e "$tithe6/Data2/Tithe.db3" ]; then
+    t=$(mktemp -d) && "$here/create-db.sh" "$t" && mv "$t/Data1" "$tithe6/Data2" && rm -rf "$t" || exit 1
+  fi
+done
 exe="$here/src/bin/Debug/net48/Tithe.exe"
 
 # The xdg-open stand-in (stubs/XdgOpen) records each web or mailto: address the program opens,
