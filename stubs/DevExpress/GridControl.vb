@@ -58,6 +58,7 @@ Namespace DevExpress.XtraGrid
         Private _initCount As Integer
         Private _syncing As Integer
         Private _printRow As Integer
+        Private _inGridEvent As Integer
 
         Public Event PositionOrCountChanged As EventHandler Implements INavigatorTarget.PositionOrCountChanged
 
@@ -295,6 +296,11 @@ Namespace DevExpress.XtraGrid
         ''' <summary>The main view changed: columns, rows, focus, filter or styles.</summary>
         Friend Sub OnViewChanged(ByVal view As GridView, ByVal change As GridView.GridChange)
             If view IsNot _mainView OrElse _initCount > 0 Then Return
+            If _inGridEvent > 0 AndAlso IsHandleCreated Then
+                ' The rows changed while the grid was asking for a cell: show them once it is done.
+                BeginInvoke(New MethodInvoker(Sub() OnViewChanged(view, change)))
+                Return
+            End If
             Select Case change
                 Case GridView.GridChange.Columns
                     RefreshColumns()
@@ -462,6 +468,15 @@ Namespace DevExpress.XtraGrid
         End Function
 
         Private Sub OnCellValueNeeded(ByVal sender As Object, ByVal e As DataGridViewCellValueEventArgs)
+            _inGridEvent += 1
+            Try
+                OnCellValueNeededCore(sender, e)
+            Finally
+                _inGridEvent -= 1
+            End Try
+        End Sub
+
+        Private Sub OnCellValueNeededCore(ByVal sender As Object, ByVal e As DataGridViewCellValueEventArgs)
             Dim view = MainGridView
             Dim col = ColumnAt(e.ColumnIndex)
             If view Is Nothing OrElse col Is Nothing Then Return
@@ -488,6 +503,15 @@ Namespace DevExpress.XtraGrid
         End Sub
 
         Private Sub OnCellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs)
+            _inGridEvent += 1
+            Try
+                OnCellFormattingCore(sender, e)
+            Finally
+                _inGridEvent -= 1
+            End Try
+        End Sub
+
+        Private Sub OnCellFormattingCore(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs)
             Dim view = MainGridView
             Dim col = ColumnAt(e.ColumnIndex)
             If view Is Nothing OrElse col Is Nothing OrElse e.RowIndex < 0 Then Return
@@ -510,6 +534,15 @@ Namespace DevExpress.XtraGrid
 
         ''' <summary>Group rows show no cells, only their text (see OnRowPostPaint).</summary>
         Private Sub OnCellPainting(ByVal sender As Object, ByVal e As DataGridViewCellPaintingEventArgs)
+            _inGridEvent += 1
+            Try
+                OnCellPaintingCore(sender, e)
+            Finally
+                _inGridEvent -= 1
+            End Try
+        End Sub
+
+        Private Sub OnCellPaintingCore(ByVal sender As Object, ByVal e As DataGridViewCellPaintingEventArgs)
             Dim view = MainGridView
             If view Is Nothing OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
             If Not view.IsGroupRow(view.GetVisibleRowHandle(e.RowIndex)) Then Return
@@ -522,6 +555,15 @@ Namespace DevExpress.XtraGrid
 
         ''' <summary>Writes a group row's text across the whole row.</summary>
         Private Sub OnRowPostPaint(ByVal sender As Object, ByVal e As DataGridViewRowPostPaintEventArgs)
+            _inGridEvent += 1
+            Try
+                OnRowPostPaintCore(sender, e)
+            Finally
+                _inGridEvent -= 1
+            End Try
+        End Sub
+
+        Private Sub OnRowPostPaintCore(ByVal sender As Object, ByVal e As DataGridViewRowPostPaintEventArgs)
             Dim view = MainGridView
             If view Is Nothing Then Return
             Dim h As Integer = view.GetVisibleRowHandle(e.RowIndex)
