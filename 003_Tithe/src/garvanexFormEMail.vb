@@ -200,6 +200,7 @@ Public Class garvanexFormEMail
             End If
             emailDest = GridV.GetRowCellValue(rowh, "Email").ToString
             If UseAttachment Then
+                Attach.ContentStream.Position = 0 ' each message reads the file from its start
                 SendReportViaEmail(garvanexFormReports.TextEditFromEmailAddr.Text, garvanexFormReports.TextEditFromEmailName.Text, emailDest, garvanexFormReports.TextEditSubject.Text, garvanexFormReports.RichTextBoxBody.Text, Attach, ASmtpServer, ASmtpPort, ASmtpUser, ASmtpPassword, ASmtpUseSPA, ASmtpUseSSL)
             Else 'If there is no attachment, then send the textBody or soft bodycopy.  Return 0 if successful.
                 garvanexFormReports.CreateEMailReport(garvanexFormReports.TextEditFromEmailAddr.Text, garvanexFormReports.TextEditFromEmailName.Text, emailDest, garvanexFormReports.TextEditSubject.Text, garvanexFormReports.RichTextBoxBody.Text, garvanexFormReports.TextEditAttachment.Text, ASmtpServer, ASmtpPort, ASmtpUser, ASmtpPassword, ASmtpUseSPA, ASmtpUseSSL)
