@@ -260,7 +260,6 @@ Public Class garvanexFormDefaults
 
         FindByZipEnvPhComboBox.DataBindings.Clear()
         FindByZipEnvPhComboBox.DataBindings.Add(New Binding("SelectedItem", DefaultsR, "FindByZipEnvPh"))
-        FindByZipEnvPhComboBox.DataBindings.Add(New Binding("SelectedValue", DefaultsR, "FindByZipEnvPh"))
 
         NumericUpDownLastEnvNum.DataBindings.Clear()
         NumericUpDownLastEnvNum.DataBindings.Add(New Binding("Value", DefaultsR, "LastEnvNum"))

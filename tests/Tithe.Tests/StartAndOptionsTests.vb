@@ -54,13 +54,15 @@ Public Class StartAndOptionsTests
         opts.DonationMsgMemoEdit.EditValue = "Thank you for your gift."
         opts.TabControlDefaults.SelectedTab = opts.TabPageTithes
         opts.PledgeCheckEdit.Checked = False
-        ExitAndSave(opts, opts.Header1TextEdit, opts.DonationMsgMemoEdit, opts.PledgeCheckEdit)
+        opts.FindByZipEnvPhComboBox.SelectedItem = "City"
+        ExitAndSave(opts, opts.Header1TextEdit, opts.DonationMsgMemoEdit, opts.PledgeCheckEdit, opts.FindByZipEnvPhComboBox)
         Assert.True(main.RefreshTheTithesScreen)   ' an open Tithes window re-applies them when next activated
 
         tithe.Quit()
         main = tithe.Start()
         Assert.Equal("Grace Chapel", garvanexFormDefaults.DefaultsR.Header1)
         Assert.Equal("Thank you for your gift.", garvanexFormDefaults.DefaultsR.DonationMsg)
+        Assert.Equal("City", garvanexFormDefaults.DefaultsR.FindByZipEnvPh)
         main.TithesToolStripMenuItem.PerformClick()
         Assert.False(tithe.Forms.garvanexFormTithes.ButtonNewPledge.Visible)
     End Sub
