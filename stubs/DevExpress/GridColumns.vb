@@ -480,12 +480,6 @@ Namespace DevExpress.XtraGrid.Columns
             _view = view
         End Sub
 
-        Public ReadOnly Property Count As Integer
-            Get
-                Return _list.Count
-            End Get
-        End Property
-
         ''' <summary>The column showing this field (or so named), or Nothing.</summary>
         Default Public ReadOnly Property Item(ByVal fieldName As String) As GridColumn
             Get
@@ -498,16 +492,6 @@ Namespace DevExpress.XtraGrid.Columns
                 Return Nothing
             End Get
         End Property
-
-        Default Public ReadOnly Property Item(ByVal index As Integer) As GridColumn
-            Get
-                Return _list(index)
-            End Get
-        End Property
-
-        Public Sub Add(ByVal column As GridColumn)
-            AddRange(New GridColumn() {column})
-        End Sub
 
         Public Sub AddRange(ByVal columns() As GridColumn)
             For Each c In columns

@@ -695,49 +695,19 @@ Namespace DevExpress.XtraGrid
                 pages.Add(page)
             Loop While row < view.RowCount AndAlso pages.Count < 1000
 
-            Dim index As Integer = 0
-            Using frm As New Form With {.Text = "Print Preview", .Size = New Size(920, 760), .StartPosition = FormStartPosition.CenterParent}
-                Dim box As New PictureBox With {.SizeMode = PictureBoxSizeMode.AutoSize, .Location = New Point(10, 10)}
-                Dim scroller As New System.Windows.Forms.Panel With {.Dock = DockStyle.Fill, .AutoScroll = True, .BackColor = SystemColors.AppWorkspace}
-                scroller.Controls.Add(box)
-                Dim tools As New ToolStrip With {.Dock = DockStyle.Top}
-                Dim pageLabel As New ToolStripLabel
-                Dim showPage As Action(Of Integer) = Sub(i)
-                                                         index = Math.Max(0, Math.Min(i, pages.Count - 1))
-                                                         box.Image = pages(index)
-                                                         pageLabel.Text = "Page " & (index + 1) & " of " & pages.Count
-                                                     End Sub
-                tools.Items.Add(New ToolStripButton("Print...", Nothing, Sub(s, e) PrintPages(view)))
-                tools.Items.Add(New ToolStripSeparator)
-                tools.Items.Add(New ToolStripButton("<", Nothing, Sub(s, e) showPage(index - 1)))
-                tools.Items.Add(pageLabel)
-                tools.Items.Add(New ToolStripButton(">", Nothing, Sub(s, e) showPage(index + 1)))
-                tools.Items.Add(New ToolStripSeparator)
-                tools.Items.Add(New ToolStripButton("Close", Nothing, Sub(s, e) frm.Close()))
-                frm.Controls.Add(scroller)
-                frm.Controls.Add(tools)
-                showPage(0)
-                frm.ShowDialog(FindForm())
+            Using doc As New PrintDocument
+                AddHandler doc.BeginPrint, Sub(s, e) _printRow = 0
+                AddHandler doc.PrintPage, Sub(s, e)
+                                              DrawPage(view, e.Graphics, e.MarginBounds, _printRow)
+                                              e.HasMorePages = _printRow < view.RowCount
+                                          End Sub
+                Using dlg As New GridPreviewDialog(pages, doc)
+                    dlg.ShowDialog(FindForm())
+                End Using
             End Using
             For Each p In pages
                 p.Dispose()
             Next
-        End Sub
-
-        ''' <summary>Prints the rows on the default printer.</summary>
-        Private Sub PrintPages(ByVal view As GridView)
-            Try
-                Using doc As New PrintDocument
-                    AddHandler doc.BeginPrint, Sub(s, e) _printRow = 0
-                    AddHandler doc.PrintPage, Sub(s, e)
-                                                  DrawPage(view, e.Graphics, e.MarginBounds, _printRow)
-                                                  e.HasMorePages = _printRow < view.RowCount
-                                              End Sub
-                    doc.Print()
-                End Using
-            Catch ex As InvalidPrinterException
-                MessageBox.Show(ex.Message, "Print")
-            End Try
         End Sub
 
         ''' <summary>Draws the column captions and as many rows from row on as fit in area; row moves on.</summary>
@@ -832,6 +802,62 @@ Namespace DevExpress.XtraGrid
 
 #End Region
 
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraGrid
+
+    ''' <summary>
+    ''' The grid's print preview: a PrintPreviewDialog holding the grid's PrintDocument, which
+    ''' shows pages drawn beforehand instead of its own preview (Mono's needs an installed printer).
+    ''' </summary>
+    Friend Class GridPreviewDialog
+        Inherits PrintPreviewDialog
+
+        Private ReadOnly _pages As List(Of Bitmap)
+        Private ReadOnly _box As New PictureBox With {.SizeMode = PictureBoxSizeMode.AutoSize, .Location = New Point(10, 10)}
+        Private ReadOnly _pageLabel As New ToolStripLabel
+        Private _index As Integer
+
+        Friend Sub New(ByVal pages As List(Of Bitmap), ByVal doc As PrintDocument)
+            _pages = pages
+            Text = "Print Preview"
+            Size = New Size(920, 760)
+            For Each c As Control In Controls.Cast(Of Control).ToList
+                c.Visible = False
+            Next
+            Dim scroller As New System.Windows.Forms.Panel With {.Dock = DockStyle.Fill, .AutoScroll = True, .BackColor = SystemColors.AppWorkspace}
+            scroller.Controls.Add(_box)
+            Dim tools As New ToolStrip With {.Dock = DockStyle.Top}
+            tools.Items.Add(New ToolStripButton("Print...", Nothing, AddressOf PrintClick))
+            tools.Items.Add(New ToolStripSeparator)
+            tools.Items.Add(New ToolStripButton("<", Nothing, Sub(s, e) ShowPage(_index - 1)))
+            tools.Items.Add(_pageLabel)
+            tools.Items.Add(New ToolStripButton(">", Nothing, Sub(s, e) ShowPage(_index + 1)))
+            tools.Items.Add(New ToolStripSeparator)
+            tools.Items.Add(New ToolStripButton("Close", Nothing, Sub(s, e) Close()))
+            Controls.Add(scroller)
+            Controls.Add(tools)
+            scroller.BringToFront()
+            ShowPage(0)
+            Document = doc
+        End Sub
+
+        Private Sub ShowPage(ByVal i As Integer)
+            _index = Math.Max(0, Math.Min(i, _pages.Count - 1))
+            _box.Image = _pages(_index)
+            _pageLabel.Text = "Page " & (_index + 1) & " of " & _pages.Count
+        End Sub
+
+        ''' <summary>Prints the pages on the default printer.</summary>
+        Private Sub PrintClick(ByVal sender As Object, ByVal e As EventArgs)
+            Try
+                Document.Print()
+            Catch ex As InvalidPrinterException
+                MessageBox.Show(ex.Message, "Print")
+            End Try
+        End Sub
     End Class
 
 End Namespace

@@ -78,10 +78,6 @@ Namespace DevExpress.Utils
                 _y = value
             End Set
         End Property
-
-        Public Function ToPointF() As PointF
-            Return New PointF(_x, _y)
-        End Function
     End Structure
 
     ''' <summary>A keyboard shortcut of an editor button.</summary>
@@ -207,26 +203,15 @@ Namespace DevExpress.Utils
         Inherits AppearanceObject
     End Class
 
-    ''' <summary>Shows tool tips for the controls it is given to, through a WinForms ToolTip.</summary>
+    ''' <summary>The tool tip settings a grid is given; the grid shows its column tool tips itself.</summary>
     Public Class ToolTipController
         Inherits Component
-
-        Private ReadOnly _tip As New ToolTip
 
         Public Sub New()
         End Sub
 
         Public Sub New(ByVal container As IContainer)
             If container IsNot Nothing Then container.Add(Me)
-        End Sub
-
-        Friend Sub SetToolTip(ByVal ctl As Control, ByVal text As String)
-            _tip.SetToolTip(ctl, text)
-        End Sub
-
-        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-            If disposing Then _tip.Dispose()
-            MyBase.Dispose(disposing)
         End Sub
     End Class
 
