@@ -43,7 +43,7 @@ INSERT INTO Defaults (DefaultsID, Header1, Header2, Header3, Header4, Canadian, 
     End Sub
 
     Private Shared Function FindTop() As String
-        Dim d As String = AppDomain.CurrentDomain.BaseDirectory
+        Dim d As String = Path.GetDirectoryName(GetType(ConvertTests).Assembly.Location)
         While Not File.Exists(Path.Combine(d, "Tithe6.sln"))
             d = Path.GetDirectoryName(d.TrimEnd("/"c))
         End While
