@@ -746,6 +746,7 @@ Partial Class garvanexFormDefaults
         '
         'NondeductBackColorColorEdit
         '
+        Me.NondeductBackColorColorEdit.DataBindings.Add(New System.Windows.Forms.Binding("BackColor", Me.DefaultsBindingSource, "NondeductBackColor", True))
         Me.NondeductBackColorColorEdit.EditValue = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.NondeductBackColorColorEdit.Location = New System.Drawing.Point(155, 227)
         Me.NondeductBackColorColorEdit.Name = "NondeductBackColorColorEdit"
@@ -806,6 +807,7 @@ Partial Class garvanexFormDefaults
         '
         'PledgeBackColorColorEdit
         '
+        Me.PledgeBackColorColorEdit.DataBindings.Add(New System.Windows.Forms.Binding("BackColor", Me.DefaultsBindingSource, "PledgeBackColor", True))
         Me.PledgeBackColorColorEdit.EditValue = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.PledgeBackColorColorEdit.Location = New System.Drawing.Point(155, 252)
         Me.PledgeBackColorColorEdit.Name = "PledgeBackColorColorEdit"
@@ -818,6 +820,7 @@ Partial Class garvanexFormDefaults
         '
         'DonationBackColorColorEdit
         '
+        Me.DonationBackColorColorEdit.DataBindings.Add(New System.Windows.Forms.Binding("BackColor", Me.DefaultsBindingSource, "DonationBackColor", True))
         Me.DonationBackColorColorEdit.EditValue = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.DonationBackColorColorEdit.Location = New System.Drawing.Point(155, 203)
         Me.DonationBackColorColorEdit.Name = "DonationBackColorColorEdit"

@@ -204,7 +204,8 @@ Public Class garvanexFormDefaults
 
         ' ----------------------------------------------------------------------------
         Header1TextEdit.DataBindings.Clear()
-        ' Clear first, since Add throws when a property is already bound.
+        ' Clear first, since Add throws when a property is already bound. On the colour editors
+        ' this also drops the designer's BackColor binding to DefaultsBindingSource.
         Header1TextEdit.DataBindings.Add(New Binding("EditValue", DefaultsR, "Header1"))
 
         Header2TextEdit.DataBindings.Clear()
