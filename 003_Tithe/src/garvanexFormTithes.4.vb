@@ -544,4 +544,69 @@ Partial Public Class garvanexFormTithes
         Cursor.Current = Cursors.Default
     End Sub
 
+    Private Sub ButtonPhoneDirectory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPhoneDirectory.Click, ButtonAveryLabels.Click
+        Dim weFooDS As New DataSetQueryTitherOnlySQLite
+        Dim weFooTA As New DataSetQueryTitherOnlySQLiteTableAdapters.TitherTableAdapter
+
+        Cursor.Current = Cursors.WaitCursor
+
+        weFooDS.EnforceConstraints = False
+        weFooTA.ClearBeforeFill = True
+        ' The donors query takes no dates: every donor is listed, whatever the date range.
+        weFooTA.Fill(weFooDS.Tither)
+        If sender Is ButtonAveryLabels Then
+            ' The labels template does not filter, so donors marked DontPrintLabel are dropped here.
+            PreviewReport(weFooDS.Tither, "Name = 'Avery 5160 Labels'", "[DontPrintLabel] <> 'True'")
+        Else
+            PreviewReport(weFooDS.Tither, "Name = 'Phone Directory'", "")
+        End If
+        Cursor.Current = Cursors.Default
+    End Sub
+
+    Private Sub ButtonDepositSlip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDepositSlip.Click, ButtonDonorTotalsJanDec.Click
+        Dim weFooDS As New DataSetQueryDonationsSQLite
+        Dim weFooTA As New DataSetQueryDonationsSQLiteTableAdapters.TitherTableAdapter
+
+        Cursor.Current = Cursors.WaitCursor
+
+        weFooDS.EnforceConstraints = False
+        weFooTA.ClearBeforeFill = True
+        Me.DateEditEndDate.DateTime = SetTimeTo2359(Me.DateEditEndDate.DateTime)
+        If sender Is ButtonDonorTotalsJanDec Then
+            weFooTA.FillByTotalJanThroughDec(weFooDS.Tither, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
+            PreviewReport(weFooDS.Tither, "Name = 'Donor Totals Jan-Dec'", "")
+        Else
+            weFooTA.FillByDeposit(weFooDS.Tither, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
+            PreviewReport(weFooDS.Tither, "Name = 'Deposit Slip'", "")
+        End If
+        Cursor.Current = Cursors.Default
+    End Sub
+
+    Private Sub ButtonAccountNames_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAccountNames.Click
+        Dim weFooDS As New DataSetQueryActOnlySQLite
+        Dim weFooTA As New DataSetQueryActOnlySQLiteTableAdapters.AccountsTableAdapter
+
+        Cursor.Current = Cursors.WaitCursor
+
+        weFooDS.EnforceConstraints = False
+        weFooTA.ClearBeforeFill = True
+        Me.DateEditEndDate.DateTime = SetTimeTo2359(Me.DateEditEndDate.DateTime)
+        ' Only the accounts that hold gifts in the date range are listed.
+        weFooTA.FillByAccountsOnly(weFooDS.Accounts, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
+        PreviewReport(weFooDS.Accounts, "Name = 'Account Names'", "")
+        Cursor.Current = Cursors.Default
+    End Sub
+
+    Private Sub ButtonSetFirstSerNum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSetFirstSerNum.Click
+        Dim SerialNumber As Long = 0
+        Dim SerialNumberS As String = InputBox("Enter the first serial number:", "First Serial Number", 1)
+
+        If IsNumeric(SerialNumberS) Then
+            SerialNumber = CInt(SerialNumberS)
+        End If
+        ' As in Custom Reports: the entered number is the next one a receipt uses, so one less is
+        ' stored. Input that is not numeric stores -1.
+        garvanexFormMain.LastSerialNum = SerialNumber - 1
+    End Sub
+
 End Class

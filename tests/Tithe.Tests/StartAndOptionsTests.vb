@@ -25,7 +25,7 @@ Public Class StartAndOptionsTests
     ''' Closes Options by E&amp;xit and Save. The edited boxes first write what they hold to the
     ''' Defaults row, as they do when the focus leaves them for the button.
     ''' </summary>
-    Private Shared Sub ExitAndSave(opts As garvanexFormDefaults, ParamArray edited() As Control)
+    Friend Shared Sub ExitAndSave(opts As garvanexFormDefaults, ParamArray edited() As Control)
         For Each box In edited
             For Each b As Binding In box.DataBindings
                 b.WriteValue()
