@@ -8,4 +8,7 @@ export MONO_IOMAP=all
 case ${LANG:-C} in C|C.*|POSIX) export LANG=en_US.UTF-8 ;; esac
 mkdir -p "$SYSTEMDRIVE/Users/Public/Tithe6"
 exe="$here/src/bin/Debug/net48/BackupTithe.exe"
-if [ -n "${DISPLAY:-}" ]; then mono "$exe" "$@"; else xvfb-run -a mono "$exe" "$@"; fi
+# On a display of its own the program gets a window manager too (openbox), as on a desktop;
+# without one, Form.Activated never fires. It stops when the program ends.
+if [ -n "${DISPLAY:-}" ]; then mono "$exe" "$@"; else
+  xvfb-run -a sh -c 'openbox >/dev/null 2>&1 & mono "$0" "$@"; s=$?; kill $!; exit $s' "$exe" "$@"; fi

@@ -17,4 +17,7 @@ eval "$krb5env"
 trap '"$sqlexpress" stop' EXIT
 # --- end of SQL Server stand-in ---
 
-if [ -n "${DISPLAY:-}" ]; then mono "$exe" "$@"; else xvfb-run -a mono "$exe" "$@"; fi
+# On a display of its own the program gets a window manager too (openbox), as on a desktop;
+# without one, Form.Activated never fires. It stops when the program ends.
+if [ -n "${DISPLAY:-}" ]; then mono "$exe" "$@"; else
+  xvfb-run -a sh -c 'openbox >/dev/null 2>&1 & mono "$0" "$@"; s=$?; kill $!; exit $s' "$exe" "$@"; fi

@@ -18,19 +18,14 @@ for a in "$@"; do
 done
 exe="$here/src/bin/Debug/net48/Tithe.exe"
 
-# The xdg-open stand-in (stubs/XdgOpen) records each web or mailto: address the program opens,
-# in XDG_OPEN_LOG (default $HOME/xdg-open.log).
-bin=$(mktemp -d)
-trap 'rm -rf "$bin"' EXIT
-printf '#!/bin/sh\nexec mono "%s" "$@"\n' "$here/../stubs/XdgOpen/bin/Debug/net48/XdgOpen.exe" >"$bin/xdg-open"
-chmod +x "$bin/xdg-open"
-export PATH="$bin:$PATH"
-
 # --- SMTP server for the program's e-mail (003_Tithe/smtp.sh, issue 11) ---
 # Debian's aiosmtpd on 127.0.0.1:${SMTP_PORT:-2525} (the port in the seed Defaults row) keeps every
 # message the program sends in the Maildir $SYSTEMDRIVE/smtp/mail; it stops when the program ends.
 "$here/smtp.sh" start "$SYSTEMDRIVE/smtp"
-trap '"$here/smtp.sh" stop "$SYSTEMDRIVE/smtp"; rm -rf "$bin"' EXIT
+trap '"$here/smtp.sh" stop "$SYSTEMDRIVE/smtp"' EXIT
 # --- end of SMTP server ---
 
-if [ -n "${DISPLAY:-}" ]; then mono "$exe" "$@"; else xvfb-run -a mono "$exe" "$@"; fi
+# On a display of its own the program gets a window manager too (openbox), as on a desktop;
+# without one, Form.Activated never fires. It stops when the program ends.
+if [ -n "${DISPLAY:-}" ]; then mono "$exe" "$@"; else
+  xvfb-run -a sh -c 'openbox >/dev/null 2>&1 & mono "$0" "$@"; s=$?; kill $!; exit $s' "$exe" "$@"; fi

@@ -125,13 +125,6 @@ Namespace DevExpress.XtraReports.UserDesigner
             RaiseEvent DesignerHostLoaded(Me, New DesignerLoadedEventArgs(host))
         End Sub
 
-        ''' <summary>The toolbox items added through the designer host (what the window lists).</summary>
-        Friend ReadOnly Property ToolboxItems As List(Of ToolboxItem)
-            Get
-                Return _toolbox.Items
-            End Get
-        End Property
-
         Private Sub ShowLayout()
             Using ms As New MemoryStream()
                 _Report.SaveLayout(ms)

@@ -952,14 +952,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Get
         End Property
 
-        ''' <summary>The number of data rows that pass the filter.</summary>
-        Friend ReadOnly Property DataRowCount As Integer
-            Get
-                EnsureData()
-                Return _dataIndices.Count
-            End Get
-        End Property
-
         Public Function GetVisibleRowHandle(ByVal visibleIndex As Integer) As Integer
             EnsureData()
             If visibleIndex < 0 Then Return InvalidRowHandle
