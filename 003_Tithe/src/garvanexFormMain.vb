@@ -77,6 +77,8 @@ Public Class garvanexFormMain
     End Sub
 
     Private Sub UtilityToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UtilityToolStripMenuItem.Click
+        ' Utility's CSV import finds donors and accounts in the lists that the Tithes window loads.
+        TithesToolStripMenuItem_Click(sender, e)
         Dim frmUtility As System.Windows.Forms.Form
         frmUtility = My.Forms.garvanexFormUtility
         frmUtility.Show()

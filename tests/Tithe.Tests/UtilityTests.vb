@@ -1,7 +1,7 @@
 Imports Tithe
 
 ''' <summary>
-''' Issue 12 jobs: the Utility window, opened from the Tithes window's Utility button, imports a
+''' Issue 12 jobs: the Utility window, opened from the Tithes window's Utility button (or File, Utility), imports a
 ''' CSV file or a Tithe 4 export, deletes gifts or all data, and replaces a gift date.
 ''' </summary>
 Public Class UtilityTests
@@ -16,17 +16,21 @@ Public Class UtilityTests
     ''' <summary>
     ''' Starts the program with one donor (envelope 101, "Smith, John") who gave 10 on 2024-03-01
     ''' and 20 on 2024-03-15 to account 100 "General Fund", then opens Utility from the Tithes
-    ''' window.
+    ''' window, or from the main window's File menu.
     ''' </summary>
-    Private Function OpenUtility() As garvanexFormUtility
+    Private Function OpenUtility(Optional fromFileMenu As Boolean = False) As garvanexFormUtility
         Dim main = tithe.Start()
         Call New DataSetAccountsSQLiteTableAdapters.AccountsTableAdapter().InsertQuery("100", "General Fund", "Deductible", "")
         Dim id = CLng(New DataSetTitherSQLiteTableAdapters.TitherTableAdapter().InsertQuery(101, "Smith, John", "", "1 Elm St", "Salem", "OR", "97301", "", "", "", "Home Phone", "Work Phone", "", "", "Regular", False, False, False, True, False, False, False, "", Today))
         Dim gifts As New DataSetTithesSQLiteTableAdapters.TithesTableAdapter
         gifts.InsertQuery(id, 10D, 0D, 0D, "100", #3/1/2024#, "", "")
         gifts.InsertQuery(id, 20D, 0D, 0D, "100", #3/15/2024#, "", "")
-        main.TithesToolStripMenuItem.PerformClick()
-        tithe.Forms.garvanexFormTithes.ButtonUtility.PerformClick()
+        If fromFileMenu Then
+            main.UtilityToolStripMenuItem.PerformClick()
+        Else
+            main.TithesToolStripMenuItem.PerformClick()
+            tithe.Forms.garvanexFormTithes.ButtonUtility.PerformClick()
+        End If
         Return tithe.Forms.garvanexFormUtility
     End Function
 
@@ -58,7 +62,7 @@ Public Class UtilityTests
 
     <Fact>
     Public Sub ImportCsvFile()
-        Dim util = OpenUtility()
+        Dim util = OpenUtility(fromFileMenu:=True)
         Dim csv = WriteFile("gifts.csv",
             "ENVELOPE,ACCOUNTNAME,AMOUNT,THEDATE,FIRSTNAME,LASTNAME,EMAIL,NOTES",
             "101,General Fund,$25.00,2024-04-07,John,Smith,,april",
@@ -71,6 +75,7 @@ Public Class UtilityTests
         Using dlg As New DialogAnswerer("OK", "file:" & csv)
             util.ButtonImportCSV.PerformClick()
         End Using
+        Assert.Contains("Envelope: 101 was found & name matched: Smith found within Smith, John.  Account: 100 General Fund", util.TextBoxCSV.Text)
         Assert.Contains("Envelope:202 Not Found   Last: Jones Adding New Name", util.TextBoxCSV.Text)
         Assert.Equal(1, Donors().Count)
         Assert.Equal(before, GiftLines())
