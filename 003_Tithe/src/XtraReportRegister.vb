@@ -137,7 +137,7 @@ Public Class XtraReportRegister
         Me.XrLabel5.Name = "XrLabel5"
         Me.XrLabel5.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
         Me.XrLabel5.SizeF = New System.Drawing.SizeF(363.875!, 19.0!)
-        Me.XrLabel5.Text = "[RegisterName] [RegisterCity] [RegisterZip]"
+        Me.XrLabel5.Text = "[RegisterCity] [RegisterState] [RegisterZip]"
         '
         'XrLabel4
         '

@@ -147,6 +147,7 @@ Public Class StartAndOptionsTests
         End Using
         Dim page = DevExpress.XtraReports.UI.XtraReport.LastPreviewed.PageTexts.First()
         Assert.Contains("grace chapel", page)
+        Assert.Contains("springfield ST 12345", page)
         Assert.Contains("ann@example.org", page)
     End Sub
 
