@@ -71,7 +71,6 @@ Partial Class garvanexFormMergeNames
         '
         'ListBox1
         '
-        Me.ListBox1.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", Me.DataSetTitherSQLite, "Tither.LabelName", True))
         Me.ListBox1.DataSource = Me.TitherBindingSource
         Me.ListBox1.DisplayMember = "LabelName"
         Me.ListBox1.FormattingEnabled = True

@@ -216,22 +216,36 @@ Public Class TithesWindowTests
         Dim t = OpenTithes(tithe)
         AddAccount("100", "Deductible")
         Dim keep = AddName(t, "Smith, John")
-        Dim gone = AddName(t, "Smith, J")
+        Dim gone = AddName(t, "Smyth, J")
         t.TithesTableAdapterSQLite.InsertQuery(gone, 50D, 0D, 0D, "100", Today, "", "")
         Pick(t, keep)
-        Dim pickName As Func(Of Long, Action(Of Form)) =
-            Function(id) Sub(f)
-                             Dim m = CType(f, garvanexFormMergeNames)
-                             m.ListBox1.SelectedIndex = m.TitherBindingSource.Find("TitherID", id)
-                             m.ButtonMerge.PerformClick()
-                             If m.Visible Then m.ButtonExit.PerformClick()
-                         End Sub
-        Using dlg As New DialogAnswerer(pickName(keep), "OK")
+        ' The same name picked with the mouse is refused; then the other one is picked with the
+        ' keyboard (Home, then Down to it) in the same window, and merged. A click on a control or
+        ' a key in the list moves the focus there, as a person's does.
+        Dim merge As Action(Of Form) =
+            Sub(f)
+                Dim m = CType(f, garvanexFormMergeNames)
+                Dim key = Sub(k As Keys) GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic) _
+                              .Invoke(m.ListBox1, {Message.Create(m.ListBox1.Handle, &H100, New IntPtr(k), IntPtr.Zero)})    ' WM_KEYDOWN
+                Dim clickMerge = Sub()
+                                     m.ActiveControl = m.ButtonMerge
+                                     m.ButtonMerge.PerformClick()
+                                 End Sub
+                m.ActiveControl = m.ListBox1
+                m.ListBox1.SelectedIndex = m.TitherBindingSource.Find("TitherID", keep)
+                clickMerge()
+                m.ActiveControl = m.ListBox1
+                key(Keys.Home)
+                For i = 1 To m.TitherBindingSource.Find("TitherID", gone)
+                    key(Keys.Down)
+                Next
+                clickMerge()
+                If m.Visible Then m.ButtonExit.PerformClick()
+            End Sub
+        Using dlg As New DialogAnswerer(merge, "OK", "Yes", "Yes")
             t.ButtonMergeNames.PerformClick()
             Assert.Equal("You can't merge the same name.", dlg.Texts(1))
-        End Using
-        Using New DialogAnswerer(pickName(gone), "Yes", "Yes")
-            t.ButtonMergeNames.PerformClick()
+            Assert.StartsWith("Move the donations of Smyth, J" & vbCrLf, dlg.Texts(2))
         End Using
         Assert.Equal("Smith, John", Names().Single().LabelName)
         Assert.Equal(1, Gifts(keep).Count)
