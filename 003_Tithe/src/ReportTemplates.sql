@@ -1834,7 +1834,7 @@ INSERT INTO Reports (Name, Type, Category, AllowEdit, Layout, ReportStream, Grid
 </XtraReportLayout>', 'GridViewTitherOnly', 0, 0, 0, 1);
 INSERT INTO Reports (Name, Type, Category, AllowEdit, Layout, ReportStream, GridView, OptPledge, OptCanadian, OptActTypes, OptInclude) VALUES ('Deposit Slip', 'Tithes', '', 0, '', '<?xml version="1.0" encoding="utf-8"?>
 <XtraReportLayout Format="XtraReports stand-in layout 1">
-  <Report Margins="100,100,50,50" ScriptLanguage="CSharp" Version="11.1" DataMember="MyData" FilterString="">
+  <Report Margins="100,100,50,50" ScriptLanguage="CSharp" Version="11.1" DataMember="MyData" FilterString="([NonDeductAmtTot] &gt; ''0.0'' or [TitheAmtTot] &gt; ''0.0'')">
     <Band Type="PageHeaderBand" Name="PageHeader" HeightF="154">
       <Control Type="Tithe.garvanexFormReports+Header1" Name="Header11" LocationFloat="0,0" SizeF="650,25" Text="Header1" Font="DejaVu Serif,14,Bold" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
       <Control Type="Tithe.garvanexFormReports+Header2" Name="Header21" LocationFloat="0,25" SizeF="650,18" Text="Header2" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
@@ -2039,6 +2039,130 @@ INSERT INTO Reports (Name, Type, Category, AllowEdit, Layout, ReportStream, Grid
       </Control>
       <Control Type="XRLabel" Name="XrLabel40" LocationFloat="607,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="Dec" FormatString="" />
+        <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
+      </Control>
+    </Band>
+    <Band Type="PageFooterBand" Name="PageFooter" HeightF="30">
+      <Control Type="XRPageInfo" Name="XrPageInfo1" LocationFloat="0,5" SizeF="200,20" TextAlignment="TopLeft" Padding="2,2,0,0,100" PageInfo="DateTime" Format="{0:M/d/yyyy}" />
+      <Control Type="XRPageInfo" Name="XrPageInfo2" LocationFloat="450,5" SizeF="200,20" TextAlignment="TopRight" Padding="2,2,0,0,100" PageInfo="NumberOfTotal" Format="Page {0} of {1}" />
+    </Band>
+    <Band Type="TopMarginBand" Name="TopMargin" HeightF="50" />
+    <Band Type="BottomMarginBand" Name="BottomMargin" HeightF="50" />
+  </Report>
+</XtraReportLayout>', 'GridViewTotalsByMonth', 0, 0, 0, 1);
+INSERT INTO Reports (Name, Type, Category, AllowEdit, Layout, ReportStream, GridView, OptPledge, OptCanadian, OptActTypes, OptInclude) VALUES ('Donor Totals Jan-Dec Pledges', 'Tithes', '', 0, '', '<?xml version="1.0" encoding="utf-8"?>
+<XtraReportLayout Format="XtraReports stand-in layout 1">
+  <Report Margins="100,100,50,50" ScriptLanguage="CSharp" Version="11.1" DataMember="MyData" FilterString="">
+    <Band Type="PageHeaderBand" Name="PageHeader" HeightF="154">
+      <Control Type="Tithe.garvanexFormReports+Header1" Name="Header11" LocationFloat="0,0" SizeF="650,25" Text="Header1" Font="DejaVu Serif,14,Bold" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
+      <Control Type="Tithe.garvanexFormReports+Header2" Name="Header21" LocationFloat="0,25" SizeF="650,18" Text="Header2" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
+      <Control Type="Tithe.garvanexFormReports+Header3" Name="Header31" LocationFloat="0,43" SizeF="650,18" Text="Header3" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
+      <Control Type="Tithe.garvanexFormReports+Header4" Name="Header41" LocationFloat="0,61" SizeF="650,18" Text="Header4" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel1" LocationFloat="0,84" SizeF="650,23" Text="Donor Totals Jan-Dec Pledges" Font="DejaVu Serif,12,Bold" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
+      <Control Type="Tithe.garvanexFormReports+DateRange" Name="DateRange1" LocationFloat="0,107" SizeF="650,20" Text="DateRange" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel2" LocationFloat="0,132" SizeF="134,20" Text="Name" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopLeft" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel3" LocationFloat="134,132" SizeF="43,20" Text="Jan" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel4" LocationFloat="177,132" SizeF="43,20" Text="Feb" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel5" LocationFloat="220,132" SizeF="43,20" Text="Mar" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel6" LocationFloat="263,132" SizeF="43,20" Text="Apr" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel7" LocationFloat="306,132" SizeF="43,20" Text="May" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel8" LocationFloat="349,132" SizeF="43,20" Text="Jun" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel9" LocationFloat="392,132" SizeF="43,20" Text="Jul" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel10" LocationFloat="435,132" SizeF="43,20" Text="Aug" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel11" LocationFloat="478,132" SizeF="43,20" Text="Sep" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel12" LocationFloat="521,132" SizeF="43,20" Text="Oct" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel13" LocationFloat="564,132" SizeF="43,20" Text="Nov" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel14" LocationFloat="607,132" SizeF="43,20" Text="Dec" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+    </Band>
+    <Band Type="DetailBand" Name="Detail" HeightF="16">
+      <Control Type="XRLabel" Name="XrLabel15" LocationFloat="0,0" SizeF="134,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopLeft" Padding="2,2,0,0,100">
+        <Binding PropertyName="Text" DataMember="LabelName" FormatString="" />
+      </Control>
+      <Control Type="XRLabel" Name="XrLabel16" LocationFloat="134,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+        <Binding PropertyName="Text" DataMember="JanPlg" FormatString="{0:#,##0.00}" />
+      </Control>
+      <Control Type="XRLabel" Name="XrLabel17" LocationFloat="177,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+        <Binding PropertyName="Text" DataMember="FebPlg" FormatString="{0:#,##0.00}" />
+      </Control>
+      <Control Type="XRLabel" Name="XrLabel18" LocationFloat="220,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+        <Binding PropertyName="Text" DataMember="MarPlg" FormatString="{0:#,##0.00}" />
+      </Control>
+      <Control Type="XRLabel" Name="XrLabel19" LocationFloat="263,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+        <Binding PropertyName="Text" DataMember="AprPlg" FormatString="{0:#,##0.00}" />
+      </Control>
+      <Control Type="XRLabel" Name="XrLabel20" LocationFloat="306,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+        <Binding PropertyName="Text" DataMember="MayPlg" FormatString="{0:#,##0.00}" />
+      </Control>
+      <Control Type="XRLabel" Name="XrLabel21" LocationFloat="349,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+        <Binding PropertyName="Text" DataMember="JunPlg" FormatString="{0:#,##0.00}" />
+      </Control>
+      <Control Type="XRLabel" Name="XrLabel22" LocationFloat="392,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+        <Binding PropertyName="Text" DataMember="JulPlg" FormatString="{0:#,##0.00}" />
+      </Control>
+      <Control Type="XRLabel" Name="XrLabel23" LocationFloat="435,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+        <Binding PropertyName="Text" DataMember="AugPlg" FormatString="{0:#,##0.00}" />
+      </Control>
+      <Control Type="XRLabel" Name="XrLabel24" LocationFloat="478,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+        <Binding PropertyName="Text" DataMember="SepPlg" FormatString="{0:#,##0.00}" />
+      </Control>
+      <Control Type="XRLabel" Name="XrLabel25" LocationFloat="521,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+        <Binding PropertyName="Text" DataMember="OctPlg" FormatString="{0:#,##0.00}" />
+      </Control>
+      <Control Type="XRLabel" Name="XrLabel26" LocationFloat="564,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+        <Binding PropertyName="Text" DataMember="NovPlg" FormatString="{0:#,##0.00}" />
+      </Control>
+      <Control Type="XRLabel" Name="XrLabel27" LocationFloat="607,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+        <Binding PropertyName="Text" DataMember="DecPlg" FormatString="{0:#,##0.00}" />
+      </Control>
+    </Band>
+    <Band Type="ReportFooterBand" Name="ReportFooter" HeightF="26">
+      <Control Type="XRLabel" Name="XrLabel28" LocationFloat="0,6" SizeF="134,16" Text="Total" Font="DejaVu Serif,7,Bold" TextAlignment="TopLeft" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel29" LocationFloat="134,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+        <Binding PropertyName="Text" DataMember="JanPlg" FormatString="" />
+        <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
+      </Control>
+      <Control Type="XRLabel" Name="XrLabel30" LocationFloat="177,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+        <Binding PropertyName="Text" DataMember="FebPlg" FormatString="" />
+        <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
+      </Control>
+      <Control Type="XRLabel" Name="XrLabel31" LocationFloat="220,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+        <Binding PropertyName="Text" DataMember="MarPlg" FormatString="" />
+        <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
+      </Control>
+      <Control Type="XRLabel" Name="XrLabel32" LocationFloat="263,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+        <Binding PropertyName="Text" DataMember="AprPlg" FormatString="" />
+        <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
+      </Control>
+      <Control Type="XRLabel" Name="XrLabel33" LocationFloat="306,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+        <Binding PropertyName="Text" DataMember="MayPlg" FormatString="" />
+        <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
+      </Control>
+      <Control Type="XRLabel" Name="XrLabel34" LocationFloat="349,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+        <Binding PropertyName="Text" DataMember="JunPlg" FormatString="" />
+        <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
+      </Control>
+      <Control Type="XRLabel" Name="XrLabel35" LocationFloat="392,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+        <Binding PropertyName="Text" DataMember="JulPlg" FormatString="" />
+        <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
+      </Control>
+      <Control Type="XRLabel" Name="XrLabel36" LocationFloat="435,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+        <Binding PropertyName="Text" DataMember="AugPlg" FormatString="" />
+        <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
+      </Control>
+      <Control Type="XRLabel" Name="XrLabel37" LocationFloat="478,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+        <Binding PropertyName="Text" DataMember="SepPlg" FormatString="" />
+        <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
+      </Control>
+      <Control Type="XRLabel" Name="XrLabel38" LocationFloat="521,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+        <Binding PropertyName="Text" DataMember="OctPlg" FormatString="" />
+        <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
+      </Control>
+      <Control Type="XRLabel" Name="XrLabel39" LocationFloat="564,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+        <Binding PropertyName="Text" DataMember="NovPlg" FormatString="" />
+        <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
+      </Control>
+      <Control Type="XRLabel" Name="XrLabel40" LocationFloat="607,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+        <Binding PropertyName="Text" DataMember="DecPlg" FormatString="" />
         <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
       </Control>
     </Band>

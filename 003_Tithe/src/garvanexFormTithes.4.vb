@@ -574,10 +574,12 @@ Partial Public Class garvanexFormTithes
         Me.DateEditEndDate.DateTime = SetTimeTo2359(Me.DateEditEndDate.DateTime)
         If sender Is ButtonDonorTotalsJanDec Then
             weFooTA.FillByTotalJanThroughDec(weFooDS.Tither, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
-            PreviewReport(weFooDS.Tither, "Name = 'Donor Totals Jan-Dec'", "")
+            ' The Donations / Pledges choice beside the button picks the months' gifts or pledges.
+            PreviewReport(weFooDS.Tither, IIf(RadioButtonPledges.Checked, "Name = 'Donor Totals Jan-Dec Pledges'", "Name = 'Donor Totals Jan-Dec'"), "")
         Else
             weFooTA.FillByDeposit(weFooDS.Tither, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
-            PreviewReport(weFooDS.Tither, "Name = 'Deposit Slip'", "")
+            ' Only money received goes on the slip: pledge-only rows are left out, as the template does.
+            PreviewReport(weFooDS.Tither, "Name = 'Deposit Slip'", "([NonDeductAmtTot] > '0.0' or [TitheAmtTot] > '0.0')")
         End If
         Cursor.Current = Cursors.Default
     End Sub

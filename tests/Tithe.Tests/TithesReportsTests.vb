@@ -152,13 +152,22 @@ Public Class TithesReportsTests
     Public Sub TreasurerButtonsPreviewTheirReports()
         OpenWithGifts()
         Assert.Contains(Lines("Cole, Cy", "555-0101", "555-0102"), Preview(t.ButtonPhoneDirectory))
-        Assert.Contains(Lines("Total", "$120.00", "$375.00"), Preview(t.ButtonDepositSlip))
+        ' Baker's pledge of today is no money received: four items, on the slip of Custom Reports too.
+        Dim slip = Lines("Total", "$120.00", "$375.00", "Number of items:", "4")
+        Assert.Contains(slip, Preview(t.ButtonDepositSlip))
         Assert.Contains(Lines("300", "Account 300", "Quid Pro Quo"), Preview(t.ButtonAccountNames))
-        Dim months = Enumerable.Range(1, 12).Select(Function(m) If(m = Today.Month, "320.00", "0.00"))
-        Assert.Contains(Lines({"Able, Ann"}.Concat(months).ToArray()), Preview(t.ButtonDonorTotalsJanDec))
+        Dim months = Function(amount As String) Enumerable.Range(1, 12).Select(Function(m) If(m = Today.Month, amount, "0.00"))
+        Assert.Contains(Lines({"Able, Ann"}.Concat(months("320.00")).ToArray()), Preview(t.ButtonDonorTotalsJanDec))
+        t.RadioButtonPledges.Checked = True
+        Assert.Contains(Lines({"Baker, Bob"}.Concat(months("500.00")).ToArray()), Preview(t.ButtonDonorTotalsJanDec))
         Dim labels = Preview(t.ButtonAveryLabels)
         Assert.Contains(Lines("Ann Able", "10 Elm St", "Springfield ST 12345", "USA", "Bob Baker"), labels)
         Assert.DoesNotContain("Cole", labels)
+
+        t.ButtonReports.PerformClick()
+        Dim reports = tithe.Forms.garvanexFormReports
+        reports.ReportsBindingSource.Position = reports.ReportsBindingSource.Find("Name", "Deposit Slip")
+        Assert.Contains(slip, Preview(reports.SimpleButtonPreviewReport))
     End Sub
 
     <Fact>
