@@ -2184,4 +2184,216 @@ INSERT INTO Reports (Name, Type, Category, AllowEdit, Layout, ReportStream, Grid
     <Band Type="BottomMarginBand" Name="BottomMargin" HeightF="50" />
   </Report>
 </XtraReportLayout>', 'GridViewLabels', 0, 0, 0, 1);
+-- The plain layout of each original template's grid view (no filter, the columns as designed),
+-- restored whenever an original is picked in Custom Reports.
+UPDATE Reports SET Layout = '<GridViewLayout View="GridViewActDetail">
+  <Column Name="GridColumn1" FieldName="Envelope" VisibleIndex="0" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn2" FieldName="LabelName" VisibleIndex="1" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn3" FieldName="MiscInfo" VisibleIndex="2" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn4" FieldName="Address" VisibleIndex="3" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn5" FieldName="City" VisibleIndex="4" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn8" FieldName="State" VisibleIndex="5" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn9" FieldName="Zip" VisibleIndex="6" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn12" FieldName="Country" VisibleIndex="7" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn13" FieldName="Phone1" VisibleIndex="8" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn14" FieldName="Phone2" VisibleIndex="9" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn15" FieldName="Phone1Name" VisibleIndex="10" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn16" FieldName="Phone2Name" VisibleIndex="11" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn17" FieldName="Salutation" VisibleIndex="12" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn18" FieldName="Email" VisibleIndex="13" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn19" FieldName="GiverType" VisibleIndex="14" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn20" FieldName="SendReportsViaEMail" VisibleIndex="15" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn21" FieldName="DontPrintLabel" VisibleIndex="16" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn22" FieldName="DontPrintDonationRpt" VisibleIndex="17" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn23" FieldName="MailList1" VisibleIndex="18" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn24" FieldName="MailList2" VisibleIndex="19" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn25" FieldName="MailList3" VisibleIndex="20" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn26" FieldName="MailList4" VisibleIndex="21" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colTitherNote3" FieldName="TitherNote" VisibleIndex="22" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colAppendDt3" FieldName="AppendDt" VisibleIndex="23" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn28" FieldName="TitheAmt" VisibleIndex="24" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="NonDeductAmt9" FieldName="NonDeductAmt" VisibleIndex="25" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="CashAmt" FieldName="CashAmt" VisibleIndex="26" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn29" FieldName="PledgeAmt" VisibleIndex="27" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colTitherID3" FieldName="TitherID" VisibleIndex="-1" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn35" FieldName="TheDate" VisibleIndex="28" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn36" FieldName="CheckNum" VisibleIndex="29" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colTithesNote1" FieldName="TithesNote" VisibleIndex="30" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn38" FieldName="AccountName" VisibleIndex="31" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn39" FieldName="AccountType" VisibleIndex="32" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn40" FieldName="AccountNote" VisibleIndex="33" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn59" FieldName="AccountNum" VisibleIndex="34" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Filter />
+</GridViewLayout>' WHERE GridView = 'GridViewActDetail' AND AllowEdit = 0;
+UPDATE Reports SET Layout = '<GridViewLayout View="GridViewActOnly">
+  <Column Name="colAccountID1" FieldName="AccountID" VisibleIndex="-1" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn6" FieldName="AccountNum" VisibleIndex="0" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn7" FieldName="AccountName" VisibleIndex="1" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn10" FieldName="AccountType" VisibleIndex="2" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn11" FieldName="AccountNote" VisibleIndex="3" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Filter />
+</GridViewLayout>' WHERE GridView = 'GridViewActOnly' AND AllowEdit = 0;
+UPDATE Reports SET Layout = '<GridViewLayout View="GridViewActSum">
+  <Column Name="colAccountID" FieldName="AccountID" VisibleIndex="-1" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colAccountNum1" FieldName="AccountNum" VisibleIndex="0" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colAccountName1" FieldName="AccountName" VisibleIndex="1" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colAccountType1" FieldName="AccountType" VisibleIndex="2" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colAccountNote1" FieldName="AccountNote" VisibleIndex="3" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colTitheAmtTot" FieldName="TitheAmtTot" VisibleIndex="4" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colPledgeAmtTot" FieldName="PledgeAmtTot" VisibleIndex="5" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colNonDeductAmtTot" FieldName="NonDeductAmtTot" VisibleIndex="6" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colPledgeTitheBal" FieldName="PledgeTitheBal" VisibleIndex="7" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn108" FieldName="TitheAmtCnt" VisibleIndex="8" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colNonDeductAmtCnt" FieldName="NonDeductAmtCnt" VisibleIndex="9" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn143" FieldName="PledgeAmtCnt" VisibleIndex="10" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Filter />
+</GridViewLayout>' WHERE GridView = 'GridViewActSum' AND AllowEdit = 0;
+UPDATE Reports SET Layout = '<GridViewLayout View="GridViewDeposit">
+  <Column Name="CashAmtTot" FieldName="CashAmtTot" VisibleIndex="0" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="CheckAmtTot" FieldName="CheckAmtTot" VisibleIndex="1" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="TitheAmtTot" FieldName="TitheAmtTot" VisibleIndex="2" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="NonDeductAmtTot3" FieldName="NonDeductAmtTot" VisibleIndex="3" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colTitherID5" FieldName="TitherID" VisibleIndex="-1" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colEnvelope4" FieldName="Envelope" VisibleIndex="4" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colLabelName3" FieldName="LabelName" VisibleIndex="5" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colAddress3" FieldName="Address" VisibleIndex="6" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colCity3" FieldName="City" VisibleIndex="7" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colState3" FieldName="State" VisibleIndex="8" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colMiscInfo3" FieldName="MiscInfo" VisibleIndex="9" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colZip3" FieldName="Zip" VisibleIndex="10" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colCountry3" FieldName="Country" VisibleIndex="11" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn141" FieldName="GiverType" VisibleIndex="12" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colCheckNum1" FieldName="CheckNum" VisibleIndex="13" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colTithesNote2" FieldName="TithesNote" VisibleIndex="14" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colTheDate1" FieldName="TheDate" VisibleIndex="15" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Filter />
+</GridViewLayout>' WHERE GridView = 'GridViewDeposit' AND AllowEdit = 0;
+UPDATE Reports SET Layout = '<GridViewLayout View="GridViewDonations">
+  <Column Name="colEnvelope" FieldName="Envelope" VisibleIndex="0" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colLabelName" FieldName="LabelName" VisibleIndex="1" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colMiscInfo" FieldName="MiscInfo" VisibleIndex="2" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colAddress" FieldName="Address" VisibleIndex="3" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colCity" FieldName="City" VisibleIndex="4" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colState" FieldName="State" VisibleIndex="5" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colZip" FieldName="Zip" VisibleIndex="6" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colCountry" FieldName="Country" VisibleIndex="7" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colPhone1" FieldName="Phone1" VisibleIndex="8" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colPhone2" FieldName="Phone2" VisibleIndex="9" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colPhone1Name" FieldName="Phone1Name" VisibleIndex="10" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colPhone2Name" FieldName="Phone2Name" VisibleIndex="11" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colSalutation" FieldName="Salutation" VisibleIndex="12" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colEmail" FieldName="Email" VisibleIndex="13" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colGiverType" FieldName="GiverType" VisibleIndex="14" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colSendReportsViaEMail" FieldName="SendReportsViaEMail" VisibleIndex="15" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colDontPrintLabel" FieldName="DontPrintLabel" VisibleIndex="16" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colDontPrintDonationRpt" FieldName="DontPrintDonationRpt" VisibleIndex="17" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colMailList1" FieldName="MailList1" VisibleIndex="18" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colMailList2" FieldName="MailList2" VisibleIndex="19" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colMailList3" FieldName="MailList3" VisibleIndex="20" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colMailList4" FieldName="MailList4" VisibleIndex="21" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colTitherNote" FieldName="TitherNote" VisibleIndex="22" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colAppendDt" FieldName="AppendDt" VisibleIndex="23" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colTitheAmt" FieldName="TitheAmt" VisibleIndex="24" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colPledgeAmt" FieldName="PledgeAmt" VisibleIndex="25" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colNonDeductAmt" FieldName="NonDeductAmt" VisibleIndex="26" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colTitherID" FieldName="TitherID" VisibleIndex="-1" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colTheDate" FieldName="TheDate" VisibleIndex="27" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colCheckNum" FieldName="CheckNum" VisibleIndex="28" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colTithesNote" FieldName="TithesNote" VisibleIndex="29" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colAccountName" FieldName="AccountName" VisibleIndex="30" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colAccountType" FieldName="AccountType" VisibleIndex="31" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colAccountNote" FieldName="AccountNote" VisibleIndex="32" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colAccountNum" FieldName="AccountNum" VisibleIndex="33" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Filter />
+</GridViewLayout>' WHERE GridView = 'GridViewDonations' AND AllowEdit = 0;
+UPDATE Reports SET Layout = '<GridViewLayout View="GridViewLabels">
+  <Column Name="colTitherID2" FieldName="TitherID" VisibleIndex="-1" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colEnvelope2" FieldName="Envelope" VisibleIndex="0" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colLabelName2" FieldName="LabelName" VisibleIndex="1" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colMiscInfo2" FieldName="MiscInfo" VisibleIndex="2" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colAddress2" FieldName="Address" VisibleIndex="3" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colCity2" FieldName="City" VisibleIndex="4" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colState2" FieldName="State" VisibleIndex="5" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colZip2" FieldName="Zip" VisibleIndex="6" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colCountry2" FieldName="Country" VisibleIndex="7" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colPhone12" FieldName="Phone1" VisibleIndex="8" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colPhone22" FieldName="Phone2" VisibleIndex="9" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colPhone1Name2" FieldName="Phone1Name" VisibleIndex="10" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colPhone2Name2" FieldName="Phone2Name" VisibleIndex="11" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colSalutation2" FieldName="Salutation" VisibleIndex="12" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colEmail2" FieldName="Email" VisibleIndex="13" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colGiverType2" FieldName="GiverType" VisibleIndex="14" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colSendReportsViaEMail2" FieldName="SendReportsViaEMail" VisibleIndex="15" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colDontPrintLabel2" FieldName="DontPrintLabel" VisibleIndex="16" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colDontPrintDonationRpt2" FieldName="DontPrintDonationRpt" VisibleIndex="17" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colMailList12" FieldName="MailList1" VisibleIndex="18" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colMailList22" FieldName="MailList2" VisibleIndex="19" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colMailList32" FieldName="MailList3" VisibleIndex="20" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colMailList42" FieldName="MailList4" VisibleIndex="21" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colTitherNote2" FieldName="TitherNote" VisibleIndex="22" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colAppendDt2" FieldName="AppendDt" VisibleIndex="23" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Filter />
+</GridViewLayout>' WHERE GridView = 'GridViewLabels' AND AllowEdit = 0;
+UPDATE Reports SET Layout = '<GridViewLayout View="GridViewTitherOnly">
+  <Column Name="colTitherID1" FieldName="TitherID" VisibleIndex="-1" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colEnvelope3" FieldName="Envelope" VisibleIndex="0" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn30" FieldName="LabelName" VisibleIndex="1" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn31" FieldName="MiscInfo" VisibleIndex="2" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn32" FieldName="Address" VisibleIndex="3" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn33" FieldName="City" VisibleIndex="4" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn34" FieldName="State" VisibleIndex="5" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn41" FieldName="Zip" VisibleIndex="6" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn42" FieldName="Country" VisibleIndex="7" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn43" FieldName="Phone1" VisibleIndex="8" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn44" FieldName="Phone2" VisibleIndex="9" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn45" FieldName="Phone1Name" VisibleIndex="10" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn46" FieldName="Phone2Name" VisibleIndex="11" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn47" FieldName="Salutation" VisibleIndex="12" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn48" FieldName="Email" VisibleIndex="13" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn49" FieldName="GiverType" VisibleIndex="14" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn50" FieldName="SendReportsViaEMail" VisibleIndex="15" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn51" FieldName="DontPrintLabel" VisibleIndex="16" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn52" FieldName="DontPrintDonationRpt" VisibleIndex="17" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn53" FieldName="MailList1" VisibleIndex="18" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn54" FieldName="MailList2" VisibleIndex="19" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn55" FieldName="MailList3" VisibleIndex="20" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn56" FieldName="MailList4" VisibleIndex="21" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colTitherNote1" FieldName="TitherNote" VisibleIndex="22" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colAppendDt1" FieldName="AppendDt" VisibleIndex="23" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Filter />
+</GridViewLayout>' WHERE GridView = 'GridViewTitherOnly' AND AllowEdit = 0;
+UPDATE Reports SET Layout = '<GridViewLayout View="GridViewTotalsByMonth">
+  <Column Name="GridColumn86" FieldName="TitherID" VisibleIndex="-1" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn87" FieldName="Envelope" VisibleIndex="0" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn88" FieldName="LabelName" VisibleIndex="1" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn89" FieldName="MiscInfo" VisibleIndex="2" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn90" FieldName="Address" VisibleIndex="3" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn91" FieldName="City" VisibleIndex="4" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn92" FieldName="State" VisibleIndex="5" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn93" FieldName="Zip" VisibleIndex="6" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn94" FieldName="Country" VisibleIndex="7" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn95" FieldName="Phone1" VisibleIndex="8" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn96" FieldName="Phone2" VisibleIndex="9" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn97" FieldName="Phone1Name" VisibleIndex="10" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn98" FieldName="Phone2Name" VisibleIndex="11" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn99" FieldName="Salutation" VisibleIndex="12" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn100" FieldName="Email" VisibleIndex="13" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn101" FieldName="GiverType" VisibleIndex="14" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn102" FieldName="SendReportsViaEMail" VisibleIndex="15" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn103" FieldName="DontPrintLabel" VisibleIndex="16" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn104" FieldName="DontPrintDonationRpt" VisibleIndex="17" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn105" FieldName="MailList1" VisibleIndex="18" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn106" FieldName="MailList2" VisibleIndex="19" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn107" FieldName="MailList3" VisibleIndex="20" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn118" FieldName="MailList4" VisibleIndex="21" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colTitherNote5" FieldName="TitherNote" VisibleIndex="22" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="AppendDt6" FieldName="AppendDt" VisibleIndex="23" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn150" FieldName="PledgeAmtTot" VisibleIndex="24" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn151" FieldName="TitheAmtTot" VisibleIndex="25" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="colNonDeductAmtTot2" FieldName="NonDeductAmtTot" VisibleIndex="26" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn152" FieldName="PledgeTitheBal" VisibleIndex="27" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn153" FieldName="TheYear" VisibleIndex="28" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Column Name="GridColumn136" FieldName="TheMonth" VisibleIndex="29" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
+  <Filter />
+</GridViewLayout>' WHERE GridView = 'GridViewTotalsByMonth' AND AllowEdit = 0;
 COMMIT;

@@ -191,12 +191,16 @@ Public Class CustomReportsTests
         reports.SimpleButtonGetTheData.PerformClick()
         Assert.Equal(2, Grid.RowCount)
 
+        ' The original of the same view restores its plain layout: every row again.
         Pick("Donation Details-AT")
+        reports.SimpleButtonGetTheData.PerformClick()
+        Assert.Equal(3, Grid.RowCount)
+        Dim plain = Template("Donation Details-AT").Layout
         Using dlg As New DialogAnswerer("OK")
             reports.SimpleButtonSaveFilter.PerformClick()
             Assert.StartsWith("You cannot change the grid settings for the original reports.", dlg.Texts.Single())
         End Using
-        Assert.Equal("", Template("Donation Details-AT").Layout)
+        Assert.Equal(plain, Template("Donation Details-AT").Layout)
     End Sub
 
     <Fact>
