@@ -34,12 +34,22 @@ Namespace DevExpress.XtraGrid
         End Sub
     End Class
 
+    ''' <summary>The DataGridView inside GridControl: a key on it while it shows no rows does nothing.</summary>
+    Friend Class RowsGrid
+        Inherits DataGridView
+
+        Protected Overrides Function ProcessDataGridViewKey(ByVal e As KeyEventArgs) As Boolean
+            If RowCount = 0 Then Return False
+            Return MyBase.ProcessDataGridViewKey(e)
+        End Function
+    End Class
+
     ''' <summary>A grid showing the rows of DataSource through its MainView.</summary>
     Public Class GridControl
         Inherits Control
         Implements ISupportInitialize, INavigatorTarget
 
-        Private ReadOnly _grid As New DataGridView
+        Private ReadOnly _grid As New RowsGrid
         Private ReadOnly _filterRow As New System.Windows.Forms.Panel
         Private ReadOnly _groupPanel As New System.Windows.Forms.Label
         Private ReadOnly _filterPanel As New System.Windows.Forms.Panel
@@ -321,6 +331,7 @@ Namespace DevExpress.XtraGrid
             Dim view = MainGridView
             _syncing += 1
             Try
+                _grid.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
                 _grid.Columns.Clear()
                 _shownColumns = If(view Is Nothing, New List(Of GridColumn), view.VisibleColumns())
                 Dim editable As Boolean = False
@@ -352,7 +363,11 @@ Namespace DevExpress.XtraGrid
                         If(c.SortOrder = ColumnSortOrder.Descending, System.Windows.Forms.SortOrder.Descending, System.Windows.Forms.SortOrder.None))
                 Next
                 For i As Integer = 0 To _shownColumns.Count - 1
-                    If _shownColumns(i).Fixed = FixedStyle.Left Then _grid.Columns(i).Frozen = True
+                    If _shownColumns(i).Fixed = FixedStyle.Left Then
+                        _grid.Columns(i).Frozen = True
+                        ' A frozen column keeps its width; the grid refuses Fill while one follows its mode.
+                        _grid.Columns(i).AutoSizeMode = DataGridViewAutoSizeColumnMode.None
+                    End If
                 Next
                 If view IsNot Nothing Then
                     _grid.AutoSizeColumnsMode = If(view.OptionsView.ColumnAutoWidth, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)

@@ -131,31 +131,58 @@ Public Class CustomReportsTests
         Assert.IsType(Of XtraReportDonations)(XtraReport.LastPreviewed)
     End Sub
 
+    ''' <summary>The number of text lines drawn on a page below the rule under the column captions.</summary>
+    Private Shared Function RowsDrawn(page As Bitmap) As Integer
+        Dim dark = Function(y As Integer) Enumerable.Range(0, page.Width).Count(Function(x) page.GetPixel(x, y).R < 128)
+        Dim rule = Enumerable.Range(0, page.Height).First(Function(y) dark(y) > page.Width \ 2)
+        Dim inked = Enumerable.Range(rule + 1, page.Height - rule - 1).Select(Function(y) dark(y) > 0).ToList()
+        Return inked.Where(Function(ink, i) ink AndAlso (i = 0 OrElse Not inked(i - 1))).Count()
+    End Function
+
     <Fact>
     Public Sub PrintGridOpensThePrintPreviewOfTheGrid()
         OpenReports()
         Pick("Donation Details-AT")
         reports.SimpleButtonGetTheData.PerformClick()
         Dim document As Printing.PrintDocument = Nothing
+        Dim page As Bitmap = Nothing
         Using dlg As New DialogAnswerer(New Action(Of Form)(Sub(f)
                                                                  document = DirectCast(f, PrintPreviewDialog).Document
+                                                                 page = New Bitmap(AllControls(f).OfType(Of PictureBox).Single().Image)
                                                                  f.Close()
                                                              End Sub))
             reports.SimpleButtonPrintGrid.PerformClick()
             Assert.Single(dlg.Texts)
         End Using
         Assert.NotNull(document)
+        Assert.Equal(3, RowsDrawn(page))
     End Sub
 
     <Fact>
     Public Sub ArrangeTheGridFreezesSizesAndFitsColumns()
-        OpenReports()
-        Pick("Donation Details-AT")
+        OpenReports("My Details")
+        Pick("My Details")
         reports.SimpleButtonGetTheData.PerformClick()
         Dim first As GridColumn = Grid.Columns.Cast(Of GridColumn).First(Function(c) c.Visible AndAlso c.VisibleIndex = 0)
         reports.SimpleButtonFreeze.PerformClick()
         Assert.Equal(FixedStyle.Left, first.Fixed)
         Assert.Equal("UnFreeze First Column", reports.SimpleButtonFreeze.Text)
+        ' A frozen first column and columns that fill the width hold together, and come back
+        ' with the template's saved layout.
+        reports.CheckBoxAutoSizeCol.Checked = True
+        Using New DialogAnswerer("OK")
+            reports.SimpleButtonSaveFilter.PerformClick()
+        End Using
+        Pick("Accounts Summary-AT")
+        reports.SimpleButtonGetTheData.PerformClick()
+        Pick("My Details")
+        Using dlg As New DialogAnswerer()
+            reports.SimpleButtonGetTheData.PerformClick()
+            Assert.Empty(dlg.Texts)
+        End Using
+        Assert.Equal(FixedStyle.Left, first.Fixed)
+        Assert.True(Grid.OptionsView.ColumnAutoWidth)
+        reports.CheckBoxAutoSizeCol.Checked = False
         reports.SimpleButtonFreeze.PerformClick()
         Assert.Equal(FixedStyle.None, first.Fixed)
 

@@ -108,6 +108,10 @@ Public Class TithesWindowTests
         Assert.Equal(1, t.GridView2.RowCount)
         t.ComboBoxEditFilterNames.EditValue = "Inactive"
         Assert.Equal(0, t.GridView2.RowCount)
+        ' Ctrl+Home on the empty donor grid does nothing.
+        Assert.Equal(0, t.GridView1.RowCount)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic) _
+            .Invoke(t.GridControlTither.Controls.OfType(Of DataGridView).Single(), {New KeyEventArgs(Keys.Control Or Keys.Home)})
     End Sub
 
     <Fact>
