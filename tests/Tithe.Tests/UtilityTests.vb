@@ -1,8 +1,9 @@
 Imports Tithe
 
 ''' <summary>
-''' Issue 12 jobs: the Utility window, opened from the Tithes window's Utility button (or File, Utility), imports a
-''' CSV file or a Tithe 4 export, deletes gifts or all data, and replaces a gift date.
+''' Issue 12 jobs: the Utility window, opened from the Tithes window's Utility button (or File,
+''' Utility), imports a CSV file or a Tithe 4 export, deletes gifts or all data, and replaces a
+''' gift date.
 ''' </summary>
 Public Class UtilityTests
     Implements IDisposable
