@@ -1,4 +1,6 @@
 -- Report templates of Tithe (Reports rows with Type 'Tithes', AllowEdit 0), loaded after Tithe.sql.
+-- The Donor Totals Jan-Dec templates have Type 'Tithes Window': only the Tithes window's button fills
+-- their months, so Custom Reports does not list them.
 -- ReportStream holds the report layout in the XML of the DevExpress reports stand-in (stubs/DevExpress.XtraReports).
 BEGIN TRANSACTION;
 INSERT INTO Reports (Name, Type, Category, AllowEdit, Layout, ReportStream, GridView, OptPledge, OptCanadian, OptActTypes, OptInclude) VALUES ('Donation Summary-AT', 'Tithes', '', 0, '', '<?xml version="1.0" encoding="utf-8"?>
@@ -1926,249 +1928,249 @@ INSERT INTO Reports (Name, Type, Category, AllowEdit, Layout, ReportStream, Grid
     <Band Type="BottomMarginBand" Name="BottomMargin" HeightF="50" />
   </Report>
 </XtraReportLayout>', 'GridViewActOnly', 0, 0, 0, 1);
-INSERT INTO Reports (Name, Type, Category, AllowEdit, Layout, ReportStream, GridView, OptPledge, OptCanadian, OptActTypes, OptInclude) VALUES ('Donor Totals Jan-Dec', 'Tithes', '', 0, '', '<?xml version="1.0" encoding="utf-8"?>
+INSERT INTO Reports (Name, Type, Category, AllowEdit, Layout, ReportStream, GridView, OptPledge, OptCanadian, OptActTypes, OptInclude) VALUES ('Donor Totals Jan-Dec', 'Tithes Window', '', 0, '', '<?xml version="1.0" encoding="utf-8"?>
 <XtraReportLayout Format="XtraReports stand-in layout 1">
-  <Report Margins="100,100,50,50" ScriptLanguage="CSharp" Version="11.1" DataMember="MyData" FilterString="">
+  <Report Margins="30,30,50,50" ScriptLanguage="CSharp" Version="11.1" DataMember="MyData" FilterString="">
     <Band Type="PageHeaderBand" Name="PageHeader" HeightF="154">
-      <Control Type="Tithe.garvanexFormReports+Header1" Name="Header11" LocationFloat="0,0" SizeF="650,25" Text="Header1" Font="DejaVu Serif,14,Bold" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
-      <Control Type="Tithe.garvanexFormReports+Header2" Name="Header21" LocationFloat="0,25" SizeF="650,18" Text="Header2" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
-      <Control Type="Tithe.garvanexFormReports+Header3" Name="Header31" LocationFloat="0,43" SizeF="650,18" Text="Header3" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
-      <Control Type="Tithe.garvanexFormReports+Header4" Name="Header41" LocationFloat="0,61" SizeF="650,18" Text="Header4" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel1" LocationFloat="0,84" SizeF="650,23" Text="Donor Totals Jan-Dec" Font="DejaVu Serif,12,Bold" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
-      <Control Type="Tithe.garvanexFormReports+DateRange" Name="DateRange1" LocationFloat="0,107" SizeF="650,20" Text="DateRange" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel2" LocationFloat="0,132" SizeF="134,20" Text="Name" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopLeft" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel3" LocationFloat="134,132" SizeF="43,20" Text="Jan" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel4" LocationFloat="177,132" SizeF="43,20" Text="Feb" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel5" LocationFloat="220,132" SizeF="43,20" Text="Mar" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel6" LocationFloat="263,132" SizeF="43,20" Text="Apr" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel7" LocationFloat="306,132" SizeF="43,20" Text="May" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel8" LocationFloat="349,132" SizeF="43,20" Text="Jun" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel9" LocationFloat="392,132" SizeF="43,20" Text="Jul" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel10" LocationFloat="435,132" SizeF="43,20" Text="Aug" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel11" LocationFloat="478,132" SizeF="43,20" Text="Sep" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel12" LocationFloat="521,132" SizeF="43,20" Text="Oct" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel13" LocationFloat="564,132" SizeF="43,20" Text="Nov" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel14" LocationFloat="607,132" SizeF="43,20" Text="Dec" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="Tithe.garvanexFormReports+Header1" Name="Header11" LocationFloat="0,0" SizeF="790,25" Text="Header1" Font="DejaVu Serif,14,Bold" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
+      <Control Type="Tithe.garvanexFormReports+Header2" Name="Header21" LocationFloat="0,25" SizeF="790,18" Text="Header2" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
+      <Control Type="Tithe.garvanexFormReports+Header3" Name="Header31" LocationFloat="0,43" SizeF="790,18" Text="Header3" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
+      <Control Type="Tithe.garvanexFormReports+Header4" Name="Header41" LocationFloat="0,61" SizeF="790,18" Text="Header4" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel1" LocationFloat="0,84" SizeF="790,23" Text="Donor Totals Jan-Dec" Font="DejaVu Serif,12,Bold" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
+      <Control Type="Tithe.garvanexFormReports+DateRange" Name="DateRange1" LocationFloat="0,107" SizeF="790,20" Text="DateRange" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel2" LocationFloat="0,132" SizeF="106,20" Text="Name" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopLeft" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel3" LocationFloat="106,132" SizeF="57,20" Text="Jan" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel4" LocationFloat="163,132" SizeF="57,20" Text="Feb" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel5" LocationFloat="220,132" SizeF="57,20" Text="Mar" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel6" LocationFloat="277,132" SizeF="57,20" Text="Apr" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel7" LocationFloat="334,132" SizeF="57,20" Text="May" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel8" LocationFloat="391,132" SizeF="57,20" Text="Jun" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel9" LocationFloat="448,132" SizeF="57,20" Text="Jul" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel10" LocationFloat="505,132" SizeF="57,20" Text="Aug" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel11" LocationFloat="562,132" SizeF="57,20" Text="Sep" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel12" LocationFloat="619,132" SizeF="57,20" Text="Oct" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel13" LocationFloat="676,132" SizeF="57,20" Text="Nov" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel14" LocationFloat="733,132" SizeF="57,20" Text="Dec" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
     </Band>
     <Band Type="DetailBand" Name="Detail" HeightF="16">
-      <Control Type="XRLabel" Name="XrLabel15" LocationFloat="0,0" SizeF="134,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopLeft" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel15" LocationFloat="0,0" SizeF="106,16" Font="DejaVu Serif,6,Regular" TextAlignment="TopLeft" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="LabelName" FormatString="" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel16" LocationFloat="134,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel16" LocationFloat="106,0" SizeF="57,16" Font="DejaVu Serif,6,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="Jan" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel17" LocationFloat="177,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel17" LocationFloat="163,0" SizeF="57,16" Font="DejaVu Serif,6,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="Feb" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel18" LocationFloat="220,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel18" LocationFloat="220,0" SizeF="57,16" Font="DejaVu Serif,6,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="Mar" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel19" LocationFloat="263,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel19" LocationFloat="277,0" SizeF="57,16" Font="DejaVu Serif,6,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="Apr" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel20" LocationFloat="306,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel20" LocationFloat="334,0" SizeF="57,16" Font="DejaVu Serif,6,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="May" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel21" LocationFloat="349,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel21" LocationFloat="391,0" SizeF="57,16" Font="DejaVu Serif,6,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="Jun" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel22" LocationFloat="392,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel22" LocationFloat="448,0" SizeF="57,16" Font="DejaVu Serif,6,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="Jul" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel23" LocationFloat="435,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel23" LocationFloat="505,0" SizeF="57,16" Font="DejaVu Serif,6,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="Aug" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel24" LocationFloat="478,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel24" LocationFloat="562,0" SizeF="57,16" Font="DejaVu Serif,6,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="Sep" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel25" LocationFloat="521,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel25" LocationFloat="619,0" SizeF="57,16" Font="DejaVu Serif,6,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="Oct" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel26" LocationFloat="564,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel26" LocationFloat="676,0" SizeF="57,16" Font="DejaVu Serif,6,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="Nov" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel27" LocationFloat="607,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel27" LocationFloat="733,0" SizeF="57,16" Font="DejaVu Serif,6,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="Dec" FormatString="{0:#,##0.00}" />
       </Control>
     </Band>
     <Band Type="ReportFooterBand" Name="ReportFooter" HeightF="26">
-      <Control Type="XRLabel" Name="XrLabel28" LocationFloat="0,6" SizeF="134,16" Text="Total" Font="DejaVu Serif,7,Bold" TextAlignment="TopLeft" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel29" LocationFloat="134,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel28" LocationFloat="0,6" SizeF="106,16" Text="Total" Font="DejaVu Serif,6,Bold" TextAlignment="TopLeft" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel29" LocationFloat="106,6" SizeF="57,16" Font="DejaVu Serif,6,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="Jan" FormatString="" />
         <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel30" LocationFloat="177,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel30" LocationFloat="163,6" SizeF="57,16" Font="DejaVu Serif,6,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="Feb" FormatString="" />
         <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel31" LocationFloat="220,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel31" LocationFloat="220,6" SizeF="57,16" Font="DejaVu Serif,6,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="Mar" FormatString="" />
         <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel32" LocationFloat="263,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel32" LocationFloat="277,6" SizeF="57,16" Font="DejaVu Serif,6,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="Apr" FormatString="" />
         <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel33" LocationFloat="306,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel33" LocationFloat="334,6" SizeF="57,16" Font="DejaVu Serif,6,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="May" FormatString="" />
         <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel34" LocationFloat="349,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel34" LocationFloat="391,6" SizeF="57,16" Font="DejaVu Serif,6,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="Jun" FormatString="" />
         <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel35" LocationFloat="392,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel35" LocationFloat="448,6" SizeF="57,16" Font="DejaVu Serif,6,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="Jul" FormatString="" />
         <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel36" LocationFloat="435,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel36" LocationFloat="505,6" SizeF="57,16" Font="DejaVu Serif,6,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="Aug" FormatString="" />
         <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel37" LocationFloat="478,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel37" LocationFloat="562,6" SizeF="57,16" Font="DejaVu Serif,6,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="Sep" FormatString="" />
         <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel38" LocationFloat="521,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel38" LocationFloat="619,6" SizeF="57,16" Font="DejaVu Serif,6,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="Oct" FormatString="" />
         <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel39" LocationFloat="564,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel39" LocationFloat="676,6" SizeF="57,16" Font="DejaVu Serif,6,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="Nov" FormatString="" />
         <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel40" LocationFloat="607,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel40" LocationFloat="733,6" SizeF="57,16" Font="DejaVu Serif,6,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="Dec" FormatString="" />
         <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
       </Control>
     </Band>
     <Band Type="PageFooterBand" Name="PageFooter" HeightF="30">
       <Control Type="XRPageInfo" Name="XrPageInfo1" LocationFloat="0,5" SizeF="200,20" TextAlignment="TopLeft" Padding="2,2,0,0,100" PageInfo="DateTime" Format="{0:M/d/yyyy}" />
-      <Control Type="XRPageInfo" Name="XrPageInfo2" LocationFloat="450,5" SizeF="200,20" TextAlignment="TopRight" Padding="2,2,0,0,100" PageInfo="NumberOfTotal" Format="Page {0} of {1}" />
+      <Control Type="XRPageInfo" Name="XrPageInfo2" LocationFloat="590,5" SizeF="200,20" TextAlignment="TopRight" Padding="2,2,0,0,100" PageInfo="NumberOfTotal" Format="Page {0} of {1}" />
     </Band>
     <Band Type="TopMarginBand" Name="TopMargin" HeightF="50" />
     <Band Type="BottomMarginBand" Name="BottomMargin" HeightF="50" />
   </Report>
 </XtraReportLayout>', 'GridViewTotalsByMonth', 0, 0, 0, 1);
-INSERT INTO Reports (Name, Type, Category, AllowEdit, Layout, ReportStream, GridView, OptPledge, OptCanadian, OptActTypes, OptInclude) VALUES ('Donor Totals Jan-Dec Pledges', 'Tithes', '', 0, '', '<?xml version="1.0" encoding="utf-8"?>
+INSERT INTO Reports (Name, Type, Category, AllowEdit, Layout, ReportStream, GridView, OptPledge, OptCanadian, OptActTypes, OptInclude) VALUES ('Donor Totals Jan-Dec Pledges', 'Tithes Window', '', 0, '', '<?xml version="1.0" encoding="utf-8"?>
 <XtraReportLayout Format="XtraReports stand-in layout 1">
-  <Report Margins="100,100,50,50" ScriptLanguage="CSharp" Version="11.1" DataMember="MyData" FilterString="">
+  <Report Margins="30,30,50,50" ScriptLanguage="CSharp" Version="11.1" DataMember="MyData" FilterString="">
     <Band Type="PageHeaderBand" Name="PageHeader" HeightF="154">
-      <Control Type="Tithe.garvanexFormReports+Header1" Name="Header11" LocationFloat="0,0" SizeF="650,25" Text="Header1" Font="DejaVu Serif,14,Bold" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
-      <Control Type="Tithe.garvanexFormReports+Header2" Name="Header21" LocationFloat="0,25" SizeF="650,18" Text="Header2" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
-      <Control Type="Tithe.garvanexFormReports+Header3" Name="Header31" LocationFloat="0,43" SizeF="650,18" Text="Header3" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
-      <Control Type="Tithe.garvanexFormReports+Header4" Name="Header41" LocationFloat="0,61" SizeF="650,18" Text="Header4" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel1" LocationFloat="0,84" SizeF="650,23" Text="Donor Totals Jan-Dec Pledges" Font="DejaVu Serif,12,Bold" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
-      <Control Type="Tithe.garvanexFormReports+DateRange" Name="DateRange1" LocationFloat="0,107" SizeF="650,20" Text="DateRange" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel2" LocationFloat="0,132" SizeF="134,20" Text="Name" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopLeft" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel3" LocationFloat="134,132" SizeF="43,20" Text="Jan" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel4" LocationFloat="177,132" SizeF="43,20" Text="Feb" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel5" LocationFloat="220,132" SizeF="43,20" Text="Mar" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel6" LocationFloat="263,132" SizeF="43,20" Text="Apr" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel7" LocationFloat="306,132" SizeF="43,20" Text="May" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel8" LocationFloat="349,132" SizeF="43,20" Text="Jun" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel9" LocationFloat="392,132" SizeF="43,20" Text="Jul" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel10" LocationFloat="435,132" SizeF="43,20" Text="Aug" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel11" LocationFloat="478,132" SizeF="43,20" Text="Sep" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel12" LocationFloat="521,132" SizeF="43,20" Text="Oct" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel13" LocationFloat="564,132" SizeF="43,20" Text="Nov" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel14" LocationFloat="607,132" SizeF="43,20" Text="Dec" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="Tithe.garvanexFormReports+Header1" Name="Header11" LocationFloat="0,0" SizeF="790,25" Text="Header1" Font="DejaVu Serif,14,Bold" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
+      <Control Type="Tithe.garvanexFormReports+Header2" Name="Header21" LocationFloat="0,25" SizeF="790,18" Text="Header2" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
+      <Control Type="Tithe.garvanexFormReports+Header3" Name="Header31" LocationFloat="0,43" SizeF="790,18" Text="Header3" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
+      <Control Type="Tithe.garvanexFormReports+Header4" Name="Header41" LocationFloat="0,61" SizeF="790,18" Text="Header4" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel1" LocationFloat="0,84" SizeF="790,23" Text="Donor Totals Jan-Dec Pledges" Font="DejaVu Serif,12,Bold" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
+      <Control Type="Tithe.garvanexFormReports+DateRange" Name="DateRange1" LocationFloat="0,107" SizeF="790,20" Text="DateRange" TextAlignment="TopCenter" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel2" LocationFloat="0,132" SizeF="106,20" Text="Name" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopLeft" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel3" LocationFloat="106,132" SizeF="57,20" Text="Jan" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel4" LocationFloat="163,132" SizeF="57,20" Text="Feb" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel5" LocationFloat="220,132" SizeF="57,20" Text="Mar" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel6" LocationFloat="277,132" SizeF="57,20" Text="Apr" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel7" LocationFloat="334,132" SizeF="57,20" Text="May" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel8" LocationFloat="391,132" SizeF="57,20" Text="Jun" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel9" LocationFloat="448,132" SizeF="57,20" Text="Jul" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel10" LocationFloat="505,132" SizeF="57,20" Text="Aug" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel11" LocationFloat="562,132" SizeF="57,20" Text="Sep" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel12" LocationFloat="619,132" SizeF="57,20" Text="Oct" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel13" LocationFloat="676,132" SizeF="57,20" Text="Nov" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel14" LocationFloat="733,132" SizeF="57,20" Text="Dec" Font="DejaVu Serif,9.75,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100" />
     </Band>
     <Band Type="DetailBand" Name="Detail" HeightF="16">
-      <Control Type="XRLabel" Name="XrLabel15" LocationFloat="0,0" SizeF="134,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopLeft" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel15" LocationFloat="0,0" SizeF="106,16" Font="DejaVu Serif,6,Regular" TextAlignment="TopLeft" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="LabelName" FormatString="" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel16" LocationFloat="134,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel16" LocationFloat="106,0" SizeF="57,16" Font="DejaVu Serif,6,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="JanPlg" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel17" LocationFloat="177,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel17" LocationFloat="163,0" SizeF="57,16" Font="DejaVu Serif,6,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="FebPlg" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel18" LocationFloat="220,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel18" LocationFloat="220,0" SizeF="57,16" Font="DejaVu Serif,6,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="MarPlg" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel19" LocationFloat="263,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel19" LocationFloat="277,0" SizeF="57,16" Font="DejaVu Serif,6,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="AprPlg" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel20" LocationFloat="306,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel20" LocationFloat="334,0" SizeF="57,16" Font="DejaVu Serif,6,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="MayPlg" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel21" LocationFloat="349,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel21" LocationFloat="391,0" SizeF="57,16" Font="DejaVu Serif,6,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="JunPlg" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel22" LocationFloat="392,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel22" LocationFloat="448,0" SizeF="57,16" Font="DejaVu Serif,6,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="JulPlg" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel23" LocationFloat="435,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel23" LocationFloat="505,0" SizeF="57,16" Font="DejaVu Serif,6,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="AugPlg" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel24" LocationFloat="478,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel24" LocationFloat="562,0" SizeF="57,16" Font="DejaVu Serif,6,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="SepPlg" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel25" LocationFloat="521,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel25" LocationFloat="619,0" SizeF="57,16" Font="DejaVu Serif,6,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="OctPlg" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel26" LocationFloat="564,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel26" LocationFloat="676,0" SizeF="57,16" Font="DejaVu Serif,6,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="NovPlg" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel27" LocationFloat="607,0" SizeF="43,16" Font="DejaVu Serif,7,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel27" LocationFloat="733,0" SizeF="57,16" Font="DejaVu Serif,6,Regular" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="DecPlg" FormatString="{0:#,##0.00}" />
       </Control>
     </Band>
     <Band Type="ReportFooterBand" Name="ReportFooter" HeightF="26">
-      <Control Type="XRLabel" Name="XrLabel28" LocationFloat="0,6" SizeF="134,16" Text="Total" Font="DejaVu Serif,7,Bold" TextAlignment="TopLeft" Padding="2,2,0,0,100" />
-      <Control Type="XRLabel" Name="XrLabel29" LocationFloat="134,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel28" LocationFloat="0,6" SizeF="106,16" Text="Total" Font="DejaVu Serif,6,Bold" TextAlignment="TopLeft" Padding="2,2,0,0,100" />
+      <Control Type="XRLabel" Name="XrLabel29" LocationFloat="106,6" SizeF="57,16" Font="DejaVu Serif,6,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="JanPlg" FormatString="" />
         <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel30" LocationFloat="177,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel30" LocationFloat="163,6" SizeF="57,16" Font="DejaVu Serif,6,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="FebPlg" FormatString="" />
         <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel31" LocationFloat="220,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel31" LocationFloat="220,6" SizeF="57,16" Font="DejaVu Serif,6,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="MarPlg" FormatString="" />
         <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel32" LocationFloat="263,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel32" LocationFloat="277,6" SizeF="57,16" Font="DejaVu Serif,6,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="AprPlg" FormatString="" />
         <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel33" LocationFloat="306,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel33" LocationFloat="334,6" SizeF="57,16" Font="DejaVu Serif,6,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="MayPlg" FormatString="" />
         <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel34" LocationFloat="349,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel34" LocationFloat="391,6" SizeF="57,16" Font="DejaVu Serif,6,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="JunPlg" FormatString="" />
         <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel35" LocationFloat="392,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel35" LocationFloat="448,6" SizeF="57,16" Font="DejaVu Serif,6,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="JulPlg" FormatString="" />
         <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel36" LocationFloat="435,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel36" LocationFloat="505,6" SizeF="57,16" Font="DejaVu Serif,6,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="AugPlg" FormatString="" />
         <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel37" LocationFloat="478,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel37" LocationFloat="562,6" SizeF="57,16" Font="DejaVu Serif,6,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="SepPlg" FormatString="" />
         <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel38" LocationFloat="521,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel38" LocationFloat="619,6" SizeF="57,16" Font="DejaVu Serif,6,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="OctPlg" FormatString="" />
         <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel39" LocationFloat="564,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel39" LocationFloat="676,6" SizeF="57,16" Font="DejaVu Serif,6,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="NovPlg" FormatString="" />
         <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
       </Control>
-      <Control Type="XRLabel" Name="XrLabel40" LocationFloat="607,6" SizeF="43,16" Font="DejaVu Serif,7,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
+      <Control Type="XRLabel" Name="XrLabel40" LocationFloat="733,6" SizeF="57,16" Font="DejaVu Serif,6,Bold" TextAlignment="TopRight" Padding="2,2,0,0,100">
         <Binding PropertyName="Text" DataMember="DecPlg" FormatString="" />
         <Summary Running="Report" Func="Sum" FormatString="{0:#,##0.00}" />
       </Control>
     </Band>
     <Band Type="PageFooterBand" Name="PageFooter" HeightF="30">
       <Control Type="XRPageInfo" Name="XrPageInfo1" LocationFloat="0,5" SizeF="200,20" TextAlignment="TopLeft" Padding="2,2,0,0,100" PageInfo="DateTime" Format="{0:M/d/yyyy}" />
-      <Control Type="XRPageInfo" Name="XrPageInfo2" LocationFloat="450,5" SizeF="200,20" TextAlignment="TopRight" Padding="2,2,0,0,100" PageInfo="NumberOfTotal" Format="Page {0} of {1}" />
+      <Control Type="XRPageInfo" Name="XrPageInfo2" LocationFloat="590,5" SizeF="200,20" TextAlignment="TopRight" Padding="2,2,0,0,100" PageInfo="NumberOfTotal" Format="Page {0} of {1}" />
     </Band>
     <Band Type="TopMarginBand" Name="TopMargin" HeightF="50" />
     <Band Type="BottomMarginBand" Name="BottomMargin" HeightF="50" />
@@ -2362,38 +2364,4 @@ UPDATE Reports SET Layout = '<GridViewLayout View="GridViewTitherOnly">
   <Column Name="colAppendDt1" FieldName="AppendDt" VisibleIndex="23" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
   <Filter />
 </GridViewLayout>' WHERE GridView = 'GridViewTitherOnly' AND AllowEdit = 0;
-UPDATE Reports SET Layout = '<GridViewLayout View="GridViewTotalsByMonth">
-  <Column Name="GridColumn86" FieldName="TitherID" VisibleIndex="-1" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="GridColumn87" FieldName="Envelope" VisibleIndex="0" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="GridColumn88" FieldName="LabelName" VisibleIndex="1" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="GridColumn89" FieldName="MiscInfo" VisibleIndex="2" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="GridColumn90" FieldName="Address" VisibleIndex="3" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="GridColumn91" FieldName="City" VisibleIndex="4" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="GridColumn92" FieldName="State" VisibleIndex="5" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="GridColumn93" FieldName="Zip" VisibleIndex="6" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="GridColumn94" FieldName="Country" VisibleIndex="7" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="GridColumn95" FieldName="Phone1" VisibleIndex="8" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="GridColumn96" FieldName="Phone2" VisibleIndex="9" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="GridColumn97" FieldName="Phone1Name" VisibleIndex="10" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="GridColumn98" FieldName="Phone2Name" VisibleIndex="11" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="GridColumn99" FieldName="Salutation" VisibleIndex="12" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="GridColumn100" FieldName="Email" VisibleIndex="13" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="GridColumn101" FieldName="GiverType" VisibleIndex="14" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="GridColumn102" FieldName="SendReportsViaEMail" VisibleIndex="15" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="GridColumn103" FieldName="DontPrintLabel" VisibleIndex="16" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="GridColumn104" FieldName="DontPrintDonationRpt" VisibleIndex="17" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="GridColumn105" FieldName="MailList1" VisibleIndex="18" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="GridColumn106" FieldName="MailList2" VisibleIndex="19" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="GridColumn107" FieldName="MailList3" VisibleIndex="20" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="GridColumn118" FieldName="MailList4" VisibleIndex="21" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="colTitherNote5" FieldName="TitherNote" VisibleIndex="22" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="AppendDt6" FieldName="AppendDt" VisibleIndex="23" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="GridColumn150" FieldName="PledgeAmtTot" VisibleIndex="24" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="GridColumn151" FieldName="TitheAmtTot" VisibleIndex="25" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="colNonDeductAmtTot2" FieldName="NonDeductAmtTot" VisibleIndex="26" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="GridColumn152" FieldName="PledgeTitheBal" VisibleIndex="27" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="GridColumn153" FieldName="TheYear" VisibleIndex="28" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Column Name="GridColumn136" FieldName="TheMonth" VisibleIndex="29" Width="75" SortIndex="-1" SortOrder="None" GroupIndex="-1" Fixed="None" />
-  <Filter />
-</GridViewLayout>' WHERE GridView = 'GridViewTotalsByMonth' AND AllowEdit = 0;
 COMMIT;

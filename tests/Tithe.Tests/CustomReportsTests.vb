@@ -314,12 +314,16 @@ Public Class CustomReportsTests
     <Fact>
     Public Sub ShiftKeyShowsTheAdminListAndOptions()
         OpenReports()
+        ' The Donor Totals Jan-Dec templates print months only the Tithes window's button fills.
+        Dim monthTemplatesListed = Function() {"Donor Totals Jan-Dec", "Donor Totals Jan-Dec Pledges"}.Any(Function(n) reports.ReportsBindingSource.Find("Name", n) >= 0)
+        Assert.False(monthTemplatesListed())
         Assert.False(reports.ButtonSetOptions.Visible)
         GetType(Control).GetMethod("OnPreviewKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic) _
             .Invoke(reports.SimpleButtonOpenInDesignMode, {New PreviewKeyDownEventArgs(Keys.Shift Or Keys.A)})
         Assert.True(reports.ButtonSetOptions.Visible)
         Assert.True(reports.CheckBoxListAllReports.Visible)
         reports.CheckBoxListAllReports.Checked = True
+        Assert.False(monthTemplatesListed())
         Pick("Donation Details-Basic")
 
         Using dlg As New DialogAnswerer(New Action(Of Form)(Sub(f)

@@ -1,4 +1,6 @@
+Imports System.Net
 Imports System.Reflection
+Imports System.Text.RegularExpressions
 Imports DevExpress.XtraReports.UI
 Imports Tithe
 
@@ -168,6 +170,53 @@ Public Class TithesReportsTests
         Dim reports = tithe.Forms.garvanexFormReports
         reports.ReportsBindingSource.Position = reports.ReportsBindingSource.Find("Name", "Deposit Slip")
         Assert.Contains(slip, Preview(reports.SimpleButtonPreviewReport))
+    End Sub
+
+    ''' <summary>The printed words of the last preview's first page, with their left and right edges in 1/100 inch (pdftotext -bbox).</summary>
+    Private Function PrintedWords() As List(Of (Text As String, Left As Double, Right As Double, Top As Double))
+        Dim pdf As String = Path.Combine(tithe.Drive, "report.pdf")
+        Using f = File.Create(pdf)
+            XtraReport.LastPreviewed.ExportToPdf(f)
+        End Using
+        Dim words As New List(Of (Text As String, Left As Double, Right As Double, Top As Double))
+        Using p = Process.Start(New ProcessStartInfo("pdftotext", "-bbox -l 1 """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            For Each m As Match In Regex.Matches(p.StandardOutput.ReadToEnd(), "xMin=""([\d.]+)"" yMin=""([\d.]+)"" xMax=""([\d.]+)"" yMax=""[\d.]+"">([^<]*)<")
+                words.Add((WebUtility.HtmlDecode(m.Groups(4).Value), CDbl(m.Groups(1).Value) / 0.72, CDbl(m.Groups(3).Value) / 0.72, CDbl(m.Groups(2).Value)))
+            Next
+            p.WaitForExit()
+        End Using
+        Return words
+    End Function
+
+    <Fact>
+    Public Sub DonorTotalsJanDecPrintsEachMonthInsideItsColumn()
+        t = OpenTithes(tithe)
+        AddAccount("100", "Deductible")
+        ' Ten donors of 99,999.99 a month: each month's total is 999,999.90.
+        For Each name In {"Adams, Alice"}.Concat(Enumerable.Range(1, 9).Select(Function(i) "Donor " & i))
+            Dim id As Long = AddName(t, name)
+            For m = 1 To 12
+                t.TithesTableAdapterSQLite.InsertQuery(id, 99999.99D, 99999.99D, 0D, "100", New Date(Today.Year, m, 1), "", "")
+            Next
+        Next
+        t.TabControlTithes.SelectedTab = t.TabPageReports
+        GetType(Form).GetMethod("OnActivated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(t, {EventArgs.Empty})
+        t.RadioButtonAllNames.Checked = True
+        For Each pledges In {False, True}
+            t.RadioButtonPledges.Checked = pledges
+            Preview(t.ButtonDonorTotalsJanDec)
+            Dim report = XtraReport.LastPreviewed
+            Dim columns = report.Bands.OfType(Of DetailBand)().Single().Controls.Cast(Of XRControl)() _
+                .Select(Function(c) (Left:=report.Margins.Left + c.LocationFloat.X, Right:=report.Margins.Left + c.LocationFloat.X + c.SizeF.Width)).ToList()
+            Dim words = PrintedWords()
+            Dim figures = words.Where(Function(w) Char.IsDigit(w.Text(0)) AndAlso w.Text.Contains(".")).ToList()
+            Assert.Equal(12 * 11, figures.Where(Function(w) w.Text = "99,999.99" OrElse w.Text = "999,999.90").Count())
+            For Each w In figures
+                Assert.True(columns.Any(Function(c) c.Left <= w.Left AndAlso w.Right <= c.Right), w.Text & " runs out of its column")
+            Next
+            Dim adams = words.First(Function(w) w.Text = "Adams,")
+            Assert.Contains(words, Function(w) w.Text = "Alice" AndAlso w.Top = adams.Top AndAlso w.Right <= columns(0).Right)
+        Next
     End Sub
 
     <Fact>
