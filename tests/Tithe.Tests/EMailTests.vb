@@ -68,18 +68,6 @@ Public Class EMailTests
         Return text.Substring(split + 2)
     End Function
 
-    ''' <summary>The text of a PDF: pdftotext (poppler-utils) when installed, else its bytes as Latin-1.</summary>
-    Private Function PdfText(pdf As Byte()) As String
-        If Not File.Exists("/usr/bin/pdftotext") Then Return Encoding.GetEncoding(28591).GetString(pdf)
-        Dim f As String = Path.Combine(tithe.Drive, "report.pdf")
-        File.WriteAllBytes(f, pdf)
-        Using p = Process.Start(New ProcessStartInfo("/usr/bin/pdftotext", """" & f & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-            Dim text As String = p.StandardOutput.ReadToEnd()
-            p.WaitForExit()
-            Return text
-        End Using
-    End Function
-
     ''' <summary>Starts the program with the e-mail features turned on from its menu (the menu item toggles them).</summary>
     Private Function StartWithEMail() As garvanexFormMain
         Dim main = tithe.Start()
@@ -179,7 +167,7 @@ Public Class EMailTests
             Assert.Equal("Thank you. Your report is attached.", m.Text)
             Dim pdf = m.Attachments(DonationsTemplate & ".PDF")
             Assert.Equal("%PDF", Encoding.ASCII.GetString(pdf, 0, 4))
-            Dim text = PdfText(pdf)
+            Dim text = tithe.PdfText(pdf)
             Dim own = If(m.Headers("To") = "ann@example.org", {"Ann Able", "$111.11"}, {"Bob Baker", "$222.22"})
             Assert.Equal(own, {"Ann Able", "$111.11", "Bob Baker", "$222.22", "Cy Cole", "$333.33"}.Where(Function(t) text.Contains(t)))
         Next

@@ -45,6 +45,18 @@ Friend NotInheritable Class TitheProgram
         Return main
     End Function
 
+    ''' <summary>The text of a PDF: pdftotext (poppler-utils) with the options when installed, else its bytes as Latin-1.</summary>
+    Public Function PdfText(pdf As Byte(), Optional options As String = "") As String
+        If Not File.Exists("/usr/bin/pdftotext") Then Return Text.Encoding.GetEncoding(28591).GetString(pdf)
+        Dim f As String = Path.Combine(Drive, "report.pdf")
+        File.WriteAllBytes(f, pdf)
+        Using p = Process.Start(New ProcessStartInfo("/usr/bin/pdftotext", options & " """ & f & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Dim text As String = p.StandardOutput.ReadToEnd()
+            p.WaitForExit()
+            Return text
+        End Using
+    End Function
+
     ''' <summary>Ends the program: closes its windows and drops every default instance.</summary>
     Public Sub Quit()
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()

@@ -174,18 +174,10 @@ Public Class TithesReportsTests
 
     ''' <summary>The printed words of the last preview's first page, with their left and right edges in 1/100 inch (pdftotext -bbox).</summary>
     Private Function PrintedWords() As List(Of (Text As String, Left As Double, Right As Double, Top As Double))
-        Dim pdf As String = Path.Combine(tithe.Drive, "report.pdf")
-        Using f = File.Create(pdf)
-            XtraReport.LastPreviewed.ExportToPdf(f)
-        End Using
-        Dim words As New List(Of (Text As String, Left As Double, Right As Double, Top As Double))
-        Using p = Process.Start(New ProcessStartInfo("pdftotext", "-bbox -l 1 """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-            For Each m As Match In Regex.Matches(p.StandardOutput.ReadToEnd(), "xMin=""([\d.]+)"" yMin=""([\d.]+)"" xMax=""([\d.]+)"" yMax=""[\d.]+"">([^<]*)<")
-                words.Add((WebUtility.HtmlDecode(m.Groups(4).Value), CDbl(m.Groups(1).Value) / 0.72, CDbl(m.Groups(3).Value) / 0.72, CDbl(m.Groups(2).Value)))
-            Next
-            p.WaitForExit()
-        End Using
-        Return words
+        Dim pdf As New MemoryStream()
+        XtraReport.LastPreviewed.ExportToPdf(pdf)
+        Return Regex.Matches(tithe.PdfText(pdf.ToArray(), "-bbox -l 1"), "xMin=""([\d.]+)"" yMin=""([\d.]+)"" xMax=""([\d.]+)"" yMax=""[\d.]+"">([^<]*)<").Cast(Of Match)() _
+            .Select(Function(m) (WebUtility.HtmlDecode(m.Groups(4).Value), CDbl(m.Groups(1).Value) / 0.72, CDbl(m.Groups(3).Value) / 0.72, CDbl(m.Groups(2).Value))).ToList()
     End Function
 
     <Fact>
