@@ -98,7 +98,7 @@ Public Class FormBackupTithe
             Try
                 ' OpenFile throws if the chosen file cannot be read, which lands in the outer
                 ' Catch before anything is overwritten.
-                restoreDialog.OpenFile()
+                restoreDialog.OpenFile().Dispose()
                 ' Upper-casing makes the name check case-insensitive.
                 If UCase(restoreDialog.FileName.ToString).Contains("TITHE.DB3") Then
                     If MsgBox("Overwrite existing data?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
@@ -126,7 +126,7 @@ Public Class FormBackupTithe
 
         If restoreDialog.ShowDialog() = DialogResult.OK Then
             Try
-                restoreDialog.OpenFile()
+                restoreDialog.OpenFile().Dispose()
                 If UCase(restoreDialog.FileName.ToString).Contains("TITHE.DB3") Then
                     If MsgBox("Overwrite existing data?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                         Try
