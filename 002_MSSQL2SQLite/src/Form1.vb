@@ -203,6 +203,9 @@ Public Class Form1
                           MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             'clear the tables
             LabelStatus.Text = "Converting Tithers"
+            ButtonConvert.Enabled = False
+            ButtonSelectMDF.Enabled = False
+            ButtonSelectDB3.Enabled = False
             ProgressBar1.Value = 0
             ' Repaints the status label before the long run starts.
             Application.DoEvents()
@@ -422,9 +425,11 @@ Public Class Form1
                             nEnd = TithesNotes.IndexOf("$")
                             ' Pulls the amount between "$" and the first ")". For the note
                             ' "Nondeduct ($25.00) dinner", "$" is at 11 and ")" at 17, so
-                            ' Substring(12, 5) gives "25.00". A note with no "$" before ")" makes
-                            ' Substring or CDbl throw out of this handler.
-                            deductMount = CDbl(TithesNotes.Substring(nEnd + 1, nStart - nEnd - 1).ToString)
+                            ' Substring(12, 5) gives "25.00". A note with no "$" before ")", or
+                            ' with no number there, leaves deductMount at 0.
+                            If nEnd >= 0 AndAlso nEnd < nStart Then
+                                Double.TryParse(TithesNotes.Substring(nEnd + 1, nStart - nEnd - 1).ToString, deductMount)
+                            End If
                         End If
                     End If
                     If PledgeAmount > 0.0 Then
@@ -493,6 +498,9 @@ Public Class Form1
             ProgressBar1.Value = 0
             'that is it:  we are done now
             LabelStatus.Text = "Status: Done"
+            ButtonSelectMDF.Enabled = True
+            ButtonSelectDB3.Enabled = True
+            ButtonConvert.Enabled = MDFOK And DB3OK
         End If
     End Sub
     ''' <summary>
