@@ -215,7 +215,7 @@ Namespace DataSetQueryDonationsSQLiteTableAdapters
                 "SUM(Tithes.TitheAmt) AS TitheAmtTot, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         SUM(Tithes.PledgeAmt) AS PledgeAmtTot,SUM("& _ 
                 "Tithes.NonDeductAmt) AS NonDeductAmtTot,(CASE WHEN SUM(coalesce(Tithes.PledgeAmt"& _ 
                 ", 0.0) - (coalesce(Tithes.TitheAmt, 0.0)+coalesce(Tithes.NonDeductAmt, 0.0))) > "& _ 
-                "0.0 THEN SUM(coalesce(Tithes.PledgeAmt, 0.0) - coalesce(Tithes.TitheAmt, 0.0)) E"& _ 
+                "0.0 THEN SUM(coalesce(Tithes.PledgeAmt, 0.0) - (coalesce(Tithes.TitheAmt, 0.0)+coalesce(Tithes.NonDeductAmt, 0.0))) E"& _ 
                 "LSE 0.0 END) AS PledgeTitheBal, Accounts.AccountNum,Accounts.AccountName, Accoun"& _ 
                 "ts.AccountType, Accounts.AccountNote"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM            Tither LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                 "& _ 
                 "        Tithes ON Tither.TitherID = Tithes.TitherID LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         " & _ 
@@ -226,7 +226,7 @@ Namespace DataSetQueryDonationsSQLiteTableAdapters
                 " Tither.Phone2Name, Tither.Salutation, Tither.Email, Tither.GiverType, Tither.Se"& _ 
                 "ndReportsViaEMail, Tither.DontPrintLabel, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                         Tither.DontPrintDo"& _ 
                 "nationRpt, Tither.MailList1, Tither.MailList2, Tither.MailList3, Tither.MailList"& _ 
-                "4, Tither.TitherNote, Accounts.AccountNum, Tithes.PledgeAmt, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                    "& _ 
+                "4, Tither.TitherNote, Accounts.AccountNum, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                    "& _ 
                 "     Accounts.AccountName, Accounts.AccountType, Accounts.AccountNote"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"ORDER BY Tither.LabelName, A"& _ 
                 "ccounts.AccountNum"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
