@@ -163,9 +163,8 @@ Public Class garvanexFormEMail
         Dim confidentialCnt As Long = -1
         Dim confidentialClearFilter As New ColumnFilterInfo
 
-        Dim rowh As Long
-
         ButtonStop.Visible = True
+        ButtonSend.Enabled = False
         ProgressBar1.Visible = True
         GridV.MoveFirst()
 
@@ -179,26 +178,25 @@ Public Class garvanexFormEMail
         End If
         ' EMailcnt is a public field, so its value during sending is visible outside this form.
         For EMailcnt = 0 To EmailTotRows
-            Me.Refresh() 'Need this Refresh() for CancelSending
+            Application.DoEvents() 'Need this DoEvents() for CancelSending
             If CancelSending = True Then Exit For
             GridV.MoveNext()
             ' With 10 recipients, index 4 shows (5 / 10) * 100 = 50.
             ProgressBar1.Value = CInt(Math.Min(((EMailcnt + 1) / (EmailTotRows + 1)) * 100, 100))
-            ' The row is taken by the loop index as a visible index, not from the focused row.
-            ' Sorting or filtering this grid therefore changes which member each index reaches.
-            rowh = GridV.GetVisibleRowHandle(CInt(EMailcnt))
+            ' The row is taken by the loop index as a data source index, not from the focused row.
+            ' Sorting or filtering this grid therefore does not change which member each index reaches.
             'NOTE: clear filter, otherwise getting the row will not correct and the email will be salah.
             If garvanexFormReports.Confidential = True Then
                 ' Clearing this column's filter first removes the previous recipient's TitherID
                 ' condition, so only the current member's condition is ANDed on. Without it, two
                 ' different IDs would be ANDed together and match no rows.
                 garvanexFormReports.GridV.Columns("TitherID").FilterInfo = confidentialClearFilter 'Must clear this column's filterstring.
-                Dim confidentialFilter As String = "[TitherID] = " & GridV.GetRowCellValue(rowh, "TitherID").ToString
+                Dim confidentialFilter As String = "[TitherID] = " & GridV.GetListSourceRowCellValue(CInt(EMailcnt), "TitherID").ToString
                 ' For TitherID 42 the filter becomes "(<existing filter>) AND ([TitherID] = 42)",
                 ' which limits the report to this member's own data.
-                garvanexFormReports.GridV.ActiveFilterString = "(" & garvanexFormReports.GridV.ActiveFilterString & ") AND (" & confidentialFilter & ")" 'Filter the grid.
+                garvanexFormReports.GridV.ActiveFilterString = If(garvanexFormReports.GridV.ActiveFilterString = "", confidentialFilter, "(" & garvanexFormReports.GridV.ActiveFilterString & ") AND (" & confidentialFilter & ")") 'Filter the grid.
             End If
-            emailDest = GridV.GetRowCellValue(rowh, "Email").ToString
+            emailDest = GridV.GetListSourceRowCellValue(CInt(EMailcnt), "Email").ToString
             If UseAttachment Then
                 Attach.ContentStream.Position = 0 ' each message reads the file from its start
                 SendReportViaEmail(garvanexFormReports.TextEditFromEmailAddr.Text, garvanexFormReports.TextEditFromEmailName.Text, emailDest, garvanexFormReports.TextEditSubject.Text, garvanexFormReports.RichTextBoxBody.Text, Attach, ASmtpServer, ASmtpPort, ASmtpUser, ASmtpPassword, ASmtpUseSPA, ASmtpUseSSL)
@@ -206,7 +204,9 @@ Public Class garvanexFormEMail
                 garvanexFormReports.CreateEMailReport(garvanexFormReports.TextEditFromEmailAddr.Text, garvanexFormReports.TextEditFromEmailName.Text, emailDest, garvanexFormReports.TextEditSubject.Text, garvanexFormReports.RichTextBoxBody.Text, garvanexFormReports.TextEditAttachment.Text, ASmtpServer, ASmtpPort, ASmtpUser, ASmtpPassword, ASmtpUseSPA, ASmtpUseSSL)
             End If
         Next
+        If Attach IsNot Nothing Then Attach.Dispose()
         ButtonStop.Visible = False
+        ButtonSend.Enabled = True
         ProgressBar1.Visible = False
         ' Reset so that the next Send does not stop on its first pass.
         CancelSending = False

@@ -1014,6 +1014,15 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return pd.GetValue(row)
         End Function
 
+        ''' <summary>A cell of the data source's row at this index, whether or not the row is shown.</summary>
+        Public Function GetListSourceRowCellValue(ByVal listSourceRowIndex As Integer, ByVal fieldName As String) As Object
+            EnsureData()
+            If listSourceRowIndex < 0 OrElse _list Is Nothing OrElse listSourceRowIndex >= _list.Count Then Return Nothing
+            Dim pd = FindProperty(fieldName)
+            If pd Is Nothing Then Return Nothing
+            Return pd.GetValue(_list(listSourceRowIndex))
+        End Function
+
         Public Function GetRowCellValue(ByVal rowHandle As Integer, ByVal column As GridColumn) As Object
             If column Is Nothing Then Return Nothing
             Return GetRowCellValue(rowHandle, column.FieldName)
