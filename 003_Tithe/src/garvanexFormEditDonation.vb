@@ -110,6 +110,7 @@ Public Class garvanexFormEditDonation
         AControls = AllControls(Me)
 
         'Fill in data
+        AccountInitialized = False
         Me.Text = "Edit Donation"
         ' Fields are zeroed and disabled first, so any amount the row does not carry stays at
         ' zero.
@@ -169,9 +170,9 @@ Public Class garvanexFormEditDonation
             ' nondeductible amounts first; the amounts that do not fit the type are passed as
             ' zero.
             If PledgeAmtCalcEdit.Enabled = True Then
-               If Me.PledgeAmtCalcEdit.EditValue <= 0D _
-                OrElse Me.PledgeAmtCalcEdit.EditValue Is Nothing _
-                OrElse Me.PledgeAmtCalcEdit.EditValue Is DBNull.Value Then
+               If Me.PledgeAmtCalcEdit.EditValue Is Nothing _
+                OrElse Me.PledgeAmtCalcEdit.EditValue Is DBNull.Value _
+                OrElse Me.PledgeAmtCalcEdit.EditValue <= 0D Then
                     'Is missing pledge amt, can't save
                     MsgBox("You must enter a pledge amount.")
                     Exit Sub
@@ -183,16 +184,16 @@ Public Class garvanexFormEditDonation
                     ' The account type is compared in upper case. Quid Pro Quo needs both a
                     ' deductible and a nondeductible amount above zero.
                     If UCase(Me.LookUpEditAccount.GetColumnValue("AccountType")) = "QUID PRO QUO" Then
-                        If Me.NonDeductCalcEdit.EditValue <= 0D _
-                               OrElse Me.NonDeductCalcEdit.EditValue Is Nothing _
-                               OrElse Me.NonDeductCalcEdit.EditValue Is DBNull.Value Then
+                        If Me.NonDeductCalcEdit.EditValue Is Nothing _
+                               OrElse Me.NonDeductCalcEdit.EditValue Is DBNull.Value _
+                               OrElse Me.NonDeductCalcEdit.EditValue <= 0D Then
                             'No non deduct amt, can't save
                             MsgBox("You must enter a Non deductible amount for a Quid Pro Quo type.")
                             Exit Sub
                         End If
-                        If Me.TitheDeductibleCalcEdit.EditValue <= 0D _
-                               OrElse Me.TitheDeductibleCalcEdit.EditValue Is Nothing _
-                               OrElse Me.TitheDeductibleCalcEdit.EditValue Is DBNull.Value Then
+                        If Me.TitheDeductibleCalcEdit.EditValue Is Nothing _
+                               OrElse Me.TitheDeductibleCalcEdit.EditValue Is DBNull.Value _
+                               OrElse Me.TitheDeductibleCalcEdit.EditValue <= 0D Then
                             'No deduct amt, can't save
                             MsgBox("You must enter a Deductible amount for a Quid Pro Quo type.")
                             Exit Sub
@@ -201,18 +202,18 @@ Public Class garvanexFormEditDonation
                         garvanexFormTithes.TithesTableAdapterSQLite.SaveChanges(Me.TitheDeductibleCalcEdit.EditValue, 0.0D, Me.NonDeductCalcEdit.EditValue, Me.LookUpEditAccount.Text, Me.TheDateDateEdit.EditValue, Me.CheckNumTextEdit.EditValue, Me.NoteMemoEdit.Text, AccountID)
                     Else
                         If UCase(Me.LookUpEditAccount.GetColumnValue("AccountType")) = "NONDEDUCTIBLE" Then
-                            If Me.NonDeductCalcEdit.EditValue <= 0D _
-                               OrElse Me.NonDeductCalcEdit.EditValue Is Nothing _
-                               OrElse Me.NonDeductCalcEdit.EditValue Is DBNull.Value Then
+                            If Me.NonDeductCalcEdit.EditValue Is Nothing _
+                               OrElse Me.NonDeductCalcEdit.EditValue Is DBNull.Value _
+                               OrElse Me.NonDeductCalcEdit.EditValue <= 0D Then
                                 'No non deduct amt, can't save
                                 MsgBox("You must enter a Non deductible amount.")
                                 Exit Sub
                             End If
                             garvanexFormTithes.TithesTableAdapterSQLite.SaveChanges(0.0D, 0.0D, Me.NonDeductCalcEdit.EditValue, Me.LookUpEditAccount.Text, Me.TheDateDateEdit.EditValue, Me.CheckNumTextEdit.EditValue, Me.NoteMemoEdit.Text, AccountID)
                         Else
-                            If Me.TitheDeductibleCalcEdit.EditValue <= 0D _
-                                OrElse Me.TitheDeductibleCalcEdit.EditValue Is Nothing _
-                                OrElse Me.TitheDeductibleCalcEdit.EditValue Is DBNull.Value Then
+                            If Me.TitheDeductibleCalcEdit.EditValue Is Nothing _
+                                OrElse Me.TitheDeductibleCalcEdit.EditValue Is DBNull.Value _
+                                OrElse Me.TitheDeductibleCalcEdit.EditValue <= 0D Then
                                 'No deduct amount, can't save
                                 MsgBox("You must enter a Deductible amount.")
                                 Exit Sub
@@ -262,10 +263,15 @@ Public Class garvanexFormEditDonation
         End Try
     End Sub
 
+    Private AccountInitialized As Boolean = False
+
     Private Sub garvanexFormEditDonation_Activated(sender As Object, e As EventArgs) Handles Me.Activated
-        ' Activated fires again each time the form regains focus, so this resets the account to
-        ' the grid row's AccountNum each time.
-        Me.LookUpEditAccount.Text = garvanexFormTithes.GridView2.GetFocusedRowCellValue("AccountNum")
+        ' Activated fires again each time the form regains focus, so the account is set to
+        ' the grid row's AccountNum only on the first activation after Load.
+        If Not AccountInitialized Then
+            Me.LookUpEditAccount.Text = garvanexFormTithes.GridView2.GetFocusedRowCellValue("AccountNum")
+            AccountInitialized = True
+        End If
         Me.LookUpEditAccount.ClosePopup()
     End Sub
 
