@@ -278,6 +278,7 @@ Partial Public Class garvanexFormReports
                 MemStream.Position = 0
                 ' Empties the stream so the next save starts from a clean stream.
                 MemStream.SetLength(0)
+                RestoreGroup = False
             End Try
         End If
 
