@@ -156,7 +156,7 @@ Partial Public Class garvanexFormReports
             Try
                 Me.ReportsTableAdapterSQLite.Update(Me.DataSetReportsSQLite.Reports)   'This does the actual update to the database
                 RefreshReports(ReportsBindingSource)
-            Catch ex As Exception
+            Catch ex As Exception When Not TypeOf ex Is DBConcurrencyException
                 MsgBox(ex.Message)
             End Try
             If CurrentReportID > 0 Then
