@@ -346,6 +346,8 @@ Partial Public Class garvanexFormReports
             designPanel.OpenReport(xr)
             ' Modal, so this handler waits until the designer closes.
             designform.ShowDialog()
+            designForm2.Dispose()
+            designform.Dispose()
 
             Cursor.Current = Cursors.Default
         Else
@@ -373,6 +375,7 @@ Partial Public Class garvanexFormReports
             MsgBox(ex.Message)
         End Try
 
+        SetViewReportGetData("SetReport")
         ' A copied template starts from the stored report of the selected template when it has
         ' one.
         If Trim(ReportsR.ReportStream) <> "" Then     ' Use template from db
@@ -469,6 +472,8 @@ Partial Public Class garvanexFormReports
         xr.ScriptLanguage = ScriptLanguage.VisualBasic
         designPanel.OpenReport(xr)
         designform.ShowDialog()
+        designForm2.Dispose()
+        designform.Dispose()
 
         Cursor.Current = Cursors.Default
 
