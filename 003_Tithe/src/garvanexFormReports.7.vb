@@ -179,7 +179,10 @@ Partial Public Class garvanexFormReports
         Public Sub New()
         End Sub
         Private Sub RevName_BeforePrint(sender As Object, e As Drawing.Printing.PrintEventArgs) Handles Me.BeforePrint
-            Me.Text = MyFunc.RevName(CStr(Me.GetReport().GetCurrentColumnValue("LabelName")))
+            Me.Text = ""
+            If Not IsDBNull(Me.GetReport().GetCurrentColumnValue("LabelName")) Then
+                Me.Text = MyFunc.RevName(CStr(Me.GetReport().GetCurrentColumnValue("LabelName")))
+            End If
         End Sub
     End Class
 
