@@ -77,6 +77,11 @@ Partial Public Class garvanexFormTithes
             End Using
         End If
 
+        If XtraReport Is Nothing Then
+            MsgBox("The selected report has no layout.")
+            Exit Sub
+        End If
+
         XtraReport.DataSource = MyData
         XtraReport.DataMember = "MyData"
         'Set a filter string (rows that match the filter will be printed)
@@ -140,6 +145,7 @@ Partial Public Class garvanexFormTithes
                     TithesTableAdapterSQLite.FillByTitherID(DataSetTithesSQLite.Tithes, 9999999999999999)
                 End If
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
             If TithesId > 0 Then
                 TithesBindingSource.Position = TithesBindingSource.Find("TithesID", TithesId)
