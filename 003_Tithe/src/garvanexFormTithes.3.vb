@@ -97,14 +97,16 @@ Partial Public Class garvanexFormTithes
     ''' Removes every row of Tithes with no filter; giver rows are not touched.
     ''' </summary>
     Public Sub SQLiteDeleteAllTithes()
-        Dim conn As New SQLiteConnection
-        conn.ConnectionString = My.Settings.TitheConnectionStringSQLite
-        conn.Open()
-        Dim cmd As SQLiteCommand = conn.CreateCommand
-        cmd.CommandText = "DELETE FROM [Tithes];"
-        cmd.ExecuteNonQuery()
-        cmd.Dispose()
-        conn.Close()
+        Using conn As New SQLiteConnection
+            conn.ConnectionString = My.Settings.TitheConnectionStringSQLite
+            conn.Open()
+            Using cmd As SQLiteCommand = conn.CreateCommand
+                cmd.CommandText = "DELETE FROM [Tithes];"
+                cmd.ExecuteNonQuery()
+                cmd.Dispose()
+            End Using
+            conn.Close()
+        End Using
     End Sub
 
     ''' <summary>
@@ -112,20 +114,22 @@ Partial Public Class garvanexFormTithes
     ''' without the other.
     ''' </summary>
     Public Sub SQLiteDeleteAccount(ByVal Act As String)
-        Dim conn As New SQLiteConnection
-        conn.ConnectionString = My.Settings.TitheConnectionStringSQLite
-        conn.Open()
-        Dim cmd As SQLiteCommand = conn.CreateCommand
+        Using conn As New SQLiteConnection
+            conn.ConnectionString = My.Settings.TitheConnectionStringSQLite
+            conn.Open()
+            Using cmd As SQLiteCommand = conn.CreateCommand
 
-        ' The one parameter serves both statements in the command text.
-        cmd.Parameters.AddWithValue("@AccountNum", Act)
-        cmd.CommandText = "BEGIN TRANSACTION; DELETE FROM Tithes WHERE " & _
-                          "(ACCOUNTNUM = @AccountNum); DELETE FROM Accounts " & _
-                          "WHERE (ACCOUNTNUM = @AccountNum);END TRANSACTION;"
+                ' The one parameter serves both statements in the command text.
+                cmd.Parameters.AddWithValue("@AccountNum", Act)
+                cmd.CommandText = "BEGIN TRANSACTION; DELETE FROM Tithes WHERE " & _
+                                  "(ACCOUNTNUM = @AccountNum); DELETE FROM Accounts " & _
+                                  "WHERE (ACCOUNTNUM = @AccountNum);END TRANSACTION;"
 
-        cmd.ExecuteNonQuery()
-        cmd.Dispose()
-        conn.Close()
+                cmd.ExecuteNonQuery()
+                cmd.Dispose()
+            End Using
+            conn.Close()
+        End Using
     End Sub
 
     Private Sub DataRowChanging(ByVal sender As Object, ByVal e As System.Data.DataRowChangeEventArgs)
@@ -149,8 +153,8 @@ Partial Public Class garvanexFormTithes
             End If
             RichTextBoxAddressLabel.Text = ""
             If TitherBindingSource.Position >= 0 Then
-                RichTextBoxAddressLabel.Text = RevName(TitherR.LabelName)
                 If Not IsNothing(TitherR) Then
+                    RichTextBoxAddressLabel.Text = RevName(TitherR.LabelName)
                     ' Only rows that are saved or edited get the full card and a grid refill; a
                     ' newly added row shows just its name.
                     If (TitherR.RowState = DataRowState.Modified) Or (TitherR.RowState = DataRowState.Unchanged) Then
@@ -178,6 +182,7 @@ Partial Public Class garvanexFormTithes
             DisplayStats(garvanexFormDefaults.DefaultsR.TitheStats)
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
 
@@ -428,11 +433,7 @@ Partial Public Class garvanexFormTithes
     Private Sub TithesBindingSource_AddingNew(sender As Object, e As AddingNewEventArgs) Handles TithesBindingSource.AddingNew
         Try
             TitherR = DataSetTitherSQLite.Tither.Rows(TitherBindingSource.Position)
-            ' This local hides the shared TithesR, so the shared current-row reference is not
-            ' changed here.
-            Dim TithesR As DataSetTithesSQLite.TithesRow
-            TithesR = DataSetTithesSQLite.Tithes.Rows(TithesBindingSource.Position)
-            TithesR.TitherID = TitherR.TitherID
+            DataSetTithesSQLite.Tithes.Columns("TitherID").DefaultValue = TitherR.TitherID
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
@@ -456,7 +457,7 @@ Partial Public Class garvanexFormTithes
             End If
 
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
 
