@@ -340,11 +340,11 @@ Partial Public Class garvanexFormTithes
         ' all reports cover the same range.
         weFooTA.Fill(weFooDS.Tither, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
         weFooDT = weFooDS.Tither
-        ' IIf evaluates both branches, so TitherR.TitherID is read even when only-this-name is
-        ' unchecked. TitherR must hold a row before any donation or receipt report is run. When
+        ' If() evaluates only the chosen branch, so TitherR.TitherID is read only when
+        ' only-this-name is checked. When
         ' checked, the report keeps only that donor; otherwise donors flagged DontPrintDonationRpt
         ' are left out.
-        Dim filter As String = IIf(Me.RadioButtonOnlyThisName.Checked, "[TitherID]='" & TitherR.TitherID.ToString & "'", "[DontPrintDonationRpt] <> 'True'")
+        Dim filter As String = If(Me.RadioButtonOnlyThisName.Checked, "[TitherID]='" & TitherR.TitherID.ToString & "'", "[DontPrintDonationRpt] <> 'True'")
         If garvanexFormDefaults.DefaultsR.ActTypes = True Then
             If garvanexFormDefaults.DefaultsR.Pledge = True Then
                 ' The Name expression picks the report layout. The text must match the layout's
@@ -380,7 +380,7 @@ Partial Public Class garvanexFormTithes
         Me.DateEditEndDate.DateTime = SetTimeTo2359(Me.DateEditEndDate.DateTime)
         weFooTA.Fill(weFooDS.Tither, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
         weFooDT = weFooDS.Tither
-        Dim filter As String = IIf(Me.RadioButtonOnlyThisName.Checked, "[TitherID]='" & TitherR.TitherID.ToString & "'", "[DontPrintDonationRpt] <> 'True'")
+        Dim filter As String = If(Me.RadioButtonOnlyThisName.Checked, "[TitherID]='" & TitherR.TitherID.ToString & "'", "[DontPrintDonationRpt] <> 'True'")
         If garvanexFormDefaults.DefaultsR.ActTypes = True Then
             If garvanexFormDefaults.DefaultsR.Pledge = True Then
                 PreviewReport(weFooDT, "Name = 'Donation Details-AT'", filter)
@@ -412,7 +412,7 @@ Partial Public Class garvanexFormTithes
         Me.DateEditEndDate.DateTime = SetTimeTo2359(Me.DateEditEndDate.DateTime)
         weFooTA.Fill(weFooDS.Tither, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
         weFooDT = weFooDS.Tither
-        Dim filter As String = IIf(Me.RadioButtonOnlyThisName.Checked, "[TitherID]='" & TitherR.TitherID.ToString & "'", "[DontPrintDonationRpt] <> 'True'")
+        Dim filter As String = If(Me.RadioButtonOnlyThisName.Checked, "[TitherID]='" & TitherR.TitherID.ToString & "'", "[DontPrintDonationRpt] <> 'True'")
         If garvanexFormDefaults.DefaultsR.ActTypes = True Then
             If garvanexFormDefaults.DefaultsR.Pledge = True Then
                 PreviewReport(weFooDT, "Name = 'Donation Combo-AT'", filter)
@@ -443,7 +443,7 @@ Partial Public Class garvanexFormTithes
         Me.DateEditEndDate.DateTime = SetTimeTo2359(Me.DateEditEndDate.DateTime)
         weFooTA.Fill(weFooDS.Tither, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
         weFooDT = weFooDS.Tither
-        Dim filter As String = IIf(Me.RadioButtonOnlyThisName.Checked, "[TitherID]='" & TitherR.TitherID.ToString & "'", "[DontPrintDonationRpt] <> 'True'")
+        Dim filter As String = If(Me.RadioButtonOnlyThisName.Checked, "[TitherID]='" & TitherR.TitherID.ToString & "'", "[DontPrintDonationRpt] <> 'True'")
         ' Canadian receipts follow the same ActTypes and Pledge choices as the other reports.
         If garvanexFormDefaults.DefaultsR.Canadian = True Then
             If garvanexFormDefaults.DefaultsR.ActTypes = True Then
