@@ -107,7 +107,11 @@ Public Class garvanexFormAccounts
                 End If
             End If
             Try
-                If cTL.Tag <> "1" And cTL.Tag <> "2" Then cTL.Font = New Font(cTL.Font.FontFamily, newSize, cTL.Font.Style, GraphicsUnit.Point)
+                If cTL.Tag <> "1" And cTL.Tag <> "2" Then
+                    Dim OldFont As Font = cTL.Font
+                    cTL.Font = New Font(OldFont.FontFamily, newSize, OldFont.Style, GraphicsUnit.Point)
+                    If OldFont IsNot AControlFont(i) AndAlso OldFont IsNot cTL.Parent.Font Then OldFont.Dispose()
+                End If
             Catch ex As Exception
                 MsgBox(ex.Message, 16)
             End Try

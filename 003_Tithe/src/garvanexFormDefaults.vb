@@ -398,7 +398,9 @@ Public Class garvanexFormDefaults
                 If (cont.Tag <> "1") And (cont.Tag <> "2") Then
                     ' Size comes from the font recorded at load, so repeated resizes do not
                     ' compound.
-                    cont.Font = New System.Drawing.Font(cont.Font.FontFamily, font_height, cont.Font.Style, System.Drawing.GraphicsUnit.Point)
+                    Dim OldFont As System.Drawing.Font = cont.Font
+                    cont.Font = New System.Drawing.Font(OldFont.FontFamily, font_height, OldFont.Style, System.Drawing.GraphicsUnit.Point)
+                    If OldFont IsNot AControlFont(index) AndAlso OldFont IsNot cont.Parent.Font Then OldFont.Dispose()
                 End If
 
             Catch ex As Exception

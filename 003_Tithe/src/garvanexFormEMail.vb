@@ -129,7 +129,9 @@ Public Class garvanexFormEMail
             '*********************************************
             Try
                 If (ctl.Tag <> "1" And ctl.Tag <> "2") Then
-                    ctl.Font = New Font(ctl.Font.FontFamily, NewFontSize, ctl.Font.Style, GraphicsUnit.Point)
+                    Dim OldFont As Font = ctl.Font
+                    ctl.Font = New Font(OldFont.FontFamily, NewFontSize, OldFont.Style, GraphicsUnit.Point)
+                    If OldFont IsNot AControlFont(i) AndAlso OldFont IsNot ctl.Parent.Font Then OldFont.Dispose()
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical)

@@ -71,8 +71,10 @@ Public Class garvanexFormEditDonation
             Try
                 If (c.Tag <> "1") And _
                    (c.Tag <> "2") Then
-                    c.Font = New System.Drawing.Font(c.Font.FontFamily, NewSize, c.Font.Style, _
+                    Dim OldFont As System.Drawing.Font = c.Font
+                    c.Font = New System.Drawing.Font(OldFont.FontFamily, NewSize, OldFont.Style, _
                     System.Drawing.GraphicsUnit.Point)
+                    If OldFont IsNot AControlFont(i) AndAlso OldFont IsNot c.Parent.Font Then OldFont.Dispose()
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical)

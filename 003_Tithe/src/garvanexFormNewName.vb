@@ -161,9 +161,12 @@ Public Class garvanexFormNewName
             End If
 
             Try
-                If (ctl.Tag <> "1" And ctl.Tag <> "2") Then _
-                    ctl.Font = New Font(ctl.Font.FontFamily,
-                                   newSize, ctl.Font.Style, System.Drawing.GraphicsUnit.Point)
+                If (ctl.Tag <> "1" And ctl.Tag <> "2") Then
+                    Dim OldFont As Font = ctl.Font
+                    ctl.Font = New Font(OldFont.FontFamily,
+                                   newSize, OldFont.Style, System.Drawing.GraphicsUnit.Point)
+                    If OldFont IsNot AControlFont(i) AndAlso OldFont IsNot ctl.Parent.Font Then OldFont.Dispose()
+                End If
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try

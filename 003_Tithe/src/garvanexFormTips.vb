@@ -105,7 +105,9 @@ Public Class garvanexFormTips
             End If
             Try
                 If ctmp.Tag <> "1" And ctmp.Tag <> "2" Then
-                    ctmp.Font = New Font(ctmp.Font.FontFamily, size, ctmp.Font.Style, GraphicsUnit.Point)
+                    Dim OldFont As Font = ctmp.Font
+                    ctmp.Font = New Font(OldFont.FontFamily, size, OldFont.Style, GraphicsUnit.Point)
+                    If OldFont IsNot AControlFont(i) AndAlso OldFont IsNot ctmp.Parent.Font Then OldFont.Dispose()
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical)

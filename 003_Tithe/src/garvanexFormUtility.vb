@@ -128,7 +128,9 @@ Public Class garvanexFormUtility
       End If
       Try
         If ctlChild.Tag <> "1" And ctlChild.Tag <> "2" Then
-          ctlChild.Font = New Font(ctlChild.Font.FontFamily, NewSize, ctlChild.Font.Style, GraphicsUnit.Point)
+          Dim OldFont As Font = ctlChild.Font
+          ctlChild.Font = New Font(OldFont.FontFamily, NewSize, OldFont.Style, GraphicsUnit.Point)
+          If OldFont IsNot AControlFont(I) AndAlso OldFont IsNot ctlChild.Parent.Font Then OldFont.Dispose()
         End If
       Catch ex As Exception
               MsgBox(ex.Message, MsgBoxStyle.Critical)
