@@ -186,7 +186,9 @@ Public Class garvanexFormUtility
   End Sub
 
   Private Sub ButtonImportFromATithe4ExpFile_Click(sender As Object, e As EventArgs) Handles ButtonImportFromATithe4ExpFile.Click
+    ButtonImportFromATithe4ExpFile.Enabled = False
     ImportFromTithe4ExportFile()
+    ButtonImportFromATithe4ExpFile.Enabled = True
     LabelImportMessage.Text = "Do not close this window while the import is in progress."
   End Sub
 
