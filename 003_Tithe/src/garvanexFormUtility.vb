@@ -282,6 +282,7 @@ Public Class garvanexFormUtility
       End If
     Else
       cmd.Dispose()
+      con.Close()
       Exit Sub
     End If
 
@@ -491,6 +492,7 @@ Public Class garvanexFormUtility
       ' only if both passes finished without an exception reaching the outer Catch.
       TitherTableAdapter.ReplaceAllPhone2WithBlank()
     Catch ex As Exception
+      con.Close()
       MsgBox(ex.Message)
     End Try
     Text = "Tithes"
