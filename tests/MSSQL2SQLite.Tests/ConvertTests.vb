@@ -25,7 +25,8 @@ INSERT INTO Tithes VALUES (1, 1, 100, 0, '100', '2024-01-07 00:00:00', '1001', N
  (2, 2, 50, 0, '200', '2024-01-14 00:00:00', NULL, NULL),
  (3, 1, 75, 0, '300', '2024-02-03 00:00:00', '1002', 'Nondeduct ($25.00) dinner'),
  (4, 3, 0, 520, '100', '2024-01-01 00:00:00', NULL, 'Pledge 2024'),
- (5, 2, 40, 0, '400', '2024-03-01 00:00:00', NULL, 'Books');
+ (5, 2, 40, 0, '400', '2024-03-01 00:00:00', NULL, 'Books'),
+ (6, 2, 30, 0, '300', '2024-03-02 00:00:00', NULL, 'Nondeduct (25.00) raffle');
 INSERT INTO Defaults (DefaultsID, Header1, Header2, Header3, Header4, Canadian, DonationMsg, ReceiptMsg) VALUES
  (1, 'First Church', '10 Church St', 'Springfield, IL 62701', '(217) 555-0100', 0, 'Thank you for your gifts.', 'No goods or services were provided.');"
 
@@ -97,12 +98,13 @@ INSERT INTO Defaults (DefaultsID, Header1, Header2, Header3, Header4, Canadian, 
                      Rows("SELECT TitherID, Envelope, LabelName, Address, City, State, Zip, Email, SendReportsViaEMail, MailList2, TitherNote FROM Tither ORDER BY TitherID"))
         Assert.Equal({"1|100|General Fund|Deductible|Weekly offering", "2|200|Coffee|Nondeductible|", "3|300|Dinner|Quid Pro Quo|"},
                      Rows("SELECT * FROM Accounts ORDER BY AccountID"))
-        ' The nondeductible gift moves to NonDeductAmt, the quid pro quo note gives 25 of it, the
-        ' pledge becomes a pledge row, and the Non-Cash gift is left out.
+        ' The nondeductible gift moves to NonDeductAmt, the quid pro quo note gives 25 of it (a note
+        ' with no "$" gives none), the pledge becomes a pledge row, and the Non-Cash gift is left out.
         Assert.Equal({"1|1|100.0|0.0|0.0|100|2024-01-07|1001|",
                       "2|2|0.0|0.0|50.0|200|2024-01-14||",
                       "3|1|75.0|0.0|25.0|300|2024-02-03|1002|Nondeduct ($25.00) dinner",
-                      "4|3|0.0|520.0|0.0|100|2024-01-01||Pledge 2024"},
+                      "4|3|0.0|520.0|0.0|100|2024-01-01||Pledge 2024",
+                      "6|2|30.0|0.0|0.0|300|2024-03-02||Nondeduct (25.00) raffle"},
                      Rows("SELECT TithesID, TitherID, TitheAmt, PledgeAmt, NonDeductAmt, AccountNum, date(TheDate), CheckNum, TithesNote FROM Tithes ORDER BY TithesID"))
         Assert.Equal({"First Church|10 Church St|Springfield, IL 62701|(217) 555-0100|0|1|1|Thank you for your gifts.|No goods or services were provided."},
                      Rows("SELECT Header1, Header2, Header3, Header4, Canadian, Pledge, ActTypes, DonationMsg, ReceiptMsg FROM Defaults"))

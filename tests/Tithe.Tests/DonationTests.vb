@@ -121,11 +121,18 @@ Public Class DonationTests
         OpenOnADonor()
         t.TithesTableAdapterSQLite.InsertQuery(donor, 50D, 0D, 0D, "100", Today, "", "")
         t.RefreshTithes(t.TithesBindingSource)
+        Dim accounts As New List(Of String)
+        ' Xvfb has no window manager to activate the dialog; its Activated handler runs as it would.
+        Dim activate = Sub(f As Form) GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {EventArgs.Empty})
         Dim zero As Action(Of Form) = Sub(f)
                                           Dim ed = CType(f, garvanexFormEditDonation)
+                                          activate(ed)
+                                          ed.LookUpEditAccount.Text = "150"
                                           ed.TitheDeductibleCalcEdit.Value = 0D
                                           ed.ButtonSave.PerformClick()
                                           Assert.True(ed.Visible)
+                                          activate(ed) ' back from the message box
+                                          accounts.Add(ed.LookUpEditAccount.Text)
                                           ed.ButtonExit.PerformClick()
                                       End Sub
         Using dlg As New DialogAnswerer(zero, "OK")
@@ -134,6 +141,8 @@ Public Class DonationTests
         End Using
         Dim change As Action(Of Form) = Sub(f)
                                             Dim ed = CType(f, garvanexFormEditDonation)
+                                            activate(ed)
+                                            accounts.Add(ed.LookUpEditAccount.Text)
                                             ed.TitheDeductibleCalcEdit.Value = 75D
                                             ed.TheDateDateEdit.DateTime = Today.AddDays(-3)
                                             ed.NoteMemoEdit.Text = "Easter"
@@ -143,6 +152,8 @@ Public Class DonationTests
             t.ButtonEditDonation.PerformClick()
         End Using
         Assert.Equal(New Object() {75.0, Today.AddDays(-3), "Easter"}, New Object() {Row(0)("TitheAmt"), Row(0)("TheDate"), Row(0)("TithesNote")})
+        ' The account picked before the message stays; the next Edit Row starts from the row's own.
+        Assert.Equal({"150", "100"}, accounts)
     End Sub
 
     <Fact>

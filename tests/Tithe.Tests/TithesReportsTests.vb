@@ -98,6 +98,15 @@ Public Class TithesReportsTests
     End Sub
 
     <Fact>
+    Public Sub AReportForAllNamesRunsWithNoNameInTheList()
+        t = OpenTithes(tithe)
+        t.TabControlTithes.SelectedTab = t.TabPageReports
+        GetType(Form).GetMethod("OnActivated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(t, {EventArgs.Empty})
+        t.RadioButtonAllNames.Checked = True
+        Assert.DoesNotContain("Total for", Preview(t.ButtonDonationSummary))
+    End Sub
+
+    <Fact>
     Public Sub DonationDetailsAndComboListEachGiftWithTotals()
         OpenWithGifts()
         Dim details = Preview(t.ButtonDonationDetails)
