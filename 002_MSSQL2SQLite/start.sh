@@ -9,7 +9,7 @@ case ${LANG:-C} in C|C.*|POSIX) export LANG=en_US.UTF-8 ;; esac
 mkdir -p "$SYSTEMDRIVE"
 exe="$here/src/bin/Debug/net48/MSSQL2SQLite.exe"
 
-# --- SQL Server stand-in and its Kerberos realm (stubs/SqlExpress, issue 13 part B) ---
+# --- SQL Server stand-in and its Kerberos realm (stubs/SqlExpress) ---
 # They are started here and stopped when the program ends; the program gets the Kerberos settings.
 sqlexpress="$here/../stubs/SqlExpress/sqlexpress.sh"
 krb5env=$("$sqlexpress" start) || exit 1

@@ -18,7 +18,7 @@ for a in "$@"; do
 done
 exe="$here/src/bin/Debug/net48/Tithe.exe"
 
-# --- SMTP server for the program's e-mail (003_Tithe/smtp.sh, issue 11) ---
+# --- SMTP server for the program's e-mail (003_Tithe/smtp.sh) ---
 # Debian's aiosmtpd on 127.0.0.1:${SMTP_PORT:-2525} (the port in the seed Defaults row) keeps every
 # message the program sends in the Maildir $SYSTEMDRIVE/smtp/mail; it stops when the program ends.
 "$here/smtp.sh" start "$SYSTEMDRIVE/smtp"

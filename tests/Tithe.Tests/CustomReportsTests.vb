@@ -6,7 +6,7 @@ Imports DevExpress.XtraReports.UserDesigner
 Imports Tithe
 
 ''' <summary>
-''' Issue 10 jobs: Custom Reports, opened from the Tithes window on a fresh data folder that holds
+''' The jobs of Custom Reports, opened from the Tithes window on a fresh data folder that holds
 ''' two donors, three gifts and two accounts.
 ''' </summary>
 Public Class CustomReportsTests

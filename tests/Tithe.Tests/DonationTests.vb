@@ -1,6 +1,6 @@
 Imports Tithe
 
-''' <summary>Issue 8: gifts, pledges and pre-paid pledges on garvanexFormNewDonation, and Edit Row and Delete Row.</summary>
+''' <summary>Gifts, pledges and pre-paid pledges on garvanexFormNewDonation, and Edit Row and Delete Row.</summary>
 Public Class DonationTests
     Implements IDisposable
 

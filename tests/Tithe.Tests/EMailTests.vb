@@ -3,7 +3,7 @@ Imports System.Text.RegularExpressions
 Imports Tithe
 
 ''' <summary>
-''' Issue 11 jobs: the SMTP test from Options and e-mailing reports to donors from Custom Reports,
+''' The e-mail jobs: the SMTP test from Options and e-mailing reports to donors from Custom Reports,
 ''' with the e-mail features turned on from the main menu. What the SMTP server received is read
 ''' from its Maildir (TITHE_MAILDIR, kept by 003_Tithe/smtp.sh, which ./test.sh starts).
 ''' </summary>

@@ -3,7 +3,7 @@ Imports Tithe
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Issue 6 jobs: start, Options (church information), password, registration, About and Tips,
+''' The jobs of start, Options (church information), password, registration, About and Tips,
 ''' each run from the main window on a fresh data folder.
 ''' </summary>
 Public Class StartAndOptionsTests

@@ -5,7 +5,7 @@ Imports DevExpress.XtraReports.UI
 Imports Tithe
 
 ''' <summary>
-''' Issue 9: the reports of the Tithes window's Reports tab, from the program's start, on three
+''' The reports of the Tithes window's Reports tab, from the program's start, on three
 ''' donors with gifts this year on a Deductible (100), a Nondeductible (200) and a Quid Pro Quo
 ''' (300) account, a pledge, and one gift of last year.
 ''' </summary>

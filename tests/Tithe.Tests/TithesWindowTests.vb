@@ -40,7 +40,7 @@ Friend Module TithesWindow
     End Function
 End Module
 
-''' <summary>Issue 7: the jobs of the Tithes window, from the program's start.</summary>
+''' <summary>The jobs of the Tithes window, from the program's start.</summary>
 Public Class TithesWindowTests
     Implements IDisposable
 

@@ -1,7 +1,7 @@
 Imports Tithe
 
 ''' <summary>
-''' Issue 12 jobs: the Utility window, opened from the Tithes window's Utility button (or File,
+''' The Utility window, opened from the Tithes window's Utility button (or File,
 ''' Utility), imports a CSV file or a Tithe 4 export, deletes gifts or all data, and replaces a
 ''' gift date.
 ''' </summary>
