@@ -322,46 +322,45 @@ Partial Public Class garvanexFormTithes
         End If
     End Sub
     Private Sub ButtonDonationSummary_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDonationSummary.Click
-        Dim weFooDS As New DataSetQueryDonationsSQLite
-        Dim weFooTA As New DataSetQueryDonationsSQLiteTableAdapters.TitherTableAdapter
-        Dim weFooDT As New DataSetQueryDonationsSQLite.TitherDataTable
+        Dim ReportDataSet As New DataSetQueryDonationsSQLite
+        Dim ReportTableAdapter As New DataSetQueryDonationsSQLiteTableAdapters.TitherTableAdapter
+        Dim ReportTable As New DataSetQueryDonationsSQLite.TitherDataTable
 
         Cursor.Current = Cursors.WaitCursor
 
         ' Constraints are off so query rows that would break the typed table's key or non-null
         ' rules still load instead of failing the fill.
-        weFooDS.EnforceConstraints = False
+        ReportDataSet.EnforceConstraints = False
         ' ClearBeforeFill keeps repeated runs from appending to rows already in the table.
-        weFooTA.ClearBeforeFill = True
+        ReportTableAdapter.ClearBeforeFill = True
         ' The end date is moved to 23:59 and written back to the editor, so gifts made during the
         ' final day fall inside the range. The same adjusted value is shown on the next run.
         Me.DateEditEndDate.DateTime = SetTimeTo2359(Me.DateEditEndDate.DateTime)
         ' Every report button adjusts the start and end bounds the same way. Keep them matched so
         ' all reports cover the same range.
-        weFooTA.Fill(weFooDS.Tither, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
-        weFooDT = weFooDS.Tither
+        ReportTableAdapter.Fill(ReportDataSet.Tither, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
+        ReportTable = ReportDataSet.Tither
         ' If() evaluates only the chosen branch, so TitherR.TitherID is read only when
-        ' only-this-name is checked. When
-        ' checked, the report keeps only that donor; otherwise donors flagged DontPrintDonationRpt
-        ' are left out.
+        ' only-this-name is checked. Then the report keeps only that donor; otherwise donors
+        ' flagged DontPrintDonationRpt are left out.
         Dim filter As String = If(Me.RadioButtonOnlyThisName.Checked, "[TitherID]='" & TitherR.TitherID.ToString & "'", "[DontPrintDonationRpt] <> 'True'")
         If garvanexFormDefaults.DefaultsR.ActTypes = True Then
             If garvanexFormDefaults.DefaultsR.Pledge = True Then
                 ' The Name expression picks the report layout. The text must match the layout's
                 ' name exactly, including the -AT or -Basic suffix.
-                PreviewReport(weFooDT, "Name = 'Donation Summary-AT'", filter)
+                PreviewReport(ReportTable, "Name = 'Donation Summary-AT'", filter)
             Else
                 ' No-pledge layouts keep only rows with a deductible or non-deductible amount, so
                 ' rows that hold only a pledge are dropped.
                 filter = "([NonDeductAmt] > '0.0' or [TitheAmt] > '0.0') and " & filter
-                PreviewReport(weFooDT, "Name = 'Donation Summary No Pledges-AT'", filter)
+                PreviewReport(ReportTable, "Name = 'Donation Summary No Pledges-AT'", filter)
             End If
         Else
             If garvanexFormDefaults.DefaultsR.Pledge = True Then
-                PreviewReport(weFooDT, "Name = 'Donation Summary-Basic'", filter)
+                PreviewReport(ReportTable, "Name = 'Donation Summary-Basic'", filter)
             Else
                 filter = "([NonDeductAmt] > '0.0' or [TitheAmt] > '0.0') and " & filter
-                PreviewReport(weFooDT, "Name = 'Donation Summary No Pledges-Basic'", filter)
+                PreviewReport(ReportTable, "Name = 'Donation Summary No Pledges-Basic'", filter)
             End If
         End If
         Cursor.Current = Cursors.Default
@@ -369,31 +368,31 @@ Partial Public Class garvanexFormTithes
     End Sub
 
     Private Sub ButtonDonationDetails_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDonationDetails.Click
-        Dim weFooDS As New DataSetQueryDonationsSQLite
-        Dim weFooTA As New DataSetQueryDonationsSQLiteTableAdapters.TitherTableAdapter
-        Dim weFooDT As New DataSetQueryDonationsSQLite.TitherDataTable
+        Dim ReportDataSet As New DataSetQueryDonationsSQLite
+        Dim ReportTableAdapter As New DataSetQueryDonationsSQLiteTableAdapters.TitherTableAdapter
+        Dim ReportTable As New DataSetQueryDonationsSQLite.TitherDataTable
 
         Cursor.Current = Cursors.WaitCursor
 
-        weFooDS.EnforceConstraints = False
-        weFooTA.ClearBeforeFill = True
+        ReportDataSet.EnforceConstraints = False
+        ReportTableAdapter.ClearBeforeFill = True
         Me.DateEditEndDate.DateTime = SetTimeTo2359(Me.DateEditEndDate.DateTime)
-        weFooTA.Fill(weFooDS.Tither, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
-        weFooDT = weFooDS.Tither
+        ReportTableAdapter.Fill(ReportDataSet.Tither, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
+        ReportTable = ReportDataSet.Tither
         Dim filter As String = If(Me.RadioButtonOnlyThisName.Checked, "[TitherID]='" & TitherR.TitherID.ToString & "'", "[DontPrintDonationRpt] <> 'True'")
         If garvanexFormDefaults.DefaultsR.ActTypes = True Then
             If garvanexFormDefaults.DefaultsR.Pledge = True Then
-                PreviewReport(weFooDT, "Name = 'Donation Details-AT'", filter)
+                PreviewReport(ReportTable, "Name = 'Donation Details-AT'", filter)
             Else
                 filter = "([NonDeductAmt] > '0.0' or [TitheAmt] > '0.0') and " & filter
-                PreviewReport(weFooDT, "Name = 'Donation Details No Pledges-AT'", filter)
+                PreviewReport(ReportTable, "Name = 'Donation Details No Pledges-AT'", filter)
             End If
         Else
             If garvanexFormDefaults.DefaultsR.Pledge = True Then
-                PreviewReport(weFooDT, "Name = 'Donation Details-Basic'", filter)
+                PreviewReport(ReportTable, "Name = 'Donation Details-Basic'", filter)
             Else
                 filter = "([NonDeductAmt] > '0.0' or [TitheAmt] > '0.0') and " & filter
-                PreviewReport(weFooDT, "Name = 'Donation Details No Pledges-Basic'", filter)
+                PreviewReport(ReportTable, "Name = 'Donation Details No Pledges-Basic'", filter)
             End If
         End If
         Cursor.Current = Cursors.Default
@@ -401,66 +400,66 @@ Partial Public Class garvanexFormTithes
     End Sub
 
     Private Sub ButtonDonationCombo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDonationCombo.Click
-        Dim weFooDS As New DataSetQueryDonationsSQLite
-        Dim weFooTA As New DataSetQueryDonationsSQLiteTableAdapters.TitherTableAdapter
-        Dim weFooDT As New DataSetQueryDonationsSQLite.TitherDataTable
+        Dim ReportDataSet As New DataSetQueryDonationsSQLite
+        Dim ReportTableAdapter As New DataSetQueryDonationsSQLiteTableAdapters.TitherTableAdapter
+        Dim ReportTable As New DataSetQueryDonationsSQLite.TitherDataTable
 
         Cursor.Current = Cursors.WaitCursor
 
-        weFooDS.EnforceConstraints = False
-        weFooTA.ClearBeforeFill = True
+        ReportDataSet.EnforceConstraints = False
+        ReportTableAdapter.ClearBeforeFill = True
         Me.DateEditEndDate.DateTime = SetTimeTo2359(Me.DateEditEndDate.DateTime)
-        weFooTA.Fill(weFooDS.Tither, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
-        weFooDT = weFooDS.Tither
+        ReportTableAdapter.Fill(ReportDataSet.Tither, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
+        ReportTable = ReportDataSet.Tither
         Dim filter As String = If(Me.RadioButtonOnlyThisName.Checked, "[TitherID]='" & TitherR.TitherID.ToString & "'", "[DontPrintDonationRpt] <> 'True'")
         If garvanexFormDefaults.DefaultsR.ActTypes = True Then
             If garvanexFormDefaults.DefaultsR.Pledge = True Then
-                PreviewReport(weFooDT, "Name = 'Donation Combo-AT'", filter)
+                PreviewReport(ReportTable, "Name = 'Donation Combo-AT'", filter)
             Else
                 filter = "([NonDeductAmt] > '0.0' or [TitheAmt] > '0.0') and " & filter
-                PreviewReport(weFooDT, "Name = 'Donation Combo No Pledges-AT'", filter)
+                PreviewReport(ReportTable, "Name = 'Donation Combo No Pledges-AT'", filter)
             End If
         Else
             If garvanexFormDefaults.DefaultsR.Pledge = True Then
-                PreviewReport(weFooDT, "Name = 'Donation Combo-Basic'", filter)
+                PreviewReport(ReportTable, "Name = 'Donation Combo-Basic'", filter)
             Else
                 filter = "([NonDeductAmt] > '0.0' or [TitheAmt] > '0.0') and " & filter
-                PreviewReport(weFooDT, "Name = 'Donation Combo No Pledges-Basic'", filter)
+                PreviewReport(ReportTable, "Name = 'Donation Combo No Pledges-Basic'", filter)
             End If
         End If
         Cursor.Current = Cursors.Default
     End Sub
 
     Private Sub ButtonReceipt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonReceipt.Click
-        Dim weFooDS As New DataSetQueryDonationsSQLite
-        Dim weFooTA As New DataSetQueryDonationsSQLiteTableAdapters.TitherTableAdapter
-        Dim weFooDT As New DataSetQueryDonationsSQLite.TitherDataTable
+        Dim ReportDataSet As New DataSetQueryDonationsSQLite
+        Dim ReportTableAdapter As New DataSetQueryDonationsSQLiteTableAdapters.TitherTableAdapter
+        Dim ReportTable As New DataSetQueryDonationsSQLite.TitherDataTable
 
         Cursor.Current = Cursors.WaitCursor
 
-        weFooDS.EnforceConstraints = False
-        weFooTA.ClearBeforeFill = True
+        ReportDataSet.EnforceConstraints = False
+        ReportTableAdapter.ClearBeforeFill = True
         Me.DateEditEndDate.DateTime = SetTimeTo2359(Me.DateEditEndDate.DateTime)
-        weFooTA.Fill(weFooDS.Tither, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
-        weFooDT = weFooDS.Tither
+        ReportTableAdapter.Fill(ReportDataSet.Tither, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
+        ReportTable = ReportDataSet.Tither
         Dim filter As String = If(Me.RadioButtonOnlyThisName.Checked, "[TitherID]='" & TitherR.TitherID.ToString & "'", "[DontPrintDonationRpt] <> 'True'")
         ' Canadian receipts follow the same ActTypes and Pledge choices as the other reports.
         If garvanexFormDefaults.DefaultsR.Canadian = True Then
             If garvanexFormDefaults.DefaultsR.ActTypes = True Then
                 If garvanexFormDefaults.DefaultsR.Pledge = True Then
-                    PreviewReport(weFooDT, "Name = 'Donation Summary Canadian Receipt-AT'", filter)
+                    PreviewReport(ReportTable, "Name = 'Donation Summary Canadian Receipt-AT'", filter)
                 Else
                     filter = "([NonDeductAmt] > '0.0' or [TitheAmt] > '0.0') and " & filter
-                    PreviewReport(weFooDT, "Name = 'Donation Summary Canadian Receipt No Pledges-AT'", filter)
+                    PreviewReport(ReportTable, "Name = 'Donation Summary Canadian Receipt No Pledges-AT'", filter)
                 End If
             Else
                 If garvanexFormDefaults.DefaultsR.Pledge = True Then
-                    PreviewReport(weFooDT, "Name = 'Donation Summary Canadian Receipt-Basic'", filter)
+                    PreviewReport(ReportTable, "Name = 'Donation Summary Canadian Receipt-Basic'", filter)
                 Else
                     ' The Basic no-pledge Canadian receipt filters on TitheAmt alone, so rows with
                     ' only a non-deductible amount are left out.
                     filter = "[TitheAmt] > '0.0' and " & filter
-                    PreviewReport(weFooDT, "Name = 'Donation Summary Canadian Receipt No Pledges-Basic'", filter)
+                    PreviewReport(ReportTable, "Name = 'Donation Summary Canadian Receipt No Pledges-Basic'", filter)
                 End If
             End If
         Else
@@ -468,12 +467,12 @@ Partial Public Class garvanexFormTithes
             ' pledge-only rows.
             If garvanexFormDefaults.DefaultsR.ActTypes = True Then
                 filter = "([NonDeductAmt] > '0.0' or [TitheAmt] > '0.0') and " & filter
-                PreviewReport(weFooDT, "name = 'Receipt for Donations over $249.99-AT'", filter)
+                PreviewReport(ReportTable, "name = 'Receipt for Donations over $249.99-AT'", filter)
             Else
                 ' The Basic receipt counts TitheAmt only, unlike the AT receipt, which also keeps
                 ' non-deductible amounts.
                 filter = "[TitheAmt] > '0.0' and " & filter
-                PreviewReport(weFooDT, "name = 'Receipt for Donations over $249.99-Basic'", filter)
+                PreviewReport(ReportTable, "name = 'Receipt for Donations over $249.99-Basic'", filter)
             End If
         End If
         Cursor.Current = Cursors.Default
@@ -481,33 +480,33 @@ Partial Public Class garvanexFormTithes
     End Sub
 
     Private Sub ButtonAccountsSummary_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAccountsSummary.Click
-        Dim weFooDS As New DataSetQueryActSumSQLite
-        Dim weFooTA As New DataSetQueryActSumSQLiteTableAdapters.AccountsTableAdapter
-        Dim weFooDT As New DataSetQueryActSumSQLite.AccountsDataTable
+        Dim ReportDataSet As New DataSetQueryActSumSQLite
+        Dim ReportTableAdapter As New DataSetQueryActSumSQLiteTableAdapters.AccountsTableAdapter
+        Dim ReportTable As New DataSetQueryActSumSQLite.AccountsDataTable
 
         Cursor.Current = Cursors.WaitCursor
 
-        weFooDS.EnforceConstraints = False
-        weFooTA.ClearBeforeFill = True
+        ReportDataSet.EnforceConstraints = False
+        ReportTableAdapter.ClearBeforeFill = True
         Me.DateEditEndDate.DateTime = SetTimeTo2359(Me.DateEditEndDate.DateTime)
         ' Account summaries come from per-account totals, so they have no donor filter.
         ' Only-this-name and DontPrintDonationRpt do not apply.
-        weFooTA.FillByTotalEachAct(weFooDS.Accounts, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
-        weFooDT = weFooDS.Accounts
+        ReportTableAdapter.FillByTotalEachAct(ReportDataSet.Accounts, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
+        ReportTable = ReportDataSet.Accounts
         If garvanexFormDefaults.DefaultsR.ActTypes = True Then
             If garvanexFormDefaults.DefaultsR.Pledge = True Then
                 ' An empty filter keeps every account row.
-                PreviewReport(weFooDT, "name = 'Accounts Summary-AT'", "")
+                PreviewReport(ReportTable, "name = 'Accounts Summary-AT'", "")
             Else
                 ' Totals use the TitheAmtTot and NonDeductAmtTot columns of the summary table, not
                 ' the per-gift amount columns.
-                PreviewReport(weFooDT, "name = 'Accounts Summary No Pledges-AT'", "([NonDeductAmtTot] > '0.0' or [TitheAmtTot] > '0.0')")
+                PreviewReport(ReportTable, "name = 'Accounts Summary No Pledges-AT'", "([NonDeductAmtTot] > '0.0' or [TitheAmtTot] > '0.0')")
             End If
         Else
             If garvanexFormDefaults.DefaultsR.Pledge = True Then
-                PreviewReport(weFooDT, "name = 'Accounts Summary-Basic'", "")
+                PreviewReport(ReportTable, "name = 'Accounts Summary-Basic'", "")
             Else
-                PreviewReport(weFooDT, "name = 'Accounts Summary No Pledges-Basic'", "([NonDeductAmtTot] > '0.0' or [TitheAmtTot] > '0.0')")
+                PreviewReport(ReportTable, "name = 'Accounts Summary No Pledges-Basic'", "([NonDeductAmtTot] > '0.0' or [TitheAmtTot] > '0.0')")
             End If
         End If
         Cursor.Current = Cursors.Default
@@ -515,87 +514,87 @@ Partial Public Class garvanexFormTithes
 
 
     Private Sub ButtonAccountsDetails_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAccountsDetails.Click
-        Dim weFooDS As New DataSetQueryDonationsSQLite
-        Dim weFooTA As New DataSetQueryDonationsSQLiteTableAdapters.TitherTableAdapter
-        Dim weFooDT As New DataSetQueryDonationsSQLite.TitherDataTable
+        Dim ReportDataSet As New DataSetQueryDonationsSQLite
+        Dim ReportTableAdapter As New DataSetQueryDonationsSQLiteTableAdapters.TitherTableAdapter
+        Dim ReportTable As New DataSetQueryDonationsSQLite.TitherDataTable
 
         Cursor.Current = Cursors.WaitCursor
 
-        weFooDS.EnforceConstraints = False
-        weFooTA.ClearBeforeFill = True
+        ReportDataSet.EnforceConstraints = False
+        ReportTableAdapter.ClearBeforeFill = True
         Me.DateEditEndDate.DateTime = SetTimeTo2359(Me.DateEditEndDate.DateTime)
         ' Account details reuse the donation table, filled by account. As with the summary, no
         ' donor filter is applied.
-        weFooTA.FillByActDetail(weFooDS.Tither, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
-        weFooDT = weFooDS.Tither
+        ReportTableAdapter.FillByActDetail(ReportDataSet.Tither, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
+        ReportTable = ReportDataSet.Tither
         If garvanexFormDefaults.DefaultsR.ActTypes = True Then
             If garvanexFormDefaults.DefaultsR.Pledge = True Then
-                PreviewReport(weFooDT, "name = 'Accounts Details-AT'", "")
+                PreviewReport(ReportTable, "name = 'Accounts Details-AT'", "")
             Else
-                PreviewReport(weFooDT, "name = 'Accounts Details No Pledges-AT'", "([NonDeductAmt] > '0.0' or [TitheAmt] > '0.0')")
+                PreviewReport(ReportTable, "name = 'Accounts Details No Pledges-AT'", "([NonDeductAmt] > '0.0' or [TitheAmt] > '0.0')")
             End If
         Else
             If garvanexFormDefaults.DefaultsR.Pledge = True Then
-                PreviewReport(weFooDT, "name = 'Accounts Details-Basic'", "")
+                PreviewReport(ReportTable, "name = 'Accounts Details-Basic'", "")
             Else
-                PreviewReport(weFooDT, "name = 'Accounts Details No Pledges-Basic'", "([NonDeductAmt] > '0.0' or [TitheAmt] > '0.0')")
+                PreviewReport(ReportTable, "name = 'Accounts Details No Pledges-Basic'", "([NonDeductAmt] > '0.0' or [TitheAmt] > '0.0')")
             End If
         End If
         Cursor.Current = Cursors.Default
     End Sub
 
     Private Sub ButtonPhoneDirectory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPhoneDirectory.Click, ButtonAveryLabels.Click
-        Dim weFooDS As New DataSetQueryTitherOnlySQLite
-        Dim weFooTA As New DataSetQueryTitherOnlySQLiteTableAdapters.TitherTableAdapter
+        Dim ReportDataSet As New DataSetQueryTitherOnlySQLite
+        Dim ReportTableAdapter As New DataSetQueryTitherOnlySQLiteTableAdapters.TitherTableAdapter
 
         Cursor.Current = Cursors.WaitCursor
 
-        weFooDS.EnforceConstraints = False
-        weFooTA.ClearBeforeFill = True
+        ReportDataSet.EnforceConstraints = False
+        ReportTableAdapter.ClearBeforeFill = True
         ' The donors query takes no dates: every donor is listed, whatever the date range.
-        weFooTA.Fill(weFooDS.Tither)
+        ReportTableAdapter.Fill(ReportDataSet.Tither)
         If sender Is ButtonAveryLabels Then
             ' The labels template does not filter, so donors marked DontPrintLabel are dropped here.
-            PreviewReport(weFooDS.Tither, "Name = 'Avery 5160 Labels'", "[DontPrintLabel] <> 'True'")
+            PreviewReport(ReportDataSet.Tither, "Name = 'Avery 5160 Labels'", "[DontPrintLabel] <> 'True'")
         Else
-            PreviewReport(weFooDS.Tither, "Name = 'Phone Directory'", "")
+            PreviewReport(ReportDataSet.Tither, "Name = 'Phone Directory'", "")
         End If
         Cursor.Current = Cursors.Default
     End Sub
 
     Private Sub ButtonDepositSlip_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonDepositSlip.Click, ButtonDonorTotalsJanDec.Click
-        Dim weFooDS As New DataSetQueryDonationsSQLite
-        Dim weFooTA As New DataSetQueryDonationsSQLiteTableAdapters.TitherTableAdapter
+        Dim ReportDataSet As New DataSetQueryDonationsSQLite
+        Dim ReportTableAdapter As New DataSetQueryDonationsSQLiteTableAdapters.TitherTableAdapter
 
         Cursor.Current = Cursors.WaitCursor
 
-        weFooDS.EnforceConstraints = False
-        weFooTA.ClearBeforeFill = True
+        ReportDataSet.EnforceConstraints = False
+        ReportTableAdapter.ClearBeforeFill = True
         Me.DateEditEndDate.DateTime = SetTimeTo2359(Me.DateEditEndDate.DateTime)
         If sender Is ButtonDonorTotalsJanDec Then
-            weFooTA.FillByTotalJanThroughDec(weFooDS.Tither, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
+            ReportTableAdapter.FillByTotalJanThroughDec(ReportDataSet.Tither, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
             ' The Donations / Pledges choice beside the button picks the months' gifts or pledges.
-            PreviewReport(weFooDS.Tither, IIf(RadioButtonPledges.Checked, "Name = 'Donor Totals Jan-Dec Pledges'", "Name = 'Donor Totals Jan-Dec'"), "")
+            PreviewReport(ReportDataSet.Tither, IIf(RadioButtonPledges.Checked, "Name = 'Donor Totals Jan-Dec Pledges'", "Name = 'Donor Totals Jan-Dec'"), "")
         Else
-            weFooTA.FillByDeposit(weFooDS.Tither, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
+            ReportTableAdapter.FillByDeposit(ReportDataSet.Tither, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
             ' Only money received goes on the slip: pledge-only rows are left out, as the template does.
-            PreviewReport(weFooDS.Tither, "Name = 'Deposit Slip'", "([NonDeductAmtTot] > '0.0' or [TitheAmtTot] > '0.0')")
+            PreviewReport(ReportDataSet.Tither, "Name = 'Deposit Slip'", "([NonDeductAmtTot] > '0.0' or [TitheAmtTot] > '0.0')")
         End If
         Cursor.Current = Cursors.Default
     End Sub
 
     Private Sub ButtonAccountNames_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonAccountNames.Click
-        Dim weFooDS As New DataSetQueryActOnlySQLite
-        Dim weFooTA As New DataSetQueryActOnlySQLiteTableAdapters.AccountsTableAdapter
+        Dim ReportDataSet As New DataSetQueryActOnlySQLite
+        Dim ReportTableAdapter As New DataSetQueryActOnlySQLiteTableAdapters.AccountsTableAdapter
 
         Cursor.Current = Cursors.WaitCursor
 
-        weFooDS.EnforceConstraints = False
-        weFooTA.ClearBeforeFill = True
+        ReportDataSet.EnforceConstraints = False
+        ReportTableAdapter.ClearBeforeFill = True
         Me.DateEditEndDate.DateTime = SetTimeTo2359(Me.DateEditEndDate.DateTime)
         ' Only the accounts that hold gifts in the date range are listed.
-        weFooTA.FillByAccountsOnly(weFooDS.Accounts, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
-        PreviewReport(weFooDS.Accounts, "Name = 'Account Names'", "")
+        ReportTableAdapter.FillByAccountsOnly(ReportDataSet.Accounts, SetTimeToPrevDay(Me.DateEditStartDate.DateTime), Me.DateEditEndDate.DateTime)
+        PreviewReport(ReportDataSet.Accounts, "Name = 'Account Names'", "")
         Cursor.Current = Cursors.Default
     End Sub
 
