@@ -337,7 +337,6 @@ Partial Public Class garvanexFormReports
             ' Save in the designer is routed to SaveCommandHandler for this panel.
             designPanel.AddCommandHandler(New SaveCommandHandler(designPanel))
 
-            Dim designForm2 As New XRDesignFormEx()
             ' Adds the custom controls to the toolbox once the designer host has loaded.
             AddHandler designPanel.DesignerHostLoaded, AddressOf OnDesignerLoaded
             ' Scripts in edited templates are Visual Basic.
@@ -346,7 +345,6 @@ Partial Public Class garvanexFormReports
             designPanel.OpenReport(xr)
             ' Modal, so this handler waits until the designer closes.
             designform.ShowDialog()
-            designForm2.Dispose()
             designform.Dispose()
 
             Cursor.Current = Cursors.Default
@@ -467,12 +465,10 @@ Partial Public Class garvanexFormReports
         Cursor.Current = Cursors.WaitCursor
         designPanel.AddCommandHandler(New SaveCommandHandler(designPanel))
 
-        Dim designForm2 As New XRDesignFormEx()
         AddHandler designPanel.DesignerHostLoaded, AddressOf OnDesignerLoaded
         xr.ScriptLanguage = ScriptLanguage.VisualBasic
         designPanel.OpenReport(xr)
         designform.ShowDialog()
-        designForm2.Dispose()
         designform.Dispose()
 
         Cursor.Current = Cursors.Default
