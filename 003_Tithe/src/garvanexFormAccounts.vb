@@ -113,7 +113,7 @@ Public Class garvanexFormAccounts
                     If OldFont IsNot AControlFont(i) AndAlso OldFont IsNot cTL.Parent.Font Then OldFont.Dispose()
                 End If
             Catch ex As Exception
-                MsgBox(ex.Message, 16)
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
             i += 1
         Next

@@ -155,13 +155,11 @@ Public Class garvanexFormEditDonation
         ' The last argument of every SaveChanges call is the focused grid row's TithesID, read at
         ' save time, so the grid's focused row must still be the one this dialog loaded.
         AccountID = garvanexFormTithes.GridView2.GetFocusedRowCellValue("TithesID")
-        Dim d As Date
-        d = #1/1/0001#
 
         Try
             ' A date equal to 1/1/0001 counts as missing. The field is reset to the row's stored
             ' date and nothing is saved.
-            If Me.TheDateDateEdit.DateTime = d Then
+            If Me.TheDateDateEdit.DateTime = Date.MinValue Then
                 'Missing date
                 MsgBox("Enter a valid date.")
                 Me.TheDateDateEdit.DateTime = garvanexFormTithes.GridView2.GetFocusedRowCellValue("TheDate")

@@ -259,7 +259,7 @@ Partial Public Class garvanexFormReports
                 MsgBox(ex.Message)
             End Try
         Else
-            MsgBox("You cannot change the grid settings for the original reports." + Chr(13) + Chr(10) + "Original report names are highlighted in yellow.")
+            MsgBox("You cannot change the grid settings for the original reports." + vbCrLf + "Original report names are highlighted in yellow.")
         End If
     End Sub
 
@@ -310,27 +310,27 @@ Partial Public Class garvanexFormReports
         ' Every missing field is collected so a single message lists all of them. Nothing is sent
         ' while any field is missing.
         If Trim$(LabelControlReportName.Text) = "" Then
-            Err1 = Err1 + "Missing Report Name" + Chr(13) + Chr(10)
+            Err1 = Err1 + "Missing Report Name" + vbCrLf
         End If
 
         If Trim$(TextEditFromEmailAddr.Text) = "" Then
-            Err1 = Err1 + "Missing an Email Address" + Chr(13) + Chr(10)
+            Err1 = Err1 + "Missing an Email Address" + vbCrLf
         End If
 
         If Trim$(TextEditFromEmailName.Text) = "" Then
-            Err1 = Err1 + "Missing an Email Name" + Chr(13) + Chr(10)
+            Err1 = Err1 + "Missing an Email Name" + vbCrLf
         End If
 
         If Trim$(TextEditSubject.Text) = "" Then
-            Err1 = Err1 + "Missing the Subject" + Chr(13) + Chr(10)
+            Err1 = Err1 + "Missing the Subject" + vbCrLf
         End If
 
         If Trim$(TextEditAttachment.Text) = "" Then
-            Err1 = Err1 + "Missing the Filename" + Chr(13) + Chr(10)
+            Err1 = Err1 + "Missing the Filename" + vbCrLf
         End If
 
         If GetDefaultsR("SmtpServer", "", False) = "" Then
-            Err1 = Err1 + "Missing the SMTP Server.  Enter this on the Church Information Screen." + Chr(13) + Chr(10)
+            Err1 = Err1 + "Missing the SMTP Server.  Enter this on the Church Information Screen." + vbCrLf
         End If
 
         If Err1 <> "" Then

@@ -281,21 +281,15 @@ Partial Public Class garvanexFormReports
 
         AddHandler Me.DataSetReportsSQLite.Reports.ColumnChanging, AddressOf Me.DataColChanging
         'The following is used to restore the form's last screen position
-        Dim FormPosition As New Point
-        FormPosition.X = 0
-        FormPosition.Y = 0
         ' A saved location of (0,0) is treated as never saved, so a window really closed at the
         ' top-left corner reopens centred.
-        If My.Settings.garvanexFormReportsLocation = FormPosition Then
+        If My.Settings.garvanexFormReportsLocation = Point.Empty Then
             StartPosition = FormStartPosition.CenterScreen
         Else
             Location = My.Settings.garvanexFormReportsLocation
         End If
         'Restore the size as well
-        Dim formSize As New Size
-        formSize.Height = 0
-        formSize.Width = 0
-        If My.Settings.garvanexFormReportsSize <> formSize Then
+        If My.Settings.garvanexFormReportsSize <> System.Drawing.Size.Empty Then
             Size = My.Settings.garvanexFormReportsSize
         End If
 

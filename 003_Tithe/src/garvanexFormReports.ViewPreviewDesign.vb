@@ -405,8 +405,8 @@ Partial Public Class garvanexFormReports
         ' here.
         If TheName = "" Then Exit Sub
 
-        ' Style 3 shows Yes, No and Cancel buttons. Anything but Yes abandons the copy.
-        If MsgBox("Create a new report called " & TheName & "?", 3) <> MsgBoxResult.Yes Then
+        ' Anything but Yes abandons the copy.
+        If MsgBox("Create a new report called " & TheName & "?", MsgBoxStyle.YesNoCancel) <> MsgBoxResult.Yes Then
             Exit Sub
         End If
 

@@ -237,23 +237,16 @@ Partial Public Class garvanexFormTithes
         AddHandler Me.DataSetTitherSQLite.Tither.RowDeleting,
         AddressOf DataRowChanging
 
-        Dim z As New System.Drawing.Point()
-        z.X = 0
-        z.Y = 0
-
         ' A saved location of (0,0) counts as never saved, so a window left exactly at the screen
         ' corner opens centred next time.
-        If My.Settings.garvanexFormTithesLocation = z Then
+        If My.Settings.garvanexFormTithesLocation = System.Drawing.Point.Empty Then
             Me.StartPosition = FormStartPosition.CenterScreen
         Else
             Me.Location = My.Settings.garvanexFormTithesLocation
         End If
 
-        Dim zz As New System.Drawing.Size()
-        zz.Height = 0
-        zz.Width = 0
         ' A zero saved size keeps the designer size.
-        If My.Settings.garvanexFormTithesSize <> zz Then
+        If My.Settings.garvanexFormTithesSize <> System.Drawing.Size.Empty Then
             Me.Size = My.Settings.garvanexFormTithesSize
         End If
         RefreshScreen()

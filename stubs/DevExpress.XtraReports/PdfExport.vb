@@ -39,7 +39,7 @@ Namespace DevExpress.XtraReports.UI
             Dim r As Drawing.RectangleF = it.TextBounds
             Dim x As Double = r.X * 0.72, y As Double = r.Y * 0.72, w As Double = r.Width * 0.72, h As Double = r.Height * 0.72
             Dim lines As New List(Of String)
-            For Each para As String In it.Text.Replace(vbCrLf, vbLf).Replace(vbCr, vbLf).TrimEnd(ChrW(10)).Split(ChrW(10))
+            For Each para As String In it.Text.Replace(vbCrLf, vbLf).Replace(vbCr, vbLf).TrimEnd(ControlChars.Lf).Split(ControlChars.Lf)
                 lines.AddRange(Wrap(gfx, para, font, w))
             Next
             Dim lineHeight As Double = font.GetHeight()

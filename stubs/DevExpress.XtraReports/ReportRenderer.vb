@@ -45,7 +45,7 @@ Namespace DevExpress.XtraReports.UI
                 For Each it As RenderedItem In Items.OrderBy(Function(i) i.Bounds.Top).ThenBy(Function(i) i.Bounds.Left)
                     If it.Text = "" Then Continue For
                     If sb.Length > 0 Then sb.Append(vbLf)
-                    sb.Append(it.Text.Replace(vbCrLf, vbLf).Replace(vbCr, vbLf).TrimEnd(ChrW(10)))
+                    sb.Append(it.Text.Replace(vbCrLf, vbLf).Replace(vbCr, vbLf).TrimEnd(ControlChars.Lf))
                 Next
                 Return sb.ToString()
             End Get

@@ -189,7 +189,7 @@ Namespace DevExpress.XtraEditors
             End If
             MyBase.MaxLength = If(maxLen > 0, maxLen, 32767)
             MyBase.CharacterCasing = casing
-            If _properties.PasswordChar <> ChrW(0) Then MyBase.PasswordChar = _properties.PasswordChar
+            If _properties.PasswordChar <> ControlChars.NullChar Then MyBase.PasswordChar = _properties.PasswordChar
             ApplyAppearance(Me, _properties, _normalBack)
             ShowValue()
         End Sub

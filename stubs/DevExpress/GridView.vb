@@ -1148,7 +1148,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Friend Function IncrementalSearch(ByVal ch As Char, ByVal column As GridColumn) As Boolean
             If Not _optionsBehavior.AllowIncrementalSearch OrElse column Is Nothing OrElse Not column.OptionsColumn.AllowIncrementalSearch Then Return False
             Dim text As String = _searchText
-            If ch = ChrW(8) Then
+            If ch = ControlChars.Back Then
                 If text.Length > 0 Then text = text.Substring(0, text.Length - 1)
             ElseIf Not Char.IsControl(ch) Then
                 text &= ch

@@ -247,7 +247,7 @@ Namespace DevExpress.XtraEditors.Repository
 
         Private _maxLength As Integer
         Private _characterCasing As CharacterCasing = CharacterCasing.Normal
-        Private _passwordChar As Char = ChrW(0)
+        Private _passwordChar As Char = ControlChars.NullChar
         Private ReadOnly _mask As New Mask.MaskProperties
         Private ReadOnly _displayFormat As New FormatInfo
         Private ReadOnly _editFormat As New FormatInfo

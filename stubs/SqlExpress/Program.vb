@@ -38,7 +38,7 @@ Module Program
             Dim sender As New IPEndPoint(IPAddress.Any, 0)
             Dim ask As Byte() = browser.Receive(sender)
             If ask.Length > 1 AndAlso ask(0) = 4 AndAlso
-               Encoding.ASCII.GetString(ask, 1, ask.Length - 1).TrimEnd(ChrW(0)).Equals("SQLEXPRESS", StringComparison.OrdinalIgnoreCase) Then
+               Encoding.ASCII.GetString(ask, 1, ask.Length - 1).TrimEnd(ControlChars.NullChar).Equals("SQLEXPRESS", StringComparison.OrdinalIgnoreCase) Then
                 browser.Send(answer, answer.Length, sender)
             End If
         Loop

@@ -39,11 +39,11 @@ Public Class EMailTests
             Dim boundary As String = Regex.Match(m.Headers("Content-Type"), "boundary=""?([^"";]+)").Groups(1).Value
             For Each part In body.Split({"--" & boundary}, StringSplitOptions.None).Skip(1).TakeWhile(Function(p) Not p.StartsWith("--"))
                 Dim h As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
-                Dim content As String = ReadPart(part.TrimStart(ChrW(10)), h)
+                Dim content As String = ReadPart(part.TrimStart(ControlChars.Lf), h)
                 If h.ContainsKey("Content-Disposition") Then
                     Dim name As String = Regex.Match(h("Content-Disposition"), "filename=""?([^"";]+)").Groups(1).Value
                     ' Base64, or quoted-printable, which leaves plain ASCII text as it is.
-                    m.Attachments(name) = If(h("Content-Transfer-Encoding") = "base64", Convert.FromBase64String(content), Encoding.ASCII.GetBytes(content.TrimEnd(ChrW(10))))
+                    m.Attachments(name) = If(h("Content-Transfer-Encoding") = "base64", Convert.FromBase64String(content), Encoding.ASCII.GetBytes(content.TrimEnd(ControlChars.Lf)))
                 Else
                     m.Text = content.Trim()
                 End If
@@ -57,7 +57,7 @@ Public Class EMailTests
     Private Shared Function ReadPart(text As String, headers As Dictionary(Of String, String)) As String
         Dim split As Integer = text.IndexOf(vbLf & vbLf)
         Dim key As String = ""
-        For Each line In text.Substring(0, split).Split(ChrW(10))
+        For Each line In text.Substring(0, split).Split(ControlChars.Lf)
             If line.StartsWith(" ") OrElse line.StartsWith(vbTab) Then
                 headers(key) &= " " & line.Trim()
             Else
