@@ -100,10 +100,10 @@ Public Class FormBackupTithe
                 ' Catch before anything is overwritten.
                 restoreDialog.OpenFile().Dispose()
                 ' Upper-casing makes the name check case-insensitive.
-                If UCase(restoreDialog.FileName.ToString).Contains("TITHE.DB3") Then
+                If UCase(restoreDialog.FileName).Contains("TITHE.DB3") Then
                     If MsgBox("Overwrite existing data?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                         Try
-                            My.Computer.FileSystem.CopyFile(restoreDialog.FileName.ToString, DBDir & "\Data1\Tithe.db3", True)
+                            My.Computer.FileSystem.CopyFile(restoreDialog.FileName, DBDir & "\Data1\Tithe.db3", True)
                             MsgBox("Done")
                         Catch ex As Exception
                             MsgBox("Error copying: " & vbCrLf & vbCrLf & ex.Message)
@@ -127,10 +127,10 @@ Public Class FormBackupTithe
         If restoreDialog.ShowDialog() = DialogResult.OK Then
             Try
                 restoreDialog.OpenFile().Dispose()
-                If UCase(restoreDialog.FileName.ToString).Contains("TITHE.DB3") Then
+                If UCase(restoreDialog.FileName).Contains("TITHE.DB3") Then
                     If MsgBox("Overwrite existing data?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                         Try
-                            My.Computer.FileSystem.CopyFile(restoreDialog.FileName.ToString, DBDir & "\Data2\Tithe.db3", True)
+                            My.Computer.FileSystem.CopyFile(restoreDialog.FileName, DBDir & "\Data2\Tithe.db3", True)
                             MsgBox("Done")
                         Catch ex As Exception
                             MsgBox("Error copying: " & vbCrLf & vbCrLf & ex.Message)

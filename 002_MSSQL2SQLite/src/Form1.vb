@@ -12,8 +12,8 @@ Public Class Form1
     Private MDFOK As Boolean = False
     Private DBDir As String = ""
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        PathToExe = My.Application.Info.DirectoryPath.ToString
-        Me.Text = "MSSQL2SQLite (Tithe 5 to Tithe 6) ver: " & Application.ProductVersion.ToString
+        PathToExe = My.Application.Info.DirectoryPath
+        Me.Text = "MSSQL2SQLite (Tithe 5 to Tithe 6) ver: " & Application.ProductVersion
         Dim Sysdrive As String = Environment.GetEnvironmentVariable("SYSTEMDRIVE").ToString()
         'Tithe6 DB3 location
         'Production Paths
@@ -68,8 +68,8 @@ Public Class Form1
             Try
                 ' The test looks at the whole upper-cased path. "C:\Data\OldTithe.mdf" passes as
                 ' well as "Tithe.mdf".
-                If UCase(myDialog.FileName.ToString).Contains("TITHE.MDF") = True Then
-                    T5DBPath = myDialog.FileName.ToString
+                If UCase(myDialog.FileName).Contains("TITHE.MDF") = True Then
+                    T5DBPath = myDialog.FileName
                     My.Settings("Tithe5ConnectionString") = "Data Source=.\SQLEXPRESS;AttachDbFilename=""" & T5DBPath & """;Integrated Security=True;MultipleActiveResultSets=True;User Instance=False"
                     MDFOK = True
                     LabelT5.Text = T5DBPath
@@ -101,8 +101,8 @@ Public Class Form1
         myDialog.RestoreDirectory = False
         If myDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             Try
-                If UCase(myDialog.FileName.ToString).Contains("TITHE.DB3") Then
-                    T6DBPath = myDialog.FileName.ToString
+                If UCase(myDialog.FileName).Contains("TITHE.DB3") Then
+                    T6DBPath = myDialog.FileName
                     My.Settings("Tithe6ConnectionString") = "data source=""" & T6DBPath & """"
                     LabelT6.Text = T6DBPath
                     DB3OK = True
@@ -428,7 +428,7 @@ Public Class Form1
                             ' Substring(12, 5) gives "25.00". A note with no "$" before ")", or
                             ' with no number there, leaves deductMount at 0.
                             If nEnd >= 0 AndAlso nEnd < nStart Then
-                                Double.TryParse(TithesNotes.Substring(nEnd + 1, nStart - nEnd - 1).ToString, deductMount)
+                                Double.TryParse(TithesNotes.Substring(nEnd + 1, nStart - nEnd - 1), deductMount)
                             End If
                         End If
                     End If

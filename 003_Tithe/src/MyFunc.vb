@@ -24,7 +24,7 @@ Module MyFunc
 
         _ctlMain = ctlContainer
         For Each ctlChild In _ctlMain.Controls
-            If ctlChild.Name.ToString <> "" Then
+            If ctlChild.Name <> "" Then
                 colControls.Add(ctlChild)
                 intCtlCnt += (AddContainerControls(ctlChild, colControls))
                 intCtlCnt += 1
@@ -653,7 +653,7 @@ RetObjExit:
                 End If
             Next
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
 
         CSVCommaQuotes = f

@@ -130,7 +130,7 @@ Public Class garvanexFormDefaults
 
         Catch ex As Exception
             ' A failed save is only reported. The form still closes.
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
     End Sub
     ' ****************************************************************************************************************

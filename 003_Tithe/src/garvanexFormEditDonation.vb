@@ -29,7 +29,7 @@ Public Class garvanexFormEditDonation
         Dim nTotal As Integer
         For Each ctl As Control In ctlContainer.Controls
             ' An unnamed control is skipped together with all of its children.
-            If ctl.Name.ToString <> "" Then
+            If ctl.Name <> "" Then
                 colControls.Add(ctl)
                 nTotal = nTotal + AddContainerControls(ctl, colControls)
                 nTotal = nTotal + 1

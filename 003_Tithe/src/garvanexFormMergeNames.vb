@@ -50,7 +50,7 @@ Public Class garvanexFormMergeNames
         ' Recursive: Adds children of child containers.
         For Each ctlChild In ctlContainer.Controls
             ' Unnamed controls and their children are never collected or counted.
-            If ctlChild.Name.ToString <> "" Then
+            If ctlChild.Name <> "" Then
                 colControls.Add(ctlChild)
                 count = count + AddContainerControls(ctlChild, colControls)
                 count += 1

@@ -39,7 +39,7 @@ Public Class garvanexFormNewName
         For Each ctlChild In ctlContainer.Controls
             ' Controls with no Name are skipped along with all of their children, so they are
             ' never moved or rescaled.
-            If ctlChild.Name.ToString <> "" Then
+            If ctlChild.Name <> "" Then
                 colControls.Add(ctlChild)
                 count = count + AddContainerControls(ctlChild, colControls)
                 count = count + 1

@@ -449,7 +449,7 @@ Partial Public Class garvanexFormReports
 
         If fd.ShowDialog() = DialogResult.OK Then
             If fd.CheckFileExists Then
-                TextEditAttachment.Text = fd.FileName.ToString()
+                TextEditAttachment.Text = fd.FileName
             End If
         End If
     End Sub

@@ -24,7 +24,7 @@ Public Class garvanexFormSetRepOpt
         ' Unnamed controls are skipped along with their children. A parent is added before its
         ' children, and the return value counts only the controls added.
         For Each ctl As Control In ctlContainer.Controls
-            If ctl.Name.ToString <> "" Then
+            If ctl.Name <> "" Then
                 colControls.Add(ctl)
                 intCount += AddContainerControls(ctl, colControls)
                 intCount += 1

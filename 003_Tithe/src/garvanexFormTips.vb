@@ -33,7 +33,7 @@ Public Class garvanexFormTips
 
         For Each ctlChild In ctlContainer.Controls
             ' Unnamed controls are skipped along with all of their children.
-            If ctlChild.Name.ToString <> "" Then
+            If ctlChild.Name <> "" Then
                 colControls.Add(ctlChild)
                 intNumberOfChildren = intNumberOfChildren + AddContainerControls(ctlChild, colControls)
                 intNumberOfChildren = intNumberOfChildren + 1

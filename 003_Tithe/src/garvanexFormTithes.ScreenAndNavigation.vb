@@ -160,7 +160,7 @@ Partial Public Class garvanexFormTithes
                     If (TitherR.RowState = DataRowState.Modified) Or (TitherR.RowState = DataRowState.Unchanged) Then
                         ' The MiscInfo line is left out when it is empty or only spaces.
                         RichTextBoxAddressLabel.Text = RevName(TitherR.LabelName) + vbCrLf + _
-                                                       IIf(Trim(TitherR.MiscInfo.ToString) = "", "", TitherR.MiscInfo & vbCrLf) + _
+                                                       IIf(Trim(TitherR.MiscInfo) = "", "", TitherR.MiscInfo & vbCrLf) + _
                                                        TitherR.Address + vbCrLf + TitherR.City + " " + TitherR.State + " " + TitherR.Zip + vbCrLf + _
                                                        TitherR.Country + vbCrLf + _
                                                        TitherR.Phone1Name + ": " + TitherR.Phone1 + vbCrLf + _
@@ -444,7 +444,7 @@ Partial Public Class garvanexFormTithes
             If TitherBindingSource.Count > 0 Then
                 Dim ClipBoardString As String
                 ClipBoardString = RevName(TitherR.LabelName) + vbCrLf +
-                        IIf(TitherR.MiscInfo.ToString = "", "", TitherR.MiscInfo & vbCrLf) +
+                        IIf(TitherR.MiscInfo = "", "", TitherR.MiscInfo & vbCrLf) +
                         TitherR.Address + vbCrLf +
                         TitherR.City + " " + TitherR.State + " " + TitherR.Zip + vbCrLf +
                         TitherR.Country

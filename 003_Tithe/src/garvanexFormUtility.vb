@@ -404,10 +404,10 @@ Public Class garvanexFormUtility
             Tither_LabelName = Trim(zz.Substring(10, 40))
             ' The donor is found by the legacy key that pass one wrote into Phone2. TitherR is
             ' read only after Position is moved to that row.
-            TitherPosition = TitherBindingSource.Find("Phone2", Start_LastName.ToString)
+            TitherPosition = TitherBindingSource.Find("Phone2", Start_LastName)
             TitherBindingSource.Position = CInt(TitherPosition)
             Tither_TitherID = garvanexFormTithes.TitherR.TitherID
-            Me.Text = "Adding Donations for " & Tither_LabelName & " (" & Start_LastName.ToString & ") "
+            Me.Text = "Adding Donations for " & Tither_LabelName & " (" & Start_LastName & ") "
           ElseIf Trim(Not zz.Substring(10, 6) = "") Then
             Donation_Amount = 0.0
             Donation_InKind = 0.0
@@ -669,7 +669,7 @@ Public Class garvanexFormUtility
                     If Double.TryParse(Trim(dt.Rows(LoopCounter)("AMOUNT").ToString), AmountValue) = True Then
                         dt.Rows(LoopCounter)("AMOUNT") = AmountValue.ToString
                     Else
-                        ErrorMessage.Text &= vbCrLf & "--> Amount " & Trim(dt.Rows(LoopCounter)("AMOUNT")).ToString & " is invalid and is being changed to 0.00.  Last Name is: " & dt.Rows(LoopCounter)("LastName").ToString.Trim & " Envelope: " & dt.Rows(LoopCounter)("Envelope").ToString.Trim & "  AccountName: " & Trim(dt.Rows(LoopCounter)("ACCOUNTNAME"))
+                        ErrorMessage.Text &= vbCrLf & "--> Amount " & Trim(dt.Rows(LoopCounter)("AMOUNT")) & " is invalid and is being changed to 0.00.  Last Name is: " & dt.Rows(LoopCounter)("LastName").ToString.Trim & " Envelope: " & dt.Rows(LoopCounter)("Envelope").ToString.Trim & "  AccountName: " & Trim(dt.Rows(LoopCounter)("ACCOUNTNAME"))
                         dt.Rows(LoopCounter)("AMOUNT") = "0.00"
                     End If
                     If Not IsDate(dt.Rows(LoopCounter)("THEDATE").ToString) Then
@@ -707,17 +707,17 @@ Public Class garvanexFormUtility
 
                                 AccountPosition = garvanexFormAccounts.AccountsBindingSource.Find("AccountName", Trim(dt.Rows(LoopCounter)("ACCOUNTNAME"))) 'Find account name
                                 If AccountPosition >= 0 Then ' if account name exists and add contribution to the tither
-                                    AccountNumber = CStr(garvanexFormAccounts.AccountsTableAdapterSQLite.GetAccountNumber(Trim(dt.Rows(LoopCounter)("ACCOUNTNAME")).ToString))
-                                    CustomFunctions &= "  Account: " & Trim(AccountNumber) & " " & Trim(dt.Rows(LoopCounter)("ACCOUNTNAME")).ToString
+                                    AccountNumber = CStr(garvanexFormAccounts.AccountsTableAdapterSQLite.GetAccountNumber(Trim(dt.Rows(LoopCounter)("ACCOUNTNAME"))))
+                                    CustomFunctions &= "  Account: " & Trim(AccountNumber) & " " & Trim(dt.Rows(LoopCounter)("ACCOUNTNAME"))
                                     TextBoxCSV.Text &= CustomFunctions
                                     CustomFunctions = ""
 
                                     TextBoxCSV.Text &= CustomFunctions
                                     AddDonations = True
                                 Else 'account name not found
-                                    CustomFunctions &= " --> Act NOT found " & Trim(dt.Rows(LoopCounter)("ACCOUNTNAME")).ToString
+                                    CustomFunctions &= " --> Act NOT found " & Trim(dt.Rows(LoopCounter)("ACCOUNTNAME"))
                                     TextBoxCSV.Text &= CustomFunctions
-                                    ErrorMessage.Text &= vbCrLf & "--> Account " & Trim(dt.Rows(LoopCounter)("ACCOUNTNAME")).ToString & " does not exist in Tithe."
+                                    ErrorMessage.Text &= vbCrLf & "--> Account " & Trim(dt.Rows(LoopCounter)("ACCOUNTNAME")) & " does not exist in Tithe."
                                     CustomFunctions = ""
                                 End If
                             Else
@@ -735,17 +735,17 @@ Public Class garvanexFormUtility
                             AddNew = True
                             AccountPosition = garvanexFormAccounts.AccountsBindingSource.Find("AccountName", Trim(dt.Rows(LoopCounter)("ACCOUNTNAME"))) 'Find account name
                             If AccountPosition >= 0 Then ' if account name exists and add contribution to the tither
-                                AccountNumber = CStr(garvanexFormAccounts.AccountsTableAdapterSQLite.GetAccountNumber(Trim(dt.Rows(LoopCounter)("ACCOUNTNAME")).ToString))
-                                CustomFunctions &= "  Account: " & Trim(AccountNumber) & " " & Trim(dt.Rows(LoopCounter)("ACCOUNTNAME")).ToString
+                                AccountNumber = CStr(garvanexFormAccounts.AccountsTableAdapterSQLite.GetAccountNumber(Trim(dt.Rows(LoopCounter)("ACCOUNTNAME"))))
+                                CustomFunctions &= "  Account: " & Trim(AccountNumber) & " " & Trim(dt.Rows(LoopCounter)("ACCOUNTNAME"))
                                 TextBoxCSV.Text &= CustomFunctions
                                 CustomFunctions = ""
 
                                 TextBoxCSV.Text &= CustomFunctions
                                 AddDonations = True
                             Else 'account name not found
-                                CustomFunctions &= " --> Act NOT found " & Trim(dt.Rows(LoopCounter)("ACCOUNTNAME")).ToString
+                                CustomFunctions &= " --> Act NOT found " & Trim(dt.Rows(LoopCounter)("ACCOUNTNAME"))
                                 TextBoxCSV.Text &= CustomFunctions
-                                ErrorMessage.Text &= vbCrLf & "--> Account " & Trim(dt.Rows(LoopCounter)("ACCOUNTNAME")).ToString & " Does not exist in Tithe."
+                                ErrorMessage.Text &= vbCrLf & "--> Account " & Trim(dt.Rows(LoopCounter)("ACCOUNTNAME")) & " Does not exist in Tithe."
                                 CustomFunctions = ""
                             End If
                         End If 'New envelope Position >= 0
@@ -835,7 +835,7 @@ Public Class garvanexFormUtility
                             Else
                                 DonationMemo = " "
                             End If
-                            AccountNumber = CStr(garvanexFormAccounts.AccountsTableAdapterSQLite.GetAccountNumber(Trim(dt.Rows(LoopCounter)("ACCOUNTNAME")).ToString.ToUpper))
+                            AccountNumber = CStr(garvanexFormAccounts.AccountsTableAdapterSQLite.GetAccountNumber(Trim(dt.Rows(LoopCounter)("ACCOUNTNAME")).ToUpper))
 
                             ' Only amounts above zero are added. This includes invalid amounts
                             ' already replaced with 0.00, which are skipped here without a further

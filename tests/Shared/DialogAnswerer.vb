@@ -33,7 +33,7 @@ Public NotInheritable Class DialogAnswerer
 
     Private Sub Answer(f As Form)
         Dim a As Object = If(answers.Count > 0, answers.Dequeue(), "Cancel")
-        Dim text As String = CStr(a.ToString)
+        Dim text As String = a.ToString()
         Dim owner = TryCast(FieldOf(f, "owner"), CommonDialog)
         If f.GetType().Name = "MessageBoxForm" Then
             Texts.Add(CStr(FieldOf(f, "msgbox_text")))
