@@ -1,10 +1,7 @@
 Imports DevExpress.XtraGrid.Views.Grid
 Imports DevExpress.XtraEditors
-Imports draratecMyDeclarations
-Imports draratecMyModuleForVB
 Imports System.Data
 Imports System.Data.SQLite
-Imports draratecMyClassVB
 Imports DevExpress.XtraGrid.Views.Base
 Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.XtraPivotGrid
