@@ -50,7 +50,7 @@ Public Class garvanexFormQuid
     End Function
 
    
-    Private Sub FormMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub garvanexFormQuid_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The row selects one of eight editors, 0 to 7. Any other row leaves TotalAmt at 0 and the
         ' editor unchanged.
         If garvanexFormNewDonation.QuidDeductibleAmtRow = 0 Then

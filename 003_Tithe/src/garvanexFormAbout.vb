@@ -12,7 +12,7 @@ Public Class garvanexFormAbout
     Dim BeginHeight As Single
     Dim BeginWidth As Single
 
-    Private Sub FormMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub garvanexFormAbout_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim ACtrl As Control
         ReDim Preserve AControlRect(MyFunc.CountAllControls(Me) - 1)
         ReDim Preserve AControlFont(MyFunc.CountAllControls(Me) - 1)
@@ -35,7 +35,7 @@ Public Class garvanexFormAbout
         AControls = MyFunc.AllControls(Me)
     End Sub
 
-    Private Sub FormMain_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize
+    Private Sub garvanexFormAbout_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize
         Dim WidthScale As Integer
         Dim HeightScale As Integer
         Dim I As Integer = 0

@@ -56,7 +56,7 @@ Public Class garvanexFormChgActType
     End If
   End Function
 
-  Private Sub Form1_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+  Private Sub garvanexFormChgActType_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
     'increase array to hold control info and font size
     Array.Resize(AControlRect, CountAllControls(Me))
     Array.Resize(AControlFont, CountAllControls(Me))
@@ -95,7 +95,7 @@ Public Class garvanexFormChgActType
     End If
   End Sub
 
-  Private Sub Form1_Resize(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Resize
+  Private Sub garvanexFormChgActType_Resize(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Resize
     Dim ctl As Control
     Dim i As Integer = 0
     Dim sglFontSize As Single = 0

@@ -145,7 +145,7 @@ Public Class garvanexFormDefaults
             DefaultsBindingSource.Position = 0 'This is always the first and only position
             DefaultsR = DirectCast(DefaultsTableAdapterSQLite.GetRowByID(DefaultsTableAdapterSQLite.GetLastDefaultsID).Rows(0),  _
             DataSetDefaultsSQLite.DefaultsRow)
-            ' These five columns are copied from their "1"-suffixed twins, as in FormMain_Load.
+            ' These five columns are copied from their "1"-suffixed twins, as in garvanexFormDefaults_Load.
             ' Keep both places in step.
             DefaultsR.NondeductBackColor = DefaultsR.NondeductBackColor1
             DefaultsR.DonationBackColor = DefaultsR.DonationBackColor1
@@ -157,7 +157,7 @@ Public Class garvanexFormDefaults
         End Try
     End Sub
     ' ****************************************************************************************************************
-    Private Sub FormMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub garvanexFormDefaults_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' ----------------------------------------------------------------------------
 
         DefaultsTableAdapterSQLite.Fill(DataSetDefaultsSQLite.Defaults)
@@ -357,7 +357,7 @@ Public Class garvanexFormDefaults
         MyFunc.EnableDisableEmail()
     End Sub
     ' ****************************************************************************************************************
-    Private Sub FormMain_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+    Private Sub garvanexFormDefaults_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         ' This routine rearranges the form to accomodate different screen resolutions.
 
         Dim NewHeight As Integer

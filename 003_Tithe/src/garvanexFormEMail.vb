@@ -61,7 +61,7 @@ Public Class garvanexFormEMail
 
     'When load the form, set the variables to record the
     'current size and positions of the form and controls.
-    Private Sub FormMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub garvanexFormEMail_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The count includes every top-level control, even unnamed ones, so these arrays are never
         ' shorter than the list AllControls returns.
@@ -97,7 +97,7 @@ Public Class garvanexFormEMail
     End Sub
 
     'Resize the form.
-    Private Sub FormMain_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
+    Private Sub garvanexFormEMail_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
 
         Dim i As Integer = 0 'Check the matching index of Acontroltect()
         Dim ctl As Control

@@ -46,7 +46,7 @@ Public Class garvanexFormEditDonation
         Return CType(Number * Numerator / Denominator, Integer)
     End Function
 
-    Private Sub Form1_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+    Private Sub garvanexFormEditDonation_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         ' A minimized form reports a zero client size; scaling is skipped then.
         If Me.ClientSize.Width <= 0 Or Me.ClientSize.Height <= 0 Then Return
         Dim i As Integer = 0
@@ -85,7 +85,7 @@ Public Class garvanexFormEditDonation
 
 #End Region
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub garvanexFormEditDonation_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.DataSetQueryActOnlySQLite.Accounts.Clear()
         Me.AccountsTableAdapter.Fill(Me.DataSetQueryActOnlySQLite.Accounts)
 
@@ -96,7 +96,7 @@ Public Class garvanexFormEditDonation
         Dim i As Integer = 0
         Me.BeginHeight = Me.ClientSize.Height
         Me.BeginWidth = Me.ClientSize.Width
-        ' Slot i must match the order of AllControls, because Form1_Resize walks AControls with
+        ' Slot i must match the order of AllControls, because garvanexFormEditDonation_Resize walks AControls with
         ' the same index.
         For Each c As Control In AllControls(Me)
             With AControlRect(i)

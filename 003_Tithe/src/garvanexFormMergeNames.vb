@@ -71,7 +71,7 @@ Public Class garvanexFormMergeNames
         MulDiv = CInt(CType(Number * Numerator, Double) _
            / CType(Denominator, Double))
     End Function
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub garvanexFormMergeNames_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.TitherTableAdapter.Fill(Me.DataSetTitherSQLite.Tither)
         '
         ' Purpose:  Resize the control array based on the
@@ -103,7 +103,7 @@ Public Class garvanexFormMergeNames
         ' AControlFont refers to the same control during Resize.
         AControls = AllControls(Me)
     End Sub
-    Private Sub Form1_Resize _
+    Private Sub garvanexFormMergeNames_Resize _
       (ByVal sender As Object, ByVal e As EventArgs) _
       Handles MyBase.Resize
         'Purpose:  Resize the form and all controls

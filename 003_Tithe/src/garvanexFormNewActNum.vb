@@ -8,7 +8,7 @@ Public Class garvanexFormNewActNum
     Dim SaveIt = False
 
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles ButtonExit.Click
+    Private Sub ButtonExit_Click(sender As System.Object, e As System.EventArgs) Handles ButtonExit.Click
         Me.Close()
     End Sub
 

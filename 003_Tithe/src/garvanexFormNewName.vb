@@ -70,7 +70,7 @@ Public Class garvanexFormNewName
     Private BeginHeight As Single
     Private BeginWidth As Single
     Private FontSizePercent As Single = 1
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub garvanexFormNewName_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         ' This size counts top-level controls plus named descendants. It is at least the number of
         ' entries AllControls returns.
@@ -133,7 +133,7 @@ Public Class garvanexFormNewName
             SendReportsViaEMailCheckEdit.Visible = False
         End If
     End Sub
-    Private Sub Form1_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Resize
+    Private Sub garvanexFormNewName_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Resize
         ' A minimized form has a zero client size. Scaling by it would ask New Font for a zero
         ' point size.
         If Me.ClientSize.Width <= 0 Or Me.ClientSize.Height <= 0 Then Return

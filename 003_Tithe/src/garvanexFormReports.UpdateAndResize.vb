@@ -224,7 +224,7 @@ Partial Public Class garvanexFormReports
 
     End Sub
 
-    Private Sub FormMain_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub garvanexFormReports_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         ' The dates are taken from the main form before any focus change below: on Mono, Focus
         ' works during Load, and the date editors' Leave handlers copy their values back to it.
         DateEditStartDate.DateTime = garvanexFormMain.StartDate
@@ -304,7 +304,7 @@ Partial Public Class garvanexFormReports
     ''' AControlFont must stay in the same order. Tag "1" controls keep their place, size and font.
     ''' Tag "2" controls move but keep their size and font.
     ''' </summary>
-    Private Sub FormMain_Resize(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Resize
+    Private Sub garvanexFormReports_Resize(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Resize
         'This subroutine resizes the form, fonts, sizes, and locations as the window is resized
         Dim FontSizePercentAdjust As Single = 0.0F
         ' A minimized window reports a zero client size, and the ratios and font sizes below would

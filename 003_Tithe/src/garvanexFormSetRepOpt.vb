@@ -41,7 +41,7 @@ Public Class garvanexFormSetRepOpt
         If Denominator = 0 Then Return -1
         Return CInt(Number * Numerator / Denominator)
     End Function
-    Private Sub Form1_Load(ByVal sender As System.Object, _
+    Private Sub garvanexFormSetRepOpt_Load(ByVal sender As System.Object, _
         ByVal e As System.EventArgs) Handles MyBase.Load
         Array.Resize(AControlRect, CountAllControls(Me))
         Array.Resize(AControlFont, CountAllControls(Me))
@@ -66,7 +66,7 @@ Public Class garvanexFormSetRepOpt
         TextBoxReportName.Text = garvanexFormReports.TheName
     End Sub
 
-    Private Sub Form1_Resize(ByVal sender As Object, _
+    Private Sub garvanexFormSetRepOpt_Resize(ByVal sender As Object, _
         ByVal e As System.EventArgs) Handles MyBase.Resize
 
         'don't do any of this until the form has been fully created

@@ -52,7 +52,7 @@ Public Class garvanexFormTips
         End If
     End Function
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub garvanexFormTips_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim i As Integer
         Dim ctmp As Control
 
@@ -77,7 +77,7 @@ Public Class garvanexFormTips
         AControls = AllControls(Me)
     End Sub
 
-    Private Sub Form1_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
+    Private Sub garvanexFormTips_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         Dim i, w, h As Integer
         Dim ctmp As Control
         Dim size As Single = 0

@@ -200,7 +200,7 @@ Partial Public Class garvanexFormTithes
 
     End Sub
 
-    Private Sub FormMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub garvanexFormTithes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         RefreshData()
         ' Both arrays get one slot per control counted on the form. RefreshData runs first, so any
         ' controls it adds are included before bounds are captured.
@@ -267,7 +267,7 @@ Partial Public Class garvanexFormTithes
         ' A font change made elsewhere only takes effect when Resize runs again, so it is forced
         ' here once and the flag is cleared.
         If TithesFormFontSizeChanged Then
-            FormMain_Resize(Me, e)
+            garvanexFormTithes_Resize(Me, e)
             TithesFormFontSizeChanged = False
         End If
 
@@ -277,7 +277,7 @@ Partial Public Class garvanexFormTithes
         DateEditEndDate.DateTime = My.Forms.garvanexFormMain.EndDate
 
     End Sub
-    Private Sub FormMain_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+    Private Sub garvanexFormTithes_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         Dim index As Integer = 0
         Dim ctl As Control
         Dim yScale As Integer
@@ -550,7 +550,7 @@ Partial Public Class garvanexFormTithes
 
     End Sub
 
-    Private Sub ChurchInformationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ButtonOptions.Click
+    Private Sub ButtonOptions_Click(sender As Object, e As EventArgs) Handles ButtonOptions.Click
         Dim frmGARVANEXFormDefaults As System.Windows.Forms.Form
         frmGARVANEXFormDefaults = My.Forms.garvanexFormDefaults
 

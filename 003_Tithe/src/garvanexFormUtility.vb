@@ -64,7 +64,7 @@ Public Class garvanexFormUtility
         End If
     End Function
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub garvanexFormUtility_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
     ' The default help text is saved so closing the form can restore it over the import report.
     DefaultCSVmsg = TextBoxCSV.Text
 
@@ -95,9 +95,9 @@ Public Class garvanexFormUtility
       I = I + 1
     Next Ctrl
     AControls = AllControls(Me)
-  End Sub 'Form1_Load
+  End Sub 'garvanexFormUtility_Load
 
-  Private Sub Form1_Resize(ByVal sender As Object, _
+  Private Sub garvanexFormUtility_Resize(ByVal sender As Object, _
   ByVal e As System.EventArgs) Handles Me.Resize
     Dim I As Integer = 0
     Dim ctlChild As Control
@@ -138,7 +138,7 @@ Public Class garvanexFormUtility
             I = I + 1
     Next ctlChild
 
-  End Sub 'Form1_Resize
+  End Sub 'garvanexFormUtility_Resize
 
     Private Sub ButtonExit_Click(sender As Object, e As EventArgs) Handles ButtonExit.Click
         Close()
