@@ -129,13 +129,13 @@ Public Class Form1
     ''' source fields become empty, 0, False or today's date.
     ''' </summary>
     Private Sub ButtonConvert_Click(sender As Object, e As EventArgs) Handles ButtonConvert.Click
-        Dim deductMount As Double = 0
-        Dim nStart As Integer = 0
-        Dim nEnd As Integer = 0
+        Dim NonDeductAmount As Double = 0
+        Dim ParenPos As Integer = 0
+        Dim DollarPos As Integer = 0
         Dim AcctNote As String = ""
         Dim Acctnumber As String = ""
         Dim AcctName As String = ""
-        Dim Deductible As String = "Deductible"
+        Dim AcctType As String = "Deductible"
         Dim TitherID As Long = 0
         Dim TitheAmount As Double = 0
         Dim PledgeAmount As Double = 0
@@ -326,31 +326,31 @@ Public Class Form1
                 CurrentRow = Tithe5DataSet.Accounts.Rows(Accounts5BindingSource.Position)
                 Acctnumber = CStr(IIf(CurrentRow("AccountNum") Is DBNull.Value, "", CurrentRow("AccountNum")))
                 AcctName = CStr(IIf(CurrentRow("AccountName") Is DBNull.Value, "", CurrentRow("AccountName")))
-                ' Deductible holds the account type text. Any type other than "Deductible",
-                ' including an empty one, sets PledgeDeductible for the whole run.
-                Deductible = CStr(IIf(CurrentRow("AccountType") Is DBNull.Value, "", CurrentRow("AccountType")))
+                ' Any account type other than "Deductible", including an empty one, sets
+                ' PledgeDeductible for the whole run.
+                AcctType = CStr(IIf(CurrentRow("AccountType") Is DBNull.Value, "", CurrentRow("AccountType")))
                 AcctNote = CStr(IIf(CurrentRow("AccountNote") Is DBNull.Value, "", CurrentRow("AccountNote")))
                 'Create the account arrays
-                If Deductible <> "Deductible" Then
+                If AcctType <> "Deductible" Then
                     'flag the deductible stuff eligarble when deductible is False for Pledges
                     PledgeDeductible = True 'this is diff from pledge version
                 End If
-                If Deductible = "Deductible" Then
+                If AcctType = "Deductible" Then
                     DeductCount += 1
                     Array.Resize(Deductibles, DeductCount)
                     Deductibles(DeductCount - 1) = Acctnumber
                 End If
-                If Deductible = "Nondeductible" Then
+                If AcctType = "Nondeductible" Then
                     NonDeductCount += 1
                     Array.Resize(NonDeductibles, NonDeductCount)
                     NonDeductibles(NonDeductCount - 1) = Acctnumber
                 End If
-                If Deductible = "Quid Pro Quo" Then
+                If AcctType = "Quid Pro Quo" Then
                     QPQCount += 1
                     Array.Resize(QuidProQuo, QPQCount)
                     QuidProQuo(QPQCount - 1) = Acctnumber
                 End If
-                If Deductible = "Non-Cash" Then 'need to bypass added to the account list
+                If AcctType = "Non-Cash" Then 'need to bypass added to the account list
                     MsgBox("Non-Cash Account " & Acctnumber & " Not supported and not added.")
                     ' Non-Cash accounts are left out of the new Accounts table. They are listed
                     ' here so their contributions are skipped in the tithes loop.
@@ -359,7 +359,7 @@ Public Class Form1
                     NonCash(NonCashCount - 1) = Acctnumber
                 Else
                     Accounts6TableAdapter.Insert(CLng(CurrentRow("AccountID")), Acctnumber,
-                                                 AcctName, Deductible, AcctNote)
+                                                 AcctName, AcctType, AcctNote)
                 End If
                 ProgressBar1.Value = CInt((i / RecCount) * 100)
                 If ReadCount > 50 Then
@@ -394,7 +394,7 @@ Public Class Form1
                     TitheAmount = CDbl(IIf(CurrentRow("TitheAmt") Is DBNull.Value, 0.0, CurrentRow("TitheAmt")))
                     ' Reset on every row because an account found in no array takes no branch
                     ' below. Without this, the last row's amount would carry over.
-                    deductMount = 0
+                    NonDeductAmount = 0
                     PledgeAmount = CDbl(IIf(CurrentRow("PledgeAmt") Is DBNull.Value, 0.0, CurrentRow("PledgeAmt")))
                     Acctnumber = CStr(IIf(CurrentRow("AccountNum") Is DBNull.Value, "", CurrentRow("AccountNum")))
                     TitheDate = CDate(IIf(CurrentRow("TheDate") Is DBNull.Value, Date.Today, CurrentRow("TheDate")))
@@ -408,27 +408,27 @@ Public Class Form1
                     'NonDed: Nonded
                     'Quid pro Quo: Pledge with amt, and if note starts with "NonDeduct(" look deeper
                     If Array.IndexOf(Deductibles, Acctnumber) >= 0 Then
-                        deductMount = 0 'tossit
+                        NonDeductAmount = 0 'tossit
                     ElseIf Array.IndexOf(NonDeductibles, Acctnumber) >= 0 Then
                         ' A nondeductible gift is moved out of the contribution column. A 50.00
-                        ' gift becomes TitheAmount 0 and deductMount 50, so it is still written by
+                        ' gift becomes TitheAmount 0 and NonDeductAmount 50, so it is still written by
                         ' the first Insert branch below.
-                        deductMount = TitheAmount
+                        NonDeductAmount = TitheAmount
                         TitheAmount = 0.0 'donation
                         'just in case of old pledge code using the contribution fild as pledge
                     ElseIf Array.IndexOf(QuidProQuo, Acctnumber) >= 0 Then
                         ' Only the exact prefix "Nondeduct (" matches, ignoring case. Quid pro quo
-                        ' rows without it keep deductMount at 0 and are written as a plain
+                        ' rows without it keep NonDeductAmount at 0 and are written as a plain
                         ' contribution.
                         If TithesNotes.StartsWith("Nondeduct (", StringComparison.OrdinalIgnoreCase) Then
-                            nStart = TithesNotes.IndexOf(")")
-                            nEnd = TithesNotes.IndexOf("$")
+                            ParenPos = TithesNotes.IndexOf(")")
+                            DollarPos = TithesNotes.IndexOf("$")
                             ' Pulls the amount between "$" and the first ")". For the note
                             ' "Nondeduct ($25.00) dinner", "$" is at 11 and ")" at 17, so
                             ' Substring(12, 5) gives "25.00". A note with no "$" before ")", or
-                            ' with no number there, leaves deductMount at 0.
-                            If nEnd >= 0 AndAlso nEnd < nStart Then
-                                Double.TryParse(TithesNotes.Substring(nEnd + 1, nStart - nEnd - 1), deductMount)
+                            ' with no number there, leaves NonDeductAmount at 0.
+                            If DollarPos >= 0 AndAlso DollarPos < ParenPos Then
+                                Double.TryParse(TithesNotes.Substring(DollarPos + 1, ParenPos - DollarPos - 1), NonDeductAmount)
                             End If
                         End If
                     End If
@@ -442,12 +442,12 @@ Public Class Form1
                     'and also remember to skip non-cash accounts (from non-cash array)
                     If Array.IndexOf(NonCash, Acctnumber) >= 0 Then
 
-                    ElseIf TitheAmount > 0 Or deductMount > 0.0 Then
+                    ElseIf TitheAmount > 0 Or NonDeductAmount > 0.0 Then
                         ' A row with a contribution or nondeductible amount takes this branch, and
                         ' its pledge is written as 0. Rows on Non-Cash accounts are skipped by the
                         ' empty branch above. Rows with no amount and no pledge are not written.
                         Tithes6TableAdapter.Insert(CLng(CurrentRow("TithesID")), TitherID,
-                        TitheAmount, 0, deductMount, Acctnumber, TitheDate, CheckNum, TithesNotes)
+                        TitheAmount, 0, NonDeductAmount, Acctnumber, TitheDate, CheckNum, TithesNotes)
                     ElseIf PledgeAmount > 0.0 Then
                         ' Reached only when there is neither a contribution nor a nondeductible
                         ' amount.
