@@ -147,12 +147,12 @@ Public Class garvanexFormAccounts
     End Sub
 
     Private Sub ButtonRefreshAct_Click(sender As Object, e As EventArgs)
-        Dim actnum As Long = 0
+        Dim FocusedAccountID As Long = 0
         Dim actFound As Boolean = False
 
         ' save the current row information
         If GridView3.RowCount > 0 Then
-            actnum = GridView3.GetFocusedRowCellValue(colAccountID)
+            FocusedAccountID = GridView3.GetFocusedRowCellValue(colAccountID)
             actFound = True
         End If
 
@@ -161,7 +161,7 @@ Public Class garvanexFormAccounts
 
         'find matching row and move the the binding source to that position
         If actFound Then
-            AccountsBindingSource.Position = AccountsBindingSource.Find("AccountID", actnum)
+            AccountsBindingSource.Position = AccountsBindingSource.Find("AccountID", FocusedAccountID)
         End If
 
     End Sub
@@ -298,19 +298,19 @@ Public Class garvanexFormAccounts
 
     Private Sub ButtonRefreshAct_Click_1(sender As Object, e As EventArgs) Handles ButtonRefreshAct.Click
 
-        Dim actnum As Long = 0
+        Dim FocusedAccountID As Long = 0
         Dim actFound As Boolean = False
 
         ' save the current row information
         If GridView3.RowCount > 0 Then
             ' AccountID's column is never made visible, but it is still bound, so the focused
             ' row's value can be read from it.
-            actnum = GridView3.GetFocusedRowCellValue(colAccountID)
+            FocusedAccountID = GridView3.GetFocusedRowCellValue(colAccountID)
             actFound = True
         End If
 
         ' The focused AccountID has to be read before Clear empties the rows, or there is no row
-        ' left to refocus. Despite its name, actnum holds AccountID, not AccountNum.
+        ' left to refocus.
         Me.DataSetAccountsSQLite.Clear()
         Me.AccountsTableAdapterSQLite.Fill(Me.DataSetAccountsSQLite.Accounts)
 
@@ -318,7 +318,7 @@ Public Class garvanexFormAccounts
         If actFound Then
             ' Find returns -1 when no row has that AccountID, for example after the account was
             ' deleted elsewhere.
-            AccountsBindingSource.Position = AccountsBindingSource.Find("AccountID", actnum)
+            AccountsBindingSource.Position = AccountsBindingSource.Find("AccountID", FocusedAccountID)
         End If
 
     End Sub

@@ -151,10 +151,10 @@ Public Class garvanexFormEditDonation
     End Sub
 
     Private Sub ButtonSave_Click(sender As Object, e As EventArgs) Handles ButtonSave.Click
-        Dim AccountID As Long
+        Dim FocusedTithesID As Long
         ' The last argument of every SaveChanges call is the focused grid row's TithesID, read at
         ' save time, so the grid's focused row must still be the one this dialog loaded.
-        AccountID = garvanexFormTithes.GridView2.GetFocusedRowCellValue("TithesID")
+        FocusedTithesID = garvanexFormTithes.GridView2.GetFocusedRowCellValue("TithesID")
 
         Try
             ' A date equal to 1/1/0001 counts as missing. The field is reset to the row's stored
@@ -178,7 +178,7 @@ Public Class garvanexFormEditDonation
                     Exit Sub
                 Else
                     'Has pledge amt
-                    garvanexFormTithes.TithesTableAdapterSQLite.SaveChanges(0.0D, Me.PledgeAmtCalcEdit.EditValue, 0.0D, Me.LookUpEditAccount.Text, Me.TheDateDateEdit.EditValue, Me.CheckNumTextEdit.EditValue, Me.NoteMemoEdit.Text, AccountID)
+                    garvanexFormTithes.TithesTableAdapterSQLite.SaveChanges(0.0D, Me.PledgeAmtCalcEdit.EditValue, 0.0D, Me.LookUpEditAccount.Text, Me.TheDateDateEdit.EditValue, Me.CheckNumTextEdit.EditValue, Me.NoteMemoEdit.Text, FocusedTithesID)
                 End If
             Else
                     ' The account type is compared in upper case. Quid Pro Quo needs both a
@@ -199,7 +199,7 @@ Public Class garvanexFormEditDonation
                             Exit Sub
                         End If
                         'Has both amts
-                        garvanexFormTithes.TithesTableAdapterSQLite.SaveChanges(Me.TitheDeductibleCalcEdit.EditValue, 0.0D, Me.NonDeductCalcEdit.EditValue, Me.LookUpEditAccount.Text, Me.TheDateDateEdit.EditValue, Me.CheckNumTextEdit.EditValue, Me.NoteMemoEdit.Text, AccountID)
+                        garvanexFormTithes.TithesTableAdapterSQLite.SaveChanges(Me.TitheDeductibleCalcEdit.EditValue, 0.0D, Me.NonDeductCalcEdit.EditValue, Me.LookUpEditAccount.Text, Me.TheDateDateEdit.EditValue, Me.CheckNumTextEdit.EditValue, Me.NoteMemoEdit.Text, FocusedTithesID)
                     Else
                         If UCase(Me.LookUpEditAccount.GetColumnValue("AccountType")) = "NONDEDUCTIBLE" Then
                             If Me.NonDeductCalcEdit.EditValue Is Nothing _
@@ -209,7 +209,7 @@ Public Class garvanexFormEditDonation
                                 MsgBox("You must enter a Non deductible amount.")
                                 Exit Sub
                             End If
-                            garvanexFormTithes.TithesTableAdapterSQLite.SaveChanges(0.0D, 0.0D, Me.NonDeductCalcEdit.EditValue, Me.LookUpEditAccount.Text, Me.TheDateDateEdit.EditValue, Me.CheckNumTextEdit.EditValue, Me.NoteMemoEdit.Text, AccountID)
+                            garvanexFormTithes.TithesTableAdapterSQLite.SaveChanges(0.0D, 0.0D, Me.NonDeductCalcEdit.EditValue, Me.LookUpEditAccount.Text, Me.TheDateDateEdit.EditValue, Me.CheckNumTextEdit.EditValue, Me.NoteMemoEdit.Text, FocusedTithesID)
                         Else
                             If Me.TitheDeductibleCalcEdit.EditValue Is Nothing _
                                 OrElse Me.TitheDeductibleCalcEdit.EditValue Is DBNull.Value _
@@ -219,7 +219,7 @@ Public Class garvanexFormEditDonation
                                 Exit Sub
                             End If
                             'Has deduct amt
-                            garvanexFormTithes.TithesTableAdapterSQLite.SaveChanges(Me.TitheDeductibleCalcEdit.EditValue, 0.0D, 0.0D, Me.LookUpEditAccount.Text, Me.TheDateDateEdit.EditValue, Me.CheckNumTextEdit.EditValue, Me.NoteMemoEdit.Text, AccountID)
+                            garvanexFormTithes.TithesTableAdapterSQLite.SaveChanges(Me.TitheDeductibleCalcEdit.EditValue, 0.0D, 0.0D, Me.LookUpEditAccount.Text, Me.TheDateDateEdit.EditValue, Me.CheckNumTextEdit.EditValue, Me.NoteMemoEdit.Text, FocusedTithesID)
                         End If
                     End If
                 End If

@@ -113,7 +113,7 @@ Public Class garvanexFormMergeNames
         Dim indx As Integer = 0
         Dim Ctrl As Control
         Dim NewFontSize As Single = 0.0
-        Dim MSGE As System.Exception
+        Dim ex As System.Exception
         ' A minimized window reports a zero client size, which would shrink every control and font
         ' to nothing.
         If Me.ClientSize.Width <= 0 Or Me.ClientSize.Height <= 0 _
@@ -150,9 +150,9 @@ Public Class garvanexFormMergeNames
                     If OldFont IsNot AControlFont(indx) AndAlso OldFont IsNot Ctrl.Parent.Font Then OldFont.Dispose()
                 End If
 
-            Catch MSGE
+            Catch ex
                 'if there is an error, font is not resized.
-                MsgBox(MSGE.Message, MsgBoxStyle.Critical)
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try
             ' Advanced for every control, even ones left alone by their Tag, to keep the arrays
             ' aligned.

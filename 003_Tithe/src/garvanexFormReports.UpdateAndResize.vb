@@ -17,15 +17,15 @@ Partial Public Class garvanexFormReports
         ' raised. display the original and modified rows in the database
         ' so the end-user can use the information to decide whether to 
         ' update the database
-        Dim currentProductRow As Data.DataRow
+        Dim DatabaseRow As Data.DataRow
         ' The database copy is reread into TempReportsTable. That table is later merged back by
         ' ProcessDialogResultReports, so it must hold the fresh row when the user answers.
-        currentProductRow = GetCurrentRowInReportsDB(CType(cr, DataSetReportsSQLite.ReportsRow))
+        DatabaseRow = GetCurrentRowInReportsDB(CType(cr, DataSetReportsSQLite.ReportsRow))
 
         ' Current shows the database copy and Proposed shows this user's unsaved values.
         Return "The row was changed and saved since you last refreshed the " & cr.Table.TableName & " table." & _
                     ControlChars.NewLine & ControlChars.NewLine & _
-                    " Current: " & GetRowData(currentProductRow, DataRowVersion.Default) & _
+                    " Current: " & GetRowData(DatabaseRow, DataRowVersion.Default) & _
                     ControlChars.NewLine & "Proposed: " & GetRowData(cr, DataRowVersion.Current) & _
                     ControlChars.NewLine & ControlChars.NewLine & _
                     "Do you still want to update the database with the proposed value?"

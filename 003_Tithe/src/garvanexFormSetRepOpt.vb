@@ -72,21 +72,21 @@ Public Class garvanexFormSetRepOpt
         'don't do any of this until the form has been fully created
         If Me.ClientSize.Width <= 0 Or Me.ClientSize.Height <= 0 Then Exit Sub
 
-        Dim cx As Integer = Me.ClientSize.Height
-        Dim cy As Integer = Me.ClientSize.Width
+        Dim NewHeight As Integer = Me.ClientSize.Height
+        Dim NewWidth As Integer = Me.ClientSize.Width
         Dim I As Integer = 0
         For Each ctl As Control In AControls
-            ' cx holds the height and cy the width. Fonts scale with the height ratio only: at a
-            ' begin height of 270, a new height of 540 turns an 8.25 pt font into 16.5 pt.
-            Dim fontSize As Single = FontSizePercent * (AControlFont(I).Size + ((cx - BeginHeight) / BeginHeight) * AControlFont(I).Size)
+            ' Fonts scale with the height ratio only: at a begin height of 270, a new height of 540
+            ' turns an 8.25 pt font into 16.5 pt.
+            Dim fontSize As Single = FontSizePercent * (AControlFont(I).Size + ((NewHeight - BeginHeight) / BeginHeight) * AControlFont(I).Size)
             ' Tag "1" leaves a control where it is at its own size and font. Tag "2" moves it but
             ' keeps its size and font.
             If ctl.Tag <> "1" Then
-                ctl.Left = MulDiv(AControlRect(I).Left, cy, BeginWidth)
-                ctl.Top = MulDiv(AControlRect(I).Top, cx, BeginHeight)
+                ctl.Left = MulDiv(AControlRect(I).Left, NewWidth, BeginWidth)
+                ctl.Top = MulDiv(AControlRect(I).Top, NewHeight, BeginHeight)
                 If ctl.Tag <> "2" Then
-                    ctl.Width = MulDiv(AControlRect(I).Width, cy, BeginWidth)
-                    ctl.Height = MulDiv(AControlRect(I).Height, cx, BeginHeight)
+                    ctl.Width = MulDiv(AControlRect(I).Width, NewWidth, BeginWidth)
+                    ctl.Height = MulDiv(AControlRect(I).Height, NewHeight, BeginHeight)
                 End If
             End If
             Try

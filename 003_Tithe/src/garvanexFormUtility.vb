@@ -620,33 +620,33 @@ Public Class garvanexFormUtility
                 End While 'end while
 
                 'Make sure the name fields exists
-                Dim FoundError As Boolean = True
+                Dim AllColumnsFound As Boolean = True
                 Dim ErrorFields As String = ""
                 If y.Contains("ENVELOPE") = False Then
                     ErrorFields = ErrorFields & "ENVELOPE "
-                    FoundError = False
+                    AllColumnsFound = False
                 End If
                 If y.Contains("ACCOUNTNAME") = False Then
                     ErrorFields = ErrorFields & "ACCOUNTNAME "
-                    FoundError = False
+                    AllColumnsFound = False
                 End If
                 If y.Contains("AMOUNT") = False Then
                     ErrorFields = ErrorFields & "AMOUNT "
-                    FoundError = False
+                    AllColumnsFound = False
                 End If
                 If y.Contains("THEDATE") = False Then
                     ErrorFields = ErrorFields & "THEDATE "
-                    FoundError = False
+                    AllColumnsFound = False
                 End If
                 If y.Contains("FIRSTNAME") = False Then
                     ErrorFields = ErrorFields & "FIRSTNAME "
-                    FoundError = False
+                    AllColumnsFound = False
                 End If
                 If y.Contains("LASTNAME") = False Then
                     ErrorFields = ErrorFields & "LASTNAME "
-                    FoundError = False
+                    AllColumnsFound = False
                 End If
-                If FoundError = False Then
+                If AllColumnsFound = False Then
                     MsgBox("The CSV file is missing required columns: " & ErrorFields)
                     csvreader.Close()
                     myStream.Close()
