@@ -159,10 +159,8 @@ Public Class garvanexFormEMail
         ' This is the last index, not a count. An empty list gives -1, so the loop below does not
         ' run.
         EmailTotRows = garvanexFormReports.EMailArrayList.Count - 1
-        Dim NumRows As Long = garvanexFormReports.GridV.RowCount() 'Need to be compared to EMailCnt.
 
         Dim emailDest As String
-        Dim confidentialCnt As Long = -1
         Dim confidentialClearFilter As New ColumnFilterInfo
 
         ButtonStop.Visible = True

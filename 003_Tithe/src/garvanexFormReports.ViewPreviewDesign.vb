@@ -298,7 +298,6 @@ Partial Public Class garvanexFormReports
         SimpleButtonGetTheData.LookAndFeel.SetSkinStyle("DevExpress Style")
         GridControl1.Focus()
 
-        Dim rh As Integer = 0
         Try
             If Not IsNothing(GetCurrentRow(DataSetReportsSQLite.Reports, ReportsBindingSource)) Then
                 ' ReportsR is re-read from the binding source position, so the designer opens the
@@ -309,7 +308,6 @@ Partial Public Class garvanexFormReports
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
-        rh = GridViewReports.GetRowHandle(ReportsBindingSource.Find("ReportID", ReportsR.ReportID))
 
         ' Only templates marked AllowEdit can be changed, unless AdminEdit is set.
         If ReportsR.AllowEdit = True Or AdminEdit = True Then    ' if not Original - Allow Edit or Admin User

@@ -261,7 +261,6 @@ Public Class garvanexFormUtility
     Dim TitherPosition As Long = 0
     Dim LoopCounter As Integer = 1
     Dim AccountsAdded As String = ""
-    Dim AccountAdded As Short
 
     OpenFileDialog1.InitialDirectory = "c:\Tithe4\"
     OpenFileDialog1.FileName = "TitheExp.txt"
@@ -432,10 +431,10 @@ Public Class garvanexFormUtility
               ' An account name containing "*" is inserted as "Nondeductible", otherwise as
               ' "Deductible".
               If Donation_Account.Contains("*") Then
-                AccountAdded = CShort(AccountsTableAdapter.InsertQuery(Trim(Donation_AccountNumber), Donation_Account, "Nondeductible", ""))
+                AccountsTableAdapter.InsertQuery(Trim(Donation_AccountNumber), Donation_Account, "Nondeductible", "")
                 NonDeductible = True
               Else
-                AccountAdded = CShort(AccountsTableAdapter.InsertQuery(Trim(Donation_AccountNumber), Donation_Account, "Deductible", ""))
+                AccountsTableAdapter.InsertQuery(Trim(Donation_AccountNumber), Donation_Account, "Deductible", "")
                 NonDeductible = False
               End If
             End If
