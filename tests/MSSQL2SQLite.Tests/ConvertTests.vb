@@ -1,7 +1,7 @@
 Imports MSSQL2SQLite
 
 ''' <summary>
-''' Job 2 of MSSQL2SQLite: convert a Tithe 5 database into Tithe.db3. The Tithe.mdf is made from
+''' MSSQL2SQLite converts a Tithe 5 database into Tithe.db3. The Tithe.mdf is made from
 ''' 002_MSSQL2SQLite/Tithe5.sql and served by the running SQL Server Express stand-in; the test process
 ''' needs its Kerberos settings (eval "$(stubs/SqlExpress/sqlexpress.sh start DIR)").
 ''' </summary>

@@ -2,7 +2,7 @@ Imports MSSQL2SQLite
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-''' <summary>Job 1 of MSSQL2SQLite: pick the Tithe 5 source and the Tithe 6 target file.</summary>
+''' <summary>MSSQL2SQLite: picking the Tithe 5 source and the Tithe 6 target file.</summary>
 Public Class PickTheFilesTests
     Implements IDisposable
 
