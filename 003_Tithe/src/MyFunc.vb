@@ -419,6 +419,16 @@ RetObjExit:
         End If
     End Function
 
+    ''' <summary>
+    ''' Gives the control a font of this point size in its own family and style. The font it
+    ''' replaces is disposed, unless it is the control's load-time font or its parent's.
+    ''' </summary>
+    Public Sub ResizeFont(ByVal Ctl As Control, ByVal Size As Single, ByVal LoadFont As Font)
+        Dim OldFont As Font = Ctl.Font
+        Ctl.Font = New Font(OldFont.FontFamily, Size, OldFont.Style, GraphicsUnit.Point)
+        If OldFont IsNot LoadFont AndAlso OldFont IsNot Ctl.Parent.Font Then OldFont.Dispose()
+    End Sub
+
     Public Function Proper(ByVal s As String) As String
         Dim intCount As Short
         Dim bPrevSpace As Boolean

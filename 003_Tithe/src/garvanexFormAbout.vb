@@ -6,8 +6,6 @@ Public Class garvanexFormAbout
     ''' </summary>
     Dim AControlRect(0) As Rectangle
     Dim AControlFont(0) As Font
-    ' Fonts made by Resize, held so each can be disposed once it is replaced.
-    Dim AResizedFont(0) As Font
     Dim AControls As ArrayList = New ArrayList()
     Dim BeginHeight As Single
     Dim BeginWidth As Single
@@ -16,7 +14,6 @@ Public Class garvanexFormAbout
         Dim ACtrl As Control
         ReDim Preserve AControlRect(MyFunc.CountAllControls(Me) - 1)
         ReDim Preserve AControlFont(MyFunc.CountAllControls(Me) - 1)
-        ReDim Preserve AResizedFont(MyFunc.CountAllControls(Me) - 1)
         BeginHeight = Me.ClientSize.Height
         BeginWidth = Me.ClientSize.Width
         Dim I As Integer = 0
@@ -63,12 +60,7 @@ Public Class garvanexFormAbout
             End If
             Try
                 If (ACtrl.Tag <> "1") And (ACtrl.Tag <> "2") Then
-                    Dim OldFont As Font = AResizedFont(I)
-                    ACtrl.Font = New Font(ACtrl.Font.FontFamily, resizeFont, ACtrl.Font.Style, GraphicsUnit.Point)
-                    AResizedFont(I) = ACtrl.Font
-                    If OldFont IsNot Nothing Then
-                        OldFont.Dispose()
-                    End If
+                    MyFunc.ResizeFont(ACtrl, resizeFont, AControlFont(I))
 
                 End If
             Catch ex As Exception

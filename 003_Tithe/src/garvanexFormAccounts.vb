@@ -107,11 +107,7 @@ Public Class garvanexFormAccounts
                 End If
             End If
             Try
-                If cTL.Tag <> "1" And cTL.Tag <> "2" Then
-                    Dim OldFont As Font = cTL.Font
-                    cTL.Font = New Font(OldFont.FontFamily, newSize, OldFont.Style, GraphicsUnit.Point)
-                    If OldFont IsNot AControlFont(i) AndAlso OldFont IsNot cTL.Parent.Font Then OldFont.Dispose()
-                End If
+                If cTL.Tag <> "1" And cTL.Tag <> "2" Then MyFunc.ResizeFont(cTL, newSize, AControlFont(i))
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try

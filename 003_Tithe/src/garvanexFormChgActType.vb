@@ -120,9 +120,7 @@ Public Class garvanexFormChgActType
       End If
       Try
         If ctl.Tag <> "1" And ctl.Tag <> "2" Then
-          Dim OldFont As Font = ctl.Font
-          ctl.Font = New Font(OldFont.FontFamily, sglFontSize, OldFont.Style, GraphicsUnit.Point)
-          If OldFont IsNot AControlFont(i) AndAlso OldFont IsNot ctl.Parent.Font Then OldFont.Dispose()
+          MyFunc.ResizeFont(ctl, sglFontSize, AControlFont(i))
         End If
       Catch ex As Exception
         MsgBox(ex.Message, MsgBoxStyle.Critical)

@@ -398,9 +398,7 @@ Public Class garvanexFormDefaults
                 If (cont.Tag <> "1") And (cont.Tag <> "2") Then
                     ' Size comes from the font recorded at load, so repeated resizes do not
                     ' compound.
-                    Dim OldFont As System.Drawing.Font = cont.Font
-                    cont.Font = New System.Drawing.Font(OldFont.FontFamily, font_height, OldFont.Style, System.Drawing.GraphicsUnit.Point)
-                    If OldFont IsNot AControlFont(index) AndAlso OldFont IsNot cont.Parent.Font Then OldFont.Dispose()
+                    MyFunc.ResizeFont(cont, font_height, AControlFont(index))
                 End If
 
             Catch ex As Exception

@@ -129,9 +129,7 @@ Public Class garvanexFormEMail
             '*********************************************
             Try
                 If (ctl.Tag <> "1" And ctl.Tag <> "2") Then
-                    Dim OldFont As Font = ctl.Font
-                    ctl.Font = New Font(OldFont.FontFamily, NewFontSize, OldFont.Style, GraphicsUnit.Point)
-                    If OldFont IsNot AControlFont(i) AndAlso OldFont IsNot ctl.Parent.Font Then OldFont.Dispose()
+                    MyFunc.ResizeFont(ctl, NewFontSize, AControlFont(i))
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical)

@@ -71,10 +71,7 @@ Public Class garvanexFormEditDonation
             Try
                 If (c.Tag <> "1") And _
                    (c.Tag <> "2") Then
-                    Dim OldFont As System.Drawing.Font = c.Font
-                    c.Font = New System.Drawing.Font(OldFont.FontFamily, NewSize, OldFont.Style, _
-                    System.Drawing.GraphicsUnit.Point)
-                    If OldFont IsNot AControlFont(i) AndAlso OldFont IsNot c.Parent.Font Then OldFont.Dispose()
+                    MyFunc.ResizeFont(c, NewSize, AControlFont(i))
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical)

@@ -145,9 +145,7 @@ Public Class garvanexFormMergeNames
             Try
                 If Ctrl.Tag <> "1" And Ctrl.Tag <> "2" Then
                     'Error handling block - in case the font size gets too small
-                    Dim OldFont As Font = Ctrl.Font
-                    Ctrl.Font = New Font(OldFont.FontFamily, NewFontSize, OldFont.Style, GraphicsUnit.Point)
-                    If OldFont IsNot AControlFont(indx) AndAlso OldFont IsNot Ctrl.Parent.Font Then OldFont.Dispose()
+                    MyFunc.ResizeFont(Ctrl, NewFontSize, AControlFont(indx))
                 End If
 
             Catch ex

@@ -161,12 +161,8 @@ Public Class garvanexFormNewName
             End If
 
             Try
-                If (ctl.Tag <> "1" And ctl.Tag <> "2") Then
-                    Dim OldFont As Font = ctl.Font
-                    ctl.Font = New Font(OldFont.FontFamily,
-                                   newSize, OldFont.Style, System.Drawing.GraphicsUnit.Point)
-                    If OldFont IsNot AControlFont(i) AndAlso OldFont IsNot ctl.Parent.Font Then OldFont.Dispose()
-                End If
+                If (ctl.Tag <> "1" And ctl.Tag <> "2") Then _
+                    MyFunc.ResizeFont(ctl, newSize, AControlFont(i))
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
             End Try

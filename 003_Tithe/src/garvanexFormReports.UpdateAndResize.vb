@@ -346,11 +346,7 @@ Partial Public Class garvanexFormReports
             Try
                 ' A zero or negative size makes New Font throw. It is caught per control so the
                 ' remaining controls are still resized.
-                If thecontrol.Tag <> "1" And thecontrol.Tag <> "2" Then
-                    Dim OldFont As Font = thecontrol.Font
-                    thecontrol.Font = New Font(OldFont.FontFamily, NewFontSizePercent, OldFont.Style, GraphicsUnit.Point)
-                    If OldFont IsNot AControlFont(ControlCount) AndAlso OldFont IsNot thecontrol.Parent.Font Then OldFont.Dispose()
-                End If
+                If thecontrol.Tag <> "1" And thecontrol.Tag <> "2" Then MyFunc.ResizeFont(thecontrol, NewFontSizePercent, AControlFont(ControlCount))
             Catch exc As Exception
                 MsgBox(exc.Message, MsgBoxStyle.Critical)
             End Try

@@ -91,9 +91,7 @@ Public Class garvanexFormSetRepOpt
             End If
             Try
                 If ctl.Tag <> "1" And ctl.Tag <> "2" Then
-                    Dim OldFont As Font = ctl.Font
-                    ctl.Font = New Font(OldFont.FontFamily, fontSize, OldFont.Style, GraphicsUnit.Point)
-                    If OldFont IsNot AControlFont(I) AndAlso OldFont IsNot ctl.Parent.Font Then OldFont.Dispose()
+                    MyFunc.ResizeFont(ctl, fontSize, AControlFont(I))
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical)

@@ -105,9 +105,7 @@ Public Class garvanexFormTips
             End If
             Try
                 If ctmp.Tag <> "1" And ctmp.Tag <> "2" Then
-                    Dim OldFont As Font = ctmp.Font
-                    ctmp.Font = New Font(OldFont.FontFamily, size, OldFont.Style, GraphicsUnit.Point)
-                    If OldFont IsNot AControlFont(i) AndAlso OldFont IsNot ctmp.Parent.Font Then OldFont.Dispose()
+                    MyFunc.ResizeFont(ctmp, size, AControlFont(i))
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical)

@@ -324,10 +324,7 @@ Partial Public Class garvanexFormTithes
             ' below FontShrink; the message appears once per control.
             Try
                 If ctl.Tag <> "1" And ctl.Tag <> "2" Then
-                    Dim OldFont As System.Drawing.Font = ctl.Font
-                    ctl.Font = New System.Drawing.Font(
-                    OldFont.FontFamily, FontSetting, OldFont.Style, System.Drawing.GraphicsUnit.Point)
-                    If OldFont IsNot AControlFont(index) AndAlso OldFont IsNot ctl.Parent.Font Then OldFont.Dispose()
+                    MyFunc.ResizeFont(ctl, FontSetting, AControlFont(index))
                 End If
 
             Catch ex As Exception

@@ -128,9 +128,7 @@ Public Class garvanexFormUtility
       End If
       Try
         If ctlChild.Tag <> "1" And ctlChild.Tag <> "2" Then
-          Dim OldFont As Font = ctlChild.Font
-          ctlChild.Font = New Font(OldFont.FontFamily, NewSize, OldFont.Style, GraphicsUnit.Point)
-          If OldFont IsNot AControlFont(I) AndAlso OldFont IsNot ctlChild.Parent.Font Then OldFont.Dispose()
+          MyFunc.ResizeFont(ctlChild, NewSize, AControlFont(I))
         End If
       Catch ex As Exception
               MsgBox(ex.Message, MsgBoxStyle.Critical)
