@@ -305,8 +305,7 @@ Public Class CustomReportsTests
         tithe.Quit()
         main = tithe.Start()
         ShowReports()
-        ' Xvfb has no window manager to activate the window; its Activated handler runs as it would.
-        GetType(Form).GetMethod("OnActivated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(reports, {EventArgs.Empty})
+        RaiseActivated(reports)
         Assert.False(File.Exists(flag))
         Assert.NotEqual("broken", Template("Donation Details-AT").ReportStream)
     End Sub

@@ -122,16 +122,14 @@ Public Class DonationTests
         t.TithesTableAdapterSQLite.InsertQuery(donor, 50D, 0D, 0D, "100", Today, "", "")
         t.RefreshTithes(t.TithesBindingSource)
         Dim accounts As New List(Of String)
-        ' Xvfb has no window manager to activate the dialog; its Activated handler runs as it would.
-        Dim activate = Sub(f As Form) GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {EventArgs.Empty})
         Dim zero As Action(Of Form) = Sub(f)
                                           Dim ed = CType(f, garvanexFormEditDonation)
-                                          activate(ed)
+                                          RaiseActivated(ed)
                                           ed.LookUpEditAccount.Text = "150"
                                           ed.TitheDeductibleCalcEdit.Value = 0D
                                           ed.ButtonSave.PerformClick()
                                           Assert.True(ed.Visible)
-                                          activate(ed) ' back from the message box
+                                          RaiseActivated(ed) ' back from the message box
                                           accounts.Add(ed.LookUpEditAccount.Text)
                                           ed.ButtonExit.PerformClick()
                                       End Sub
@@ -141,7 +139,7 @@ Public Class DonationTests
         End Using
         Dim change As Action(Of Form) = Sub(f)
                                             Dim ed = CType(f, garvanexFormEditDonation)
-                                            activate(ed)
+                                            RaiseActivated(ed)
                                             accounts.Add(ed.LookUpEditAccount.Text)
                                             ed.TitheDeductibleCalcEdit.Value = 75D
                                             ed.TheDateDateEdit.DateTime = Today.AddDays(-3)

@@ -1,5 +1,4 @@
 Imports System.Net
-Imports System.Reflection
 Imports System.Text.RegularExpressions
 Imports DevExpress.XtraReports.UI
 Imports Tithe
@@ -52,9 +51,8 @@ Public Class TithesReportsTests
         End Using
         Pick(t, able)
         t.TabControlTithes.SelectedTab = t.TabPageReports
-        ' Xvfb has no window manager to activate the window; its Activated handler (which takes
-        ' the date range, this year, from the main window) runs as it would.
-        GetType(Form).GetMethod("OnActivated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(t, {EventArgs.Empty})
+        ' Activated takes the date range, this year, from the main window.
+        RaiseActivated(t)
     End Sub
 
     ''' <summary>Sets the Tithes options of the Options window opened from the Tithes window, and closes it.</summary>
@@ -101,7 +99,7 @@ Public Class TithesReportsTests
     Public Sub AReportForAllNamesRunsWithNoNameInTheList()
         t = OpenTithes(tithe)
         t.TabControlTithes.SelectedTab = t.TabPageReports
-        GetType(Form).GetMethod("OnActivated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(t, {EventArgs.Empty})
+        RaiseActivated(t)
         t.RadioButtonAllNames.Checked = True
         Assert.DoesNotContain("Total for", Preview(t.ButtonDonationSummary))
     End Sub
@@ -201,7 +199,7 @@ Public Class TithesReportsTests
             Next
         Next
         t.TabControlTithes.SelectedTab = t.TabPageReports
-        GetType(Form).GetMethod("OnActivated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(t, {EventArgs.Empty})
+        RaiseActivated(t)
         t.RadioButtonAllNames.Checked = True
         For Each pledges In {False, True}
             t.RadioButtonPledges.Checked = pledges

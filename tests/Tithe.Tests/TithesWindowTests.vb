@@ -10,6 +10,11 @@ Friend Module TithesWindow
         Return tithe.Forms.garvanexFormTithes
     End Function
 
+    ''' <summary>Runs the form's Activated handler as activation would; Xvfb has no window manager to activate it.</summary>
+    Public Sub RaiseActivated(f As Form)
+        GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {EventArgs.Empty})
+    End Sub
+
     ''' <summary>Adds a donor as the New Name form does and shows it in the list; returns its TitherID.</summary>
     Public Function AddName(t As garvanexFormTithes, labelName As String, Optional giverType As String = "Regular", Optional envelope As Long = 0) As Long
         Dim id As Long = CLng(t.TitherTableAdapterSQLite.InsertQuery(envelope, labelName, "", "10 Elm St", "Springfield", "ST", "12345", "USA",
