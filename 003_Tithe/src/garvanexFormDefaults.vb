@@ -145,7 +145,8 @@ Public Class garvanexFormDefaults
             DefaultsBindingSource.Position = 0 'This is always the first and only position
             DefaultsR = DirectCast(DefaultsTableAdapterSQLite.GetRowByID(DefaultsTableAdapterSQLite.GetLastDefaultsID).Rows(0),  _
             DataSetDefaultsSQLite.DefaultsRow)
-            ' These five columns are copied from their "1"-suffixed twins, as in garvanexFormDefaults_Load.
+            ' These five columns are copied from their "1"-suffixed twins, as in
+            ' garvanexFormDefaults_Load.
             ' Keep both places in step.
             DefaultsR.NondeductBackColor = DefaultsR.NondeductBackColor1
             DefaultsR.DonationBackColor = DefaultsR.DonationBackColor1

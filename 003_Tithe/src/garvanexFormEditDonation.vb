@@ -93,8 +93,8 @@ Public Class garvanexFormEditDonation
         Dim i As Integer = 0
         Me.BeginHeight = Me.ClientSize.Height
         Me.BeginWidth = Me.ClientSize.Width
-        ' Slot i must match the order of AllControls, because garvanexFormEditDonation_Resize walks AControls with
-        ' the same index.
+        ' Slot i must match the order of AllControls, because garvanexFormEditDonation_Resize walks
+        ' AControls with the same index.
         For Each c As Control In AllControls(Me)
             With AControlRect(i)
                 .X = c.Location.X
