@@ -103,9 +103,7 @@ Partial Public Class garvanexFormTithes
             Using cmd As SQLiteCommand = conn.CreateCommand
                 cmd.CommandText = "DELETE FROM [Tithes];"
                 cmd.ExecuteNonQuery()
-                cmd.Dispose()
             End Using
-            conn.Close()
         End Using
     End Sub
 
@@ -126,9 +124,7 @@ Partial Public Class garvanexFormTithes
                                   "WHERE (ACCOUNTNUM = @AccountNum);END TRANSACTION;"
 
                 cmd.ExecuteNonQuery()
-                cmd.Dispose()
             End Using
-            conn.Close()
         End Using
     End Sub
 
