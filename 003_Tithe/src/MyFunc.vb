@@ -615,7 +615,7 @@ RetObjExit:
         Dim last As Integer
 
         last = 0
-        q1 = 0
+        q1 = -1
         Previous = 0
         c = """"
         CommaSeen = False
@@ -630,7 +630,7 @@ RetObjExit:
         Try
             ' Worked example: a,"b,c",d becomes "a~b,c ~d". Each run of unquoted commas becomes a
             ' single "~", commas inside quotes are copied, an opening quote adds "~" unless one
-            ' was just added, and a closing quote adds a space.
+            ' was just added or the quote opens the line, and a closing quote adds a space.
             For i = 0 To s.Length - 1
                 If s.Chars(i) = """"c Then
                     If i = q1 Then
@@ -642,7 +642,7 @@ RetObjExit:
                         ' With no closing quote IndexOf returns -1, so the rest of the line is
                         ' scanned as unquoted text.
                         q1 = s.IndexOf(c, i + 1)
-                        If Not CommaSeen Then
+                        If Not CommaSeen And i > 0 Then
                             f += "~"
                             CommaSeen = True 'don't add it more than once
                         End If

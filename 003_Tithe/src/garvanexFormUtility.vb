@@ -301,19 +301,18 @@ Public Class garvanexFormUtility
           If zz Is Nothing Then
             Exit Do
           End If
-          ' A line with a non-blank key in its first 10 characters starts a donor record.
-          ' START_Tither keeps the untrimmed 10 characters and Start_LastName keeps the trimmed
-          ' key. The two start values differ, so the first keyed line always starts a record.
-          If Not Trim(zz.Substring(0, 10)) = "" And Not START_Tither = Start_LastName Then
+          zz = zz.PadRight(327) ' a blank or short line reads as spaces past its end
+          ' A line with a non-blank key in its first 10 characters starts a donor record, unless
+          ' its key is that of the record already started (Start_LastName, the trimmed key).
+          If Not Trim(zz.Substring(0, 10)) = "" And Not Trim(zz.Substring(0, 10)) = Start_LastName Then
             Start_LastName = Trim(zz.Substring(0, 10))
             Tither_Phone2 = Start_LastName
             ' Donor line layout, in 0-based offsets. 0-9 key, 10-49 label name, 50-89 second name,
             ' 90-129 address, 130-146 city, 147-149 state, 150-161 zip, 162-179 other, 180-192
             ' phone, 193-227 email, 228-239 type, 240-275 six 6-character "True" flags, 276-315
-            ' second notes, 316-326 envelope, then notes to the end. Substring(327) needs a line
-            ' at least 327 characters long. A shorter line throws, and the outer Catch then ends
-            ' the import with earlier batches already committed. Single quotes are doubled because
-            ' every value is spliced into a SQL string literal.
+            ' second notes, 316-326 envelope, then notes to the end. Every line was padded to 327
+            ' characters, so a line without notes gives empty notes. Single quotes are doubled
+            ' because every value is spliced into a SQL string literal.
             Tither_LabelName = Trim(zz.Substring(10, 40)).Replace("'", "''")
             Tither_Name2 = Trim(zz.Substring(50, 40)).Replace("'", "''")
             Tither_Address = Trim(zz.Substring(90, 40)).Replace("'", "''")
@@ -396,7 +395,8 @@ Public Class garvanexFormUtility
           If zz Is Nothing Then
             Exit Do
           End If
-          If Not Trim(zz.Substring(0, 10)) = "" And Not START_Tither = Start_LastName Then
+          zz = zz.PadRight(327) ' a blank or short line reads as spaces past its end
+          If Not Trim(zz.Substring(0, 10)) = "" And Not Trim(zz.Substring(0, 10)) = Start_LastName Then
             Start_LastName = Trim(zz.Substring(0, 10))
             Tither_LabelName = Trim(zz.Substring(10, 40))
             ' The donor is found by the legacy key that pass one wrote into Phone2. TitherR is
@@ -405,7 +405,7 @@ Public Class garvanexFormUtility
             TitherBindingSource.Position = CInt(TitherPosition)
             Tither_TitherID = garvanexFormTithes.TitherR.TitherID
             Me.Text = "Adding Donations for " & Tither_LabelName & " (" & Start_LastName & ") "
-          ElseIf Trim(Not zz.Substring(10, 6) = "") Then
+          ElseIf Not Trim(zz.Substring(10, 6)) = "" Then
             Donation_Amount = 0.0
             Donation_InKind = 0.0
             If Trim(zz.Substring(58, 12)) <> "" Then
@@ -424,7 +424,7 @@ Public Class garvanexFormUtility
             Donation_Memo = Trim(zz.Substring(90)).Replace("'", "''")
             ' AccountsAdded is a space-separated list of account numbers already inserted during
             ' this import. An account is inserted only the first time one of its gifts is seen.
-            If Not AccountsAdded.Contains(Donation_AccountNumber) Then
+            If Not (AccountsAdded & " ").Contains(" " & Donation_AccountNumber & " ") Then
               AccountsAdded = AccountsAdded & " " & Donation_AccountNumber
               ' An account name containing "*" is inserted as "Nondeductible", otherwise as
               ' "Deductible".

@@ -69,7 +69,8 @@ Public Class UtilityTests
             "101,General Fund,$25.00,2024-04-07,John,Smith,,april",
             "202,General Fund,40,2024-04-07,Mary,Jones,mary@example.org,first gift",
             "X7,General Fund,5,2024-04-07,Sam,Lee,,",
-            "101,Missions,15,2024-04-07,John,Smith,,")
+            "101,Missions,15,2024-04-07,John,Smith,,",
+            """101"",General Fund,""1,000.00"",2024-04-08,John,Smith,,""for March, April""")
         Dim before = GiftLines()
 
         ' "Analyze Only" is ticked when the window opens: the report is made, nothing is written.
@@ -87,7 +88,7 @@ Public Class UtilityTests
         End Using
         Dim jones = Donors().Single(Function(d) d("Envelope") = 202)
         Assert.Equal({"Jones, Mary", "mary@example.org", "Regular"}, {jones.LabelName, jones.Email, jones("GiverType")})
-        Assert.Equal(before.Concat({"Jones, Mary|100|2024-04-07|40|0|first gift", "Smith, John|100|2024-04-07|25|0|april"}).OrderBy(Function(s) s), GiftLines())
+        Assert.Equal(before.Concat({"Jones, Mary|100|2024-04-07|40|0|first gift", "Smith, John|100|2024-04-07|25|0|april", "Smith, John|100|2024-04-08|1000|0|for March, April "}).OrderBy(Function(s) s), GiftLines())
         Dim report = util.TextBoxCSV.Text
         Assert.Contains("Added  Jones, Mary", report)
         Assert.Contains("--> Envelope # X7 is NOT numeric.   Name:  Sam Lee", report)
@@ -125,8 +126,12 @@ Public Class UtilityTests
             DonorLine("A1", "Adams, Ann", "2 Oak St", "101"),
             GiftLine("100", "General Fund", "2023-01-08", "50.00"),
             GiftLine("250", "Building Fund*", "2023-01-08", "30.00"),
+            DonorLine("CLARKCARL1", "Clark, Carl", "4 Ash St", "16"),
+            GiftLine("10", "Youth", "2023-01-15", "12.00"),
+            GiftLine("1", "Choir", "2023-01-15", "7.00"),
             DonorLine("B2", "Brown, Bob", "3 Pine St", "15"),
-            GiftLine("100", "General Fund", "2023-02-05", "20.00"))
+            GiftLine("100", "General Fund", "2023-02-05", "20.00"),
+            "")
 
         util.TabControl1.SelectedTab = util.Import
         Using dlg As New DialogAnswerer("OK", "file:" & exp, "Yes")
@@ -134,10 +139,12 @@ Public Class UtilityTests
             Assert.Equal("Delete existing data and continue?", dlg.Texts(2))
         End Using
 
-        Assert.Equal({"Adams, Ann|101|", "Brown, Bob|15|"}, Donors().AsEnumerable().Select(Function(d) d.LabelName & "|" & d("Envelope") & "|" & d.Phone2).OrderBy(Function(s) s))
-        Assert.Equal({"100|General Fund|Deductible", "250|Building Fund*|Nondeductible"},
+        ' A key that fills all ten columns, account 1 after 10 and 100, and a blank last line.
+        Assert.Equal({"Adams, Ann|101|", "Brown, Bob|15|", "Clark, Carl|16|"}, Donors().AsEnumerable().Select(Function(d) d.LabelName & "|" & d("Envelope") & "|" & d.Phone2).OrderBy(Function(s) s))
+        Assert.Equal({"1|Choir|Deductible", "10|Youth|Deductible", "100|General Fund|Deductible", "250|Building Fund*|Nondeductible"},
                      Accounts().AsEnumerable().Select(Function(a) a("AccountNum") & "|" & a("AccountName") & "|" & a("AccountType")).OrderBy(Function(s) s))
-        Assert.Equal({"Adams, Ann|100|2023-01-08|50|0|memo", "Adams, Ann|250|2023-01-08|0|30|memo", "Brown, Bob|100|2023-02-05|20|0|memo"}, GiftLines())
+        Assert.Equal({"Adams, Ann|100|2023-01-08|50|0|memo", "Adams, Ann|250|2023-01-08|0|30|memo", "Brown, Bob|100|2023-02-05|20|0|memo",
+                      "Clark, Carl|1|2023-01-15|7|0|memo", "Clark, Carl|10|2023-01-15|12|0|memo"}, GiftLines())
     End Sub
 
     <Fact>
