@@ -486,11 +486,12 @@ RetObjExit:
         'Formerly FullName
         Dim TempNum As Integer
 
+        S = Trim(S)
         If InStr(S, " ") = 0 Then
             NameRev = S
         Else
             ' Splits at the last space: "John Q Smith" returns "Smith, John Q". Input with no
-            ' space is returned unchanged.
+            ' space inside is returned trimmed.
             TempNum = InStrRev(Trim(S), " ")
             NameRev = S.Substring(InStrRev(Trim(S), " ")) & ", " & S.Substring(0, TempNum - 1)
         End If

@@ -145,6 +145,23 @@ Public Class TithesWindowTests
             t.ButtonNewName.PerformClick()
         End Using
         Assert.Equal(1, Names().Count)
+
+        ' Leaving the name box offers to reverse the name, also for one word typed with a space.
+        Dim typeOneWord As Action(Of Form) = Sub(f)
+                                                 Dim n = CType(f, garvanexFormNewName)
+                                                 Try
+                                                     n.LabelNameTextEdit.Focus()
+                                                     n.LabelNameTextEdit.Text = "Cher "
+                                                     n.AddressTextEdit.Focus()
+                                                 Finally
+                                                     n.ButtonSave.PerformClick()
+                                                 End Try
+                                             End Sub
+        Using dlg As New DialogAnswerer(typeOneWord, "No")
+            t.ButtonNewName.PerformClick()
+            Assert.Equal("Reverse the name to: Cher?", dlg.Texts(1))
+        End Using
+        Assert.Equal(2, Names().Count)
     End Sub
 
     <Fact>
