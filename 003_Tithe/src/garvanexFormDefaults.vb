@@ -453,9 +453,11 @@ Public Class garvanexFormDefaults
     End Sub
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Dim Word As String = ""
-        ' InputBox returns "" both for an empty entry and for Cancel. Either clears the password.
+        ' InputBox returns "" both for an empty entry and for Cancel, so the password is cleared
+        ' only when the user confirms it.
         Word = InputBox("Password: ", "Password")
         If Word = "" Then
+            If MsgBox("Clear the password?", MsgBoxStyle.YesNo, "Password") <> MsgBoxResult.Yes Then Exit Sub
             DefaultsR.PW1 = ""
         Else
             DefaultsR.PW1 = GARVANEXEncrypt.EncryptIt(Word)

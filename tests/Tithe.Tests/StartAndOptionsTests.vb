@@ -101,8 +101,16 @@ Public Class StartAndOptionsTests
         End Using
         Assert.True(main.Visible)
 
-        ' An empty word clears the password: the next start asks nothing.
-        Using New DialogAnswerer("input:")
+        ' Cancel keeps the password; an empty word, confirmed, clears it: the next start asks nothing.
+        Using New DialogAnswerer("Cancel", "No")
+            OpenOptions(main).Button2.PerformClick()
+        End Using
+        tithe.Quit()
+        Using dlg As New DialogAnswerer("input:Amen")
+            main = tithe.Start()
+            Assert.StartsWith("Password:", dlg.Texts.Single())
+        End Using
+        Using New DialogAnswerer("input:", "Yes")
             OpenOptions(main).Button2.PerformClick()
         End Using
         tithe.Quit()
