@@ -466,8 +466,9 @@ RetObjExit:
         Dim RightName As String = ""
 
         ' Splits at the first comma: "Smith, John" gives TempNum 6 and RightName " John", which
-        ' returns "John Smith". Without a comma the input is returned unchanged. With a trailing
+        ' returns "John Smith". Without a comma the input is returned trimmed. With a trailing
         ' comma the result is the left part preceded by a space.
+        S = Trim(S)
         TempNum = InStr(S, ",", CompareMethod.Text)
         If TempNum = 0 Then
             RevName = S

@@ -125,6 +125,11 @@ Public Class TithesWindowTests
         AddName(t, "Smith, John")
         t.ButtonCopyToClipBoard.PerformClick()
         Assert.Equal("John Smith" & vbCrLf & "10 Elm St" & vbCrLf & "Springfield ST 12345" & vbCrLf & "USA", Clipboard.GetText())
+
+        ' A name typed with a leading space is turned round whole.
+        Pick(t, AddName(t, " Jones, Mary"))
+        t.ButtonCopyToClipBoard.PerformClick()
+        Assert.StartsWith("Mary Jones" & vbCrLf, Clipboard.GetText())
     End Sub
 
     <Fact>
